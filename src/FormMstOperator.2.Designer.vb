@@ -1,0 +1,57 @@
+Partial Class FormMstOperator
+    Inherits System.Windows.Forms.Form
+
+    Protected WithEvents toolStrip As System.Windows.Forms.ToolStrip
+    Protected WithEvents tspFunc2 As System.Windows.Forms.ToolStripButton
+    Protected WithEvents tspFunc3 As System.Windows.Forms.ToolStripButton
+    Protected WithEvents tspFunc4 As System.Windows.Forms.ToolStripButton
+    Protected WithEvents tspFunc5 As System.Windows.Forms.ToolStripButton
+    Protected WithEvents tspFunc6 As System.Windows.Forms.ToolStripButton
+    Protected WithEvents tspFunc7 As System.Windows.Forms.ToolStripButton
+    Protected WithEvents tspFunc9 As System.Windows.Forms.ToolStripButton
+    Protected WithEvents tspFunc10 As System.Windows.Forms.ToolStripButton
+    Protected WithEvents tspFunc11 As System.Windows.Forms.ToolStripButton
+    Protected WithEvents tspFunc12 As System.Windows.Forms.ToolStripButton
+    Protected WithEvents tspSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Protected WithEvents tspSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Protected WithEvents tspSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Protected WithEvents tspSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Protected WithEvents tspSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Protected WithEvents tspSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Protected WithEvents tspSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Protected WithEvents tspSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Protected WithEvents tspSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Protected WithEvents tspSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Protected WithEvents tspSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Protected WithEvents tspFunc1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents lblNameKana As System.Windows.Forms.Label
+    Friend WithEvents txtName As System.Windows.Forms.TextBox
+    Friend WithEvents lblName As System.Windows.Forms.Label
+    Friend WithEvents txtNameKana As System.Windows.Forms.TextBox
+    Friend WithEvents pnlYatoi As System.Windows.Forms.Panel
+    Friend WithEvents cmbMenkyo02 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbMenkyo05 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbMenkyo04 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbMenkyo03 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbMenkyo01 As System.Windows.Forms.ComboBox
+    Friend WithEvents lblMenkyo1 As System.Windows.Forms.Label
+    Friend WithEvents cmbGinou02 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbGinou05 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbGinou04 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbGinou03 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbGinou01 As System.Windows.Forms.ComboBox
+    Friend WithEvents lblGinou1 As System.Windows.Forms.Label
+    Friend WithEvents cmbKenkoName As System.Windows.Forms.ComboBox
+    Friend WithEvents txtKenkoNo As System.Windows.Forms.TextBox
+    Friend WithEvents lblKenkoNo As System.Windows.Forms.Label
+    Friend WithEvents lblKenkoName As System.Windows.Forms.Label
+    Friend WithEvents cmbKoyoName As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbNenkin As System.Windows.Forms.ComboBox
+    Friend WithEvents txtKoyoNo As System.Windows.Forms.TextBox
+    Friend WithEvents lblKoyoNo As System.Windows.Forms.Label
+    Friend WithEvents txtMenkyoSyurui As System.Windows.Forms.TextBox
+    Friend WithEvents lblMenkyoSyurui As System.Windows.Forms.Label
+    Friend WithEvents lblMenkyoKigen As System.Windows.Forms.Label
+    Friend WithEvents lblKoyoName As System.Windows.Forms.Label
+    Friend WithEvents lblNenkin As System.Windows.Forms.Label
+End Class

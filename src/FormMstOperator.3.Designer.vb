@@ -1,0 +1,54 @@
+Partial Class FormMstOperator
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmbYatoi02 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtRenTelNo As System.Windows.Forms.TextBox
+    Friend WithEvents lblRenTelNo As System.Windows.Forms.Label
+    Friend WithEvents txtZokugara As System.Windows.Forms.TextBox
+    Friend WithEvents lblZokugara As System.Windows.Forms.Label
+    Friend WithEvents txtRenName As System.Windows.Forms.TextBox
+    Friend WithEvents lblRenName As System.Windows.Forms.Label
+    Friend WithEvents txtRenAddress As System.Windows.Forms.TextBox
+    Friend WithEvents lblRenAddress As System.Windows.Forms.Label
+    Friend WithEvents lblKoyoYmd As System.Windows.Forms.Label
+    Friend WithEvents lblShokushu As System.Windows.Forms.Label
+    Friend WithEvents lblShoCompName As System.Windows.Forms.Label
+    Friend WithEvents cmbYatoi05 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbYatoi04 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbYatoi03 As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbYatoi01 As System.Windows.Forms.ComboBox
+    Friend WithEvents lblYatoi1 As System.Windows.Forms.Label
+    Friend WithEvents lblOyaRousaiKigen As System.Windows.Forms.Label
+    Friend WithEvents txtOyaRousaiSeiriNo As System.Windows.Forms.TextBox
+    Friend WithEvents lblOyaRousaiSeiriNo As System.Windows.Forms.Label
+    Friend WithEvents txtOyaRousaiNo As System.Windows.Forms.TextBox
+    Friend WithEvents lblOyaRousaiNo As System.Windows.Forms.Label
+    Friend WithEvents lblKenkoYmd As System.Windows.Forms.Label
+    Friend WithEvents txtKetsuatsu2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents txtKetsuatsu1 As System.Windows.Forms.TextBox
+    Friend WithEvents lblKetsuatsu As System.Windows.Forms.Label
+    Friend WithEvents cmbBloodType As System.Windows.Forms.ComboBox
+    Friend WithEvents lblBloodType As System.Windows.Forms.Label
+    Friend WithEvents txtAddress As System.Windows.Forms.TextBox
+    Friend WithEvents lblAddress As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents txtZip2 As System.Windows.Forms.TextBox
+    Friend WithEvents txtZip1 As System.Windows.Forms.TextBox
+    Friend WithEvents lblZip As System.Windows.Forms.Label
+    Friend WithEvents txtTelNo As System.Windows.Forms.TextBox
+    Friend WithEvents lblTelNo As System.Windows.Forms.Label
+    Friend WithEvents lblBirthday As System.Windows.Forms.Label
+    Friend WithEvents lblTKenkoSbt As System.Windows.Forms.Label
+    Friend WithEvents lblTKenkoYmd As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents txtSeiHi As System.Windows.Forms.TextBox
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents txtSeiTsuki As System.Windows.Forms.TextBox
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents cmbSeiNengo As System.Windows.Forms.ComboBox
+    Friend WithEvents txtSeiNen As System.Windows.Forms.TextBox
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents txtKenHi As System.Windows.Forms.TextBox
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,60 @@
+Partial Class FormOutOperatorDir
+    Inherits System.Windows.Forms.Form
+
+    Protected WithEvents toolStrip As ToolStrip
+    Protected WithEvents tspFunc2 As ToolStripButton
+    Protected WithEvents tspFunc4 As ToolStripButton
+    Protected WithEvents tspFunc5 As ToolStripButton
+    Protected WithEvents tspFunc6 As ToolStripButton
+    Protected WithEvents tspFunc7 As ToolStripButton
+    Protected WithEvents tspFunc8 As ToolStripButton
+    Protected WithEvents tspFunc10 As ToolStripButton
+    Protected WithEvents tspFunc11 As ToolStripButton
+    Protected WithEvents tspSeparator1 As ToolStripSeparator
+    Protected WithEvents tspSeparator2 As ToolStripSeparator
+    Protected WithEvents tspSeparator3 As ToolStripSeparator
+    Protected WithEvents tspSeparator4 As ToolStripSeparator
+    Protected WithEvents tspSeparator5 As ToolStripSeparator
+    Protected WithEvents tspSeparator6 As ToolStripSeparator
+    Protected WithEvents tspSeparator7 As ToolStripSeparator
+    Protected WithEvents tspSeparator8 As ToolStripSeparator
+    Protected WithEvents tspSeparator9 As ToolStripSeparator
+    Protected WithEvents tspSeparator10 As ToolStripSeparator
+    Protected WithEvents tspSeparator11 As ToolStripSeparator
+
+    Protected WithEvents tspFunc1 As ToolStripButton
+    Friend WithEvents txtShochoName As System.Windows.Forms.TextBox
+    Friend WithEvents lblShochoName As System.Windows.Forms.Label
+    Friend WithEvents txtJigyoshoName As System.Windows.Forms.TextBox
+    Friend WithEvents lblJigyoshoName As System.Windows.Forms.Label
+    Friend WithEvents lblOperator1 As System.Windows.Forms.Label
+    Friend WithEvents lblOperator2 As System.Windows.Forms.Label
+    Friend WithEvents lblOperator4 As System.Windows.Forms.Label
+    Friend WithEvents lblOperator3 As System.Windows.Forms.Label
+    Friend WithEvents lblOperator6 As System.Windows.Forms.Label
+    Friend WithEvents lblOperator5 As System.Windows.Forms.Label
+    Friend WithEvents lblOperator8 As System.Windows.Forms.Label
+    Friend WithEvents lblOperator7 As System.Windows.Forms.Label
+    Friend WithEvents lblOperator10 As System.Windows.Forms.Label
+    Friend WithEvents lblOperator9 As System.Windows.Forms.Label
+    Friend WithEvents txtNijiCompName As System.Windows.Forms.TextBox
+    Friend WithEvents lblNijiCompName As System.Windows.Forms.Label
+    Friend WithEvents lblSakuseiYmd As System.Windows.Forms.Label
+    Friend WithEvents lblTeishutsuYmd As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents txtSakuseiHi As System.Windows.Forms.TextBox
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents txtSakuseiTsuki As System.Windows.Forms.TextBox
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents cmbSakuseiNengo As System.Windows.Forms.ComboBox
+    Friend WithEvents txtSakuseiNen As System.Windows.Forms.TextBox
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents txtTeishutsuHi As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents txtTeishutsuTsuki As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents cmbTeishutsuNengo As System.Windows.Forms.ComboBox
+    Friend WithEvents txtTeishutsuNen As System.Windows.Forms.TextBox
+    Friend WithEvents txtOperator1 As System.Windows.Forms.TextBox
+    Friend WithEvents txtOperator2 As System.Windows.Forms.TextBox
+End Class
