@@ -316,6 +316,13 @@ Partial Public Class FormCsv
 
     End Sub
 
+    Private Sub iniForm()
+
+        '開始のログ出力
+        L_log.Info("start CSVデータ連携画面")
+
+    End Sub
+
 #End Region 'フォームロード
 
 #Region "キー操作"

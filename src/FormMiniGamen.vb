@@ -334,7 +334,7 @@ Public Class FormMiniGamen
     End Sub
 
     Private Sub lblJalsaren_Click(ByVal sender As Object, ByVal e As System.EventArgs)
-        SagMeiboFunc.jumpJALMEZO(sender, e)
+        SagMeiboFunc.jumpIBHP(sender, e)
 
     End Sub
 

@@ -51,17 +51,17 @@ Partial Public Class FormMstCarInfo
             End If
 
             If ctrl.Name.Equals("txtCarNo") Then
-                lblMsgCode.Text = message.L_MessageId00100
-                lblMsgName.Text = message.L_MessageInfo00100
+                lblMsgCode.Text = SagMeiboConst.message.L_MessageId00100
+                lblMsgName.Text = SagMeiboConst.message.L_MessageInfo00100
             Else
                 ' Prefixing "" turns a Nothing Tag into an empty string, so Equals cannot throw.
                 If ("" & ctrl.Tag).Equals("readOnly") Then
-                    lblMsgCode.Text = message.L_MessageId00101
-                    lblMsgName.Text = message.L_MessageInfo00101
+                    lblMsgCode.Text = SagMeiboConst.message.L_MessageId00101
+                    lblMsgName.Text = SagMeiboConst.message.L_MessageInfo00101
                 Else
                     If ("" & ctrl.Tag).Equals("ymd") Then
-                        lblMsgCode.Text = message.L_MessageId00102
-                        lblMsgName.Text = message.L_MessageInfo00102
+                        lblMsgCode.Text = SagMeiboConst.message.L_MessageId00102
+                        lblMsgName.Text = SagMeiboConst.message.L_MessageInfo00102
                     End If
                 End If
             End If
@@ -80,16 +80,16 @@ Partial Public Class FormMstCarInfo
 
         Dim ctrl As Control = DirectCast(sender, Control)
         If ctrl.Name.Equals("txtName") Then
-            lblMsgCode.Text = message.L_MessageId00100
-            lblMsgName.Text = message.L_MessageInfo00100
+            lblMsgCode.Text = SagMeiboConst.message.L_MessageId00100
+            lblMsgName.Text = SagMeiboConst.message.L_MessageInfo00100
         Else
             If ("" & ctrl.Tag).Equals("readOnly") Then
-                lblMsgCode.Text = message.L_MessageId00101
-                lblMsgName.Text = message.L_MessageInfo00101
+                lblMsgCode.Text = SagMeiboConst.message.L_MessageId00101
+                lblMsgName.Text = SagMeiboConst.message.L_MessageInfo00101
             Else
                 If ("" & ctrl.Tag).Equals("ymd") Then
-                    lblMsgCode.Text = message.L_MessageId00102
-                    lblMsgName.Text = message.L_MessageInfo00102
+                    lblMsgCode.Text = SagMeiboConst.message.L_MessageId00102
+                    lblMsgName.Text = SagMeiboConst.message.L_MessageInfo00102
                 End If
             End If
         End If
@@ -256,7 +256,7 @@ Partial Public Class FormMstCarInfo
             ' changes whenever that file is rewritten.
             Dim timestamp As DateTime = System.IO.File.GetLastWriteTime(Me.[GetType]().Assembly.Location)
 
-            Me.Text = Me.Text & "   " & Version & "  -  " & timestamp.ToString("yyyy.MM.dd")
+            Me.Text = Me.Text & "   " & SagMeiboConst.Version & "  -  " & timestamp.ToString("yyyy.MM.dd")
 
             lblFormName.Text = l_Title_FormName
 
@@ -325,9 +325,9 @@ Partial Public Class FormMstCarInfo
             'コンボボックス使用不可設定
             cmbSet()
             'メッセージコード
-            lblMsgCode.Text = message.L_MessageId00100
+            lblMsgCode.Text = SagMeiboConst.message.L_MessageId00100
             'メッセージ内容
-            lblMsgName.Text = message.L_MessageInfo00100
+            lblMsgName.Text = SagMeiboConst.message.L_MessageInfo00100
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -419,7 +419,7 @@ Partial Public Class FormMstCarInfo
             ' returns without a new one. Only the first row of the result is used below.
             p_DtKogamen = Nothing
             If l_cCtrl.Name.Equals("txtUntenKanriName") Then
-                dataSet(Me, l_cCtrl, "0", "1")
+                SagMeiboFunc.dataSet(Me, l_cCtrl, "0", "1")
                 If IsNothing(p_DtKogamen) Then
                     Return
                 End If
@@ -444,7 +444,7 @@ Partial Public Class FormMstCarInfo
                 ' Every other last-entered text box, not only txtCarNo, opens the vehicle search.
                 ' A hit replaces the whole screen with that vehicle and switches to edit/delete
                 ' mode.
-                dataSet(Me, l_cCtrl, "0", "2")
+                SagMeiboFunc.dataSet(Me, l_cCtrl, "0", "2")
                 If IsNothing(p_DtKogamen) Then
                     Return
                 End If
@@ -732,8 +732,8 @@ Partial Public Class FormMstCarInfo
                 ' Clearing after the commit empties l_strCarCd and disables F9, so the deleted
                 ' record cannot be deleted a second time.
                 allClear()
-                lblMsgCode.Text = message.L_MessageId00003
-                lblMsgName.Text = message.L_MessageInfo00003
+                lblMsgCode.Text = SagMeiboConst.message.L_MessageId00003
+                lblMsgName.Text = SagMeiboConst.message.L_MessageInfo00003
 
                 mdb.Disconnect()
             End If
@@ -746,8 +746,8 @@ Partial Public Class FormMstCarInfo
                 mdb.Disconnect()
             End If
             'エラーメッセージ
-            lblMsgCode.Text = message.L_MessageId00004
-            lblMsgName.Text = message.L_MessageInfo00004
+            lblMsgCode.Text = SagMeiboConst.message.L_MessageId00004
+            lblMsgName.Text = SagMeiboConst.message.L_MessageInfo00004
             MsgBox(oExcept.Message)
             L_log.Error(oExcept.Message)
             ' Rethrown so that func9 skips its own allClear after a failed delete.

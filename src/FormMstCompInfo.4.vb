@@ -186,7 +186,7 @@ Partial Public Class FormMstCompInfo
             ' Only era and year are required to reach this point. Each numeric part is padded or
             ' cut to two digits. For example, year 5, month 4 and day 1 give "050401" after the
             ' era text. An empty month or day gives "00", and "123" keeps only "23".
-            Kyoka_YMD1 = cmbKyokaNengo1.Text & Right("00" & txtKyokaNen1.Text, 2) & Right("00" & txtKyokaTsuki1.Text, 2) & Right("00" & txtKyokaHi1.Text, 2)
+            Kyoka_YMD1 = cmbKyokaNengo1.Text & Strings.Right("00" & txtKyokaNen1.Text, 2) & Strings.Right("00" & txtKyokaTsuki1.Text, 2) & Strings.Right("00" & txtKyokaHi1.Text, 2)
             ' DB登録用に変換(YYYYMMDD)
             n_YMD(0) = SagMeiboFunc.ConvDateJp(Kyoka_YMD1)
         Else
@@ -210,7 +210,7 @@ Partial Public Class FormMstCompInfo
 
             ' Same construction as the upper permit date: era text followed by two-digit year,
             ' month and day.
-            Dim Kyoka_YMD2 As String = (cmbKyokaNengo2.Text & Right("00" & txtKyokaNen2.Text, 2) & Right("00" & txtKyokaTsuki2.Text, 2) & Right("00" & txtKyokaHi2.Text, 2))
+            Dim Kyoka_YMD2 As String = (cmbKyokaNengo2.Text & Strings.Right("00" & txtKyokaNen2.Text, 2) & Strings.Right("00" & txtKyokaTsuki2.Text, 2) & Strings.Right("00" & txtKyokaHi2.Text, 2))
             n_YMD(1) = SagMeiboFunc.ConvDateJp(Kyoka_YMD2)
         Else
             '下段の入力欄が空の場合、どれか一つでも入力があればエラー
@@ -258,7 +258,7 @@ Partial Public Class FormMstCompInfo
             ' 20131004 ７行目からAdd
             ' 文字列結合して西暦に変換 DATE(8)
             Dim Kyotei_YMD As String
-            Kyotei_YMD = cmbKenkoNengo.Text & Right("00" & txtKenkoNen.Text, 2) & Right("00" & txtKenkoTsuki.Text, 2) & Right("00" & txtKenkoHi.Text, 2)
+            Kyotei_YMD = cmbKenkoNengo.Text & Strings.Right("00" & txtKenkoNen.Text, 2) & Strings.Right("00" & txtKenkoTsuki.Text, 2) & Strings.Right("00" & txtKenkoHi.Text, 2)
             ' DB登録用に変換(YYYYMMDD)
             n_YMD(2) = SagMeiboFunc.ConvDateJp(Kyotei_YMD)
         Else
@@ -283,7 +283,7 @@ Partial Public Class FormMstCompInfo
             ' 20131004 ７行目追加
             ' 文字列結合して西暦に変換 DATE(8)
             Dim Tokusyu_YMD As String
-            Tokusyu_YMD = cmbTokushuNengo.Text & Right("00" & txtTokushuNen.Text, 2) & Right("00" & txtTokushuTsuki.Text, 2) & Right("00" & txtTokushuHi.Text, 2)
+            Tokusyu_YMD = cmbTokushuNengo.Text & Strings.Right("00" & txtTokushuNen.Text, 2) & Strings.Right("00" & txtTokushuTsuki.Text, 2) & Strings.Right("00" & txtTokushuHi.Text, 2)
             ' DB登録用の配列に入れる(YYYYMMDD)
             n_YMD(3) = SagMeiboFunc.ConvDateJp(Tokusyu_YMD)
         Else

@@ -347,4 +347,155 @@ Partial Public Class FormMstNijiComp
         tspFunc9.Enabled = False
 
     End Function
+    ''' <summary>
+    ''' コンストラクタ：kbn "0" は二次会社マスタ、それ以外は元請会社マスタ
+    ''' </summary>
+    Public Sub New(ByVal kbn As String)
+
+        MyBase.New()
+
+        Try
+            ' この呼び出しは、Windows フォーム デザイナで必要です。
+            InitializeComponent()
+
+            l_Kbn = kbn
+
+            lblFormName.BorderStyle = BorderStyle.None
+            lblDate.BorderStyle = BorderStyle.None
+            lblTime.BorderStyle = BorderStyle.None
+
+            ' フォーム初期化処理
+            iniForm()
+
+            ' 処理設定の初期化
+            iniFuncSet()
+
+        Catch ex As Exception
+            Throw
+        End Try
+
+    End Sub
+
+    Private Sub iniForm()
+        Try
+            L_log.Info("start 二次会社マスタ登録画面")
+
+            allClear()
+            cmbSet()
+            lblMsgCode.Text = SagMeiboConst.message.L_MessageId00100
+            lblMsgName.Text = SagMeiboConst.message.L_MessageInfo00100
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            L_log.Error(ex.Message)
+            Throw
+        End Try
+    End Sub
+
+    Private Sub allClear()
+        Try
+            txtCompName.Text = ""
+            txtCompNameKana.Text = ""
+            txtDaihyoName.Text = ""
+            txtZip1.Text = ""
+            txtZip2.Text = ""
+            txtAddress.Text = ""
+            txtTelNo.Text = ""
+            txtFaxNo.Text = ""
+            txtMailAddress.Text = ""
+            txtKyokaNo1.Text = ""
+            txtKyokaNen1.Text = ""
+            txtKyokaTsuki1.Text = ""
+            txtKyokaHi1.Text = ""
+            txtKyokaNo2.Text = ""
+            txtKyokaNen2.Text = ""
+            txtKyokaTsuki2.Text = ""
+            txtKyokaHi2.Text = ""
+            txtKenpoKigou.Text = ""
+            txtKouseiKigou.Text = ""
+            txtKoyoKigou.Text = ""
+            txtKenkoNen.Text = ""
+            txtKenkoTsuki.Text = ""
+            txtKenkoHi.Text = ""
+            txtTokushuNen.Text = ""
+            txtTokushuTsuki.Text = ""
+            txtTokushuHi.Text = ""
+            txtYakuinSu.Text = ""
+            txtJimuinSu.Text = ""
+            txtGijutsuinSu.Text = ""
+            txtSagyoinSu.Text = ""
+            cmbToriGyoshu1.SelectedIndex = -1
+            cmbToriGyoshu2.SelectedIndex = -1
+            cmbKenKyoka1.SelectedIndex = -1
+            cmbKenKyoka2.SelectedIndex = -1
+            cmbKyokaKbn1.SelectedIndex = -1
+            cmbKyokaKbn2.SelectedIndex = -1
+            cmbKyokaNengo1.SelectedIndex = -1
+            cmbKyokaNengo2.SelectedIndex = -1
+            cmbSoskiSbt.SelectedIndex = -1
+            cmbKaiSbt.SelectedIndex = -1
+            cmbKenpoName.SelectedIndex = -1
+            cmbKouseiName.SelectedIndex = -1
+            cmbKoyoName.SelectedIndex = -1
+            cmbKenkoNengo.SelectedIndex = -1
+            cmbTokushuNengo.SelectedIndex = -1
+            rdoRousaiYes.Checked = True
+            rdoTokuRousaiYes.Checked = True
+            rdoKenpoYes.Checked = True
+            rdoKouseiYes.Checked = True
+            rdoKoyoYes.Checked = True
+
+            l_strCompCd = ""
+            tspFunc9.Enabled = False
+
+            lblMode.Text = "登録モード"
+            lblMode.ForeColor = Color.Blue
+
+            txtCompName.Focus()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            L_log.Error(ex.Message)
+            Throw
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 区分名称マスタからコンボボックスの一覧を作る（FormMstCompInfo と同じ項目）
+    ''' </summary>
+    Private Sub cmbSet()
+
+        Dim dba As AccessMdb = New AccessMdb
+        Dim flgConnect As Boolean = False
+        Dim dt As DataTable = Nothing
+
+        Try
+            dba.Connect(SagMeiboConst.DbPath & SagMeiboConst.DbName, -1)
+            flgConnect = True
+            dt = dba.ExecuteSql("select * from 区分名称マスタ order by 名称区分, 区分コード", -1)
+
+            Dim cmbList As ComboBox() = {cmbToriGyoshu1, cmbToriGyoshu2, cmbKenKyoka1, cmbKenKyoka2, cmbKyokaKbn1, cmbKyokaKbn2, cmbKyokaNengo1, cmbKyokaNengo2, cmbSoskiSbt, cmbKaiSbt, cmbKenpoName, cmbKouseiName, cmbKoyoName, cmbKenkoNengo, cmbTokushuNengo}
+            Dim kbnList As String() = {"TR", "TR", "KN", "KN", "KK", "KK", "G1", "G1", "SO", "KA", "KH", "KO", "KY", "G2", "G2"}
+            For j As Integer = 0 To cmbList.Length - 1
+                cmbList(j).Items.Clear()
+                cmbList(j).BeginUpdate()
+                cmbList(j).Items.Add("")
+                For i As Integer = 0 To dt.Rows.Count - 1
+                    If dt.Rows(i)("名称区分") = kbnList(j) Then
+                        cmbList(j).Items.Add(dt.Rows(i)("区分名称"))
+                    End If
+                Next
+                cmbList(j).EndUpdate()
+                cmbList(j).SelectedIndex = -1
+            Next
+
+            dba.Disconnect()
+        Catch ex As Exception
+            If flgConnect = True Then
+                dba.Disconnect()
+            End If
+            Throw
+        Finally
+            dba.Dispose()
+        End Try
+    End Sub
 End Class

@@ -61,7 +61,7 @@ Partial Public Class FormMstNijiComp
     Friend WithEvents lblInfo1 As System.Windows.Forms.Label
 
     '   ログ出力宣言
-    Private L_log As ILog
+    Private L_log As ILog = LogManager.GetLogger(System.Reflection.MethodBase.GetCurrentMethod().DeclaringType)
 
     ''' <summary>
     ''' These are Protected so that derived forms can set the title texts. They are Nothing until

@@ -92,4 +92,188 @@ Partial Public Class FormMstOperator
     End Sub
 
 
+    ''' <summary>
+    ''' フォームの初期処理
+    ''' </summary>
+    Public Sub New()
+
+        ' この呼び出しはデザイナーで必要です。
+        Try
+            InitializeComponent()
+
+            lblFormName.BorderStyle = BorderStyle.None
+            lblDate.BorderStyle = BorderStyle.None
+            lblTime.BorderStyle = BorderStyle.None
+
+            Call iniForm() 'イベントの生成
+
+        Catch
+            Throw
+
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' フォームの初期処理：作業員コードの作業員を表示する
+    ''' </summary>
+    Public Sub New(ByVal code As String)
+
+        Me.New()
+
+        Dim l_accessMdb As AccessMdb = New AccessMdb
+        Dim bMDBConnected As Boolean = False
+        Dim l_strSQL As String = ""
+
+        Try
+            ' 作業員検索（FormMiniGamen）と同じ結合で、指定の作業員だけを読む
+            l_strSQL = "select * from ((((作業員マスタ inner join 作業員詳細テーブル１ on 作業員マスタ.作業員コード = 作業員詳細テーブル１.作業員コード)"
+            l_strSQL += " inner join 作業員詳細テーブル２ on 作業員マスタ.作業員コード = 作業員詳細テーブル２.作業員コード)"
+            l_strSQL += " inner join 作業員詳細テーブル３ on 作業員マスタ.作業員コード = 作業員詳細テーブル３.作業員コード)"
+            l_strSQL += " inner join 作業員詳細テーブル４ on 作業員マスタ.作業員コード = 作業員詳細テーブル４.作業員コード)"
+            l_strSQL += " left join 二次会社マスタ on 作業員マスタ.所属会社コード = 二次会社マスタ.会社コード"
+            l_strSQL += " where 作業員マスタ.作業員コード = '" & Replace(code, "'", "''") & "';"
+
+            l_accessMdb.Connect(SagMeiboConst.DbPath & SagMeiboConst.DbName)
+            bMDBConnected = True
+
+            SagMeiboConst.p_DtKogamen = Nothing
+            SagMeiboConst.p_DtKogamen = l_accessMdb.ExecuteSql(l_strSQL)
+
+            l_accessMdb.Disconnect()
+            bMDBConnected = False
+
+            If SagMeiboConst.p_DtKogamen.Rows.Count = 0 Then
+                Exit Sub
+            End If
+
+            ' dataSet が修正・削除モードに切り替える
+            Call dataSet()
+
+        Catch ex As Exception
+            If bMDBConnected = True Then
+                l_accessMdb.Disconnect()
+            End If
+            Throw
+        Finally
+            l_accessMdb.Dispose()
+        End Try
+
+    End Sub
+
+    Private Sub iniForm()
+
+        Try
+            L_log.Info("start 作業員マスタ登録画面")
+
+            allClear()
+            cmbSet()
+            lblMsgCode.Text = SagMeiboConst.message.L_MessageId00100
+            lblMsgName.Text = SagMeiboConst.message.L_MessageInfo00100
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            L_log.Error(ex.Message)
+            Throw
+        End Try
+    End Sub
+
+    Private Sub allClear()
+
+        Try
+            txtName.Text = ""
+            txtNameKana.Text = ""
+            txtSeiNen.Text = ""
+            txtSeiTsuki.Text = ""
+            txtSeiHi.Text = ""
+            txtTelNo.Text = ""
+            txtZip1.Text = ""
+            txtZip2.Text = ""
+            txtAddress.Text = ""
+            txtKenNen.Text = ""
+            txtKenTsuki.Text = ""
+            txtKenHi.Text = ""
+            txtKetsuatsu1.Text = ""
+            txtKetsuatsu2.Text = ""
+            txtTKenNen.Text = ""
+            txtTKenTsuki.Text = ""
+            txtTKenHi.Text = ""
+            txtRenName.Text = ""
+            txtZokugara.Text = ""
+            txtRenZip1.Text = ""
+            txtRenZip2.Text = ""
+            txtRenTelNo.Text = ""
+            txtRenAddress.Text = ""
+            txtSyozokuComp.Text = ""
+            txtKoyoNen.Text = ""
+            txtKoyoTsuki.Text = ""
+            txtKoyoHi.Text = ""
+            txtShurouNenrei.Text = ""
+            txtYatoi06.Text = ""
+            txtGinou06.Text = ""
+            txtMenkyo06.Text = ""
+            txtKenkoNo.Text = ""
+            txtKenkoKigenNen.Text = ""
+            txtKenkoKigenTsuki.Text = ""
+            txtKenkoKigenHi.Text = ""
+            txtNenkinNo.Text = ""
+            txtKoyoNo.Text = ""
+            txtMenkyoSyurui.Text = ""
+            txtMenkyoNo.Text = ""
+            txtUnNen.Text = ""
+            txtUnTsuki.Text = ""
+            txtUnHi.Text = ""
+            txtOyaRousaiNo.Text = ""
+            txtOyaRousaiSeiriNo.Text = ""
+            txtOyaNen.Text = ""
+            txtOyaTsuki.Text = ""
+            txtOyaHi.Text = ""
+
+            cmbSeiNengo.SelectedIndex = -1
+            cmbKenNengo.SelectedIndex = -1
+            cmbTKenNengo.SelectedIndex = -1
+            cmbKoyoNengo.SelectedIndex = -1
+            cmbUnNengo.SelectedIndex = -1
+            cmbOyaNengo.SelectedIndex = -1
+            cmbKenkoKigenNengo.SelectedIndex = -1
+            cmbBloodType.SelectedIndex = -1
+            cmbTKenShurui.SelectedIndex = -1
+            cmbShokushu.SelectedIndex = -1
+            cmbYatoi01.SelectedIndex = -1
+            cmbYatoi02.SelectedIndex = -1
+            cmbYatoi03.SelectedIndex = -1
+            cmbYatoi04.SelectedIndex = -1
+            cmbYatoi05.SelectedIndex = -1
+            cmbGinou01.SelectedIndex = -1
+            cmbGinou02.SelectedIndex = -1
+            cmbGinou03.SelectedIndex = -1
+            cmbGinou04.SelectedIndex = -1
+            cmbGinou05.SelectedIndex = -1
+            cmbMenkyo01.SelectedIndex = -1
+            cmbMenkyo02.SelectedIndex = -1
+            cmbMenkyo03.SelectedIndex = -1
+            cmbMenkyo04.SelectedIndex = -1
+            cmbMenkyo05.SelectedIndex = -1
+            cmbKenkoName.SelectedIndex = -1
+            cmbNenkin.SelectedIndex = -1
+            cmbKoyoName.SelectedIndex = -1
+
+            chkRenAddress.Checked = False
+
+            l_strOpeCd = ""
+            l_strCompCd = ""
+
+            tspFunc9.Enabled = False
+
+            lblMode.Text = "登録モード"
+            lblMode.ForeColor = Color.Blue
+
+            txtName.Focus()
+
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            L_log.Error(ex.Message)
+            Throw
+        End Try
+    End Sub
 End Class

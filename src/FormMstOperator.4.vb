@@ -80,7 +80,7 @@ Partial Public Class FormMstOperator
                 ' The era text is followed by a two-digit year, month and day. Right keeps the
                 ' last two characters, so year "5" becomes "05", "123" becomes "23", and an empty
                 ' month or day becomes "00".
-                strYmd = cmbSeiNengo.Text & Right("00" & txtSeiNen.Text, 2) & Right("00" & txtSeiTsuki.Text, 2) & Right("00" & txtSeiHi.Text, 2)
+                strYmd = cmbSeiNengo.Text & Strings.Right("00" & txtSeiNen.Text, 2) & Strings.Right("00" & txtSeiTsuki.Text, 2) & Strings.Right("00" & txtSeiHi.Text, 2)
                 VALUE(0) = SagMeiboFunc.ConvDateJp(strYmd)
 
             Else
@@ -132,7 +132,7 @@ Partial Public Class FormMstOperator
                     Exit Sub
                 End If
 
-                strYmd = cmbKenNengo.Text & Right("00" & txtKenNen.Text, 2) & Right("00" & txtKenTsuki.Text, 2) & Right("00" & txtKenHi.Text, 2)
+                strYmd = cmbKenNengo.Text & Strings.Right("00" & txtKenNen.Text, 2) & Strings.Right("00" & txtKenTsuki.Text, 2) & Strings.Right("00" & txtKenHi.Text, 2)
                 VALUE(1) = SagMeiboFunc.ConvDateJp(strYmd)
 
             Else
@@ -152,7 +152,7 @@ Partial Public Class FormMstOperator
                     Exit Sub
                 End If
 
-                strYmd = cmbTKenNengo.Text & Right("00" & txtTKenNen.Text, 2) & Right("00" & txtTKenTsuki.Text, 2) & Right("00" & txtTKenHi.Text, 2)
+                strYmd = cmbTKenNengo.Text & Strings.Right("00" & txtTKenNen.Text, 2) & Strings.Right("00" & txtTKenTsuki.Text, 2) & Strings.Right("00" & txtTKenHi.Text, 2)
                 VALUE(2) = SagMeiboFunc.ConvDateJp(strYmd)
 
             Else
@@ -227,7 +227,7 @@ Partial Public Class FormMstOperator
                     Exit Sub
                 End If
 
-                strYmd = cmbKoyoNengo.Text & Right("00" & txtKoyoNen.Text, 2) & Right("00" & txtKoyoTsuki.Text, 2) & Right("00" & txtKoyoHi.Text, 2)
+                strYmd = cmbKoyoNengo.Text & Strings.Right("00" & txtKoyoNen.Text, 2) & Strings.Right("00" & txtKoyoTsuki.Text, 2) & Strings.Right("00" & txtKoyoHi.Text, 2)
                 VALUE(3) = SagMeiboFunc.ConvDateJp(strYmd)
 
             Else
@@ -254,7 +254,7 @@ Partial Public Class FormMstOperator
                     Exit Sub
                 End If
 
-                strYmd = cmbUnNengo.Text & Right("00" & txtUnNen.Text, 2) & Right("00" & txtUnTsuki.Text, 2) & Right("00" & txtUnHi.Text, 2)
+                strYmd = cmbUnNengo.Text & Strings.Right("00" & txtUnNen.Text, 2) & Strings.Right("00" & txtUnTsuki.Text, 2) & Strings.Right("00" & txtUnHi.Text, 2)
                 VALUE(4) = SagMeiboFunc.ConvDateJp(strYmd)
 
             Else
@@ -287,7 +287,7 @@ Partial Public Class FormMstOperator
                     Exit Sub
                 End If
 
-                strYmd = cmbOyaNengo.Text & Right("00" & txtOyaNen.Text, 2) & Right("00" & txtOyaTsuki.Text, 2) & Right("00" & txtOyaHi.Text, 2)
+                strYmd = cmbOyaNengo.Text & Strings.Right("00" & txtOyaNen.Text, 2) & Strings.Right("00" & txtOyaTsuki.Text, 2) & Strings.Right("00" & txtOyaHi.Text, 2)
                 VALUE(5) = SagMeiboFunc.ConvDateJp(strYmd)
 
             Else
@@ -308,7 +308,7 @@ Partial Public Class FormMstOperator
                     Exit Sub
                 End If
 
-                strYmd = cmbKenkoKigenNengo.Text & Right("00" & txtKenkoKigenNen.Text, 2) & Right("00" & txtKenkoKigenTsuki.Text, 2) & Right("00" & txtKenkoKigenHi.Text, 2)
+                strYmd = cmbKenkoKigenNengo.Text & Strings.Right("00" & txtKenkoKigenNen.Text, 2) & Strings.Right("00" & txtKenkoKigenTsuki.Text, 2) & Strings.Right("00" & txtKenkoKigenHi.Text, 2)
                 VALUE(6) = SagMeiboFunc.ConvDateJp(strYmd)
 
             Else

@@ -66,7 +66,7 @@ Partial Public Class FormMstOperator
     '----------------------------------------
     ' メンバ変数定義
     '----------------------------------------
-    Private L_log As ILog
+    Private L_log As ILog = LogManager.GetLogger(System.Reflection.MethodBase.GetCurrentMethod().DeclaringType)
 
     ' 共通
     Protected l_Title_SystemName As String                       ' FormがTagにもつシステム名称を保持

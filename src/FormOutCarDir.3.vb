@@ -113,7 +113,7 @@ Partial Public Class FormOutCarDir
     '☆ホームページへ移動
     '
     Private Sub lblJalsaren_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        SagMeiboFunc.jumpJALMEZO(sender, e)
+        SagMeiboFunc.jumpIBHP(sender, e)
     End Sub
 
     '---------------------------------------------------------------------------

@@ -94,8 +94,8 @@ Partial Public Class FormOutCarDir
             ' Builds the era text plus two-digit year, month and day. For example, year "5", month
             ' "4" and day "1" give the era followed by "050401". Right keeps only the last two
             ' characters, so an entry of "123" becomes "23".
-            wkYMD = cmbTeishutsuNengo.Text & Right("00" & txtTeishutsuNen.Text, 2) & _
-                    Right("00" & txtTeishutsuTsuki.Text, 2) & Right("00" & txtTeishutsuHi.Text, 2)
+            wkYMD = cmbTeishutsuNengo.Text & Strings.Right("00" & txtTeishutsuNen.Text, 2) & _
+                    Strings.Right("00" & txtTeishutsuTsuki.Text, 2) & Strings.Right("00" & txtTeishutsuHi.Text, 2)
             'Systemの使用できるyyyymmdd（西暦）に変換
             aryYMD(0) = ConvDateJp(wkYMD)
             'Systemの使用できる和暦yymmddの日付が正しいかチェック
@@ -115,8 +115,8 @@ Partial Public Class FormOutCarDir
                 Exit Function
             End If
         Else
-            wkYMD = cmbShiNengoFrom.Text & Right("00" & txtShiNenFrom.Text, 2) & _
-                    Right("00" & txtShiTsukiFrom.Text, 2) & Right("00" & txtShiHiFrom.Text, 2)
+            wkYMD = cmbShiNengoFrom.Text & Strings.Right("00" & txtShiNenFrom.Text, 2) & _
+                    Strings.Right("00" & txtShiTsukiFrom.Text, 2) & Strings.Right("00" & txtShiHiFrom.Text, 2)
             'Systemの使用できるyyyymmdd（西暦）に変換
             aryYMD(1) = ConvDateJp(wkYMD)
             'Systemの使用できる和暦yymmddの日付が正しいかチェック
@@ -136,8 +136,8 @@ Partial Public Class FormOutCarDir
                 Exit Function
             End If
         Else
-            wkYMD = cmbShiNengoTo.Text & Right("00" & txtShiNenTo.Text, 2) & _
-                    Right("00" & txtShiTsukiTo.Text, 2) & Right("00" & txtShiHiTo.Text, 2)
+            wkYMD = cmbShiNengoTo.Text & Strings.Right("00" & txtShiNenTo.Text, 2) & _
+                    Strings.Right("00" & txtShiTsukiTo.Text, 2) & Strings.Right("00" & txtShiHiTo.Text, 2)
             'Systemの使用できるyyyymmdd（西暦）に変換
             aryYMD(2) = ConvDateJp(wkYMD)
             'Systemの使用できる和暦yymmddの日付が正しいかチェック
@@ -623,8 +623,8 @@ Partial Public Class FormOutCarDir
             objData.SaveAs(path)
 
             txtJigyoshoName.Focus()
-            lblMsgCode.Text = message.L_MessageId00005
-            lblMsgName.Text = message.L_MessageInfo00005
+            lblMsgCode.Text = SagMeiboConst.message.L_MessageId00005
+            lblMsgName.Text = SagMeiboConst.message.L_MessageInfo00005
 
             objExcel.EnableEvents = True
             ' The path is kept in dtFile from 309. The book is opened again after events are back
@@ -642,8 +642,8 @@ Partial Public Class FormOutCarDir
             Catch ex2 As Exception
                 'Exceptionは無視する
             End Try
-            lblMsgCode.Text = message.L_MessageId00006
-            lblMsgName.Text = message.L_MessageInfo00006
+            lblMsgCode.Text = SagMeiboConst.message.L_MessageId00006
+            lblMsgName.Text = SagMeiboConst.message.L_MessageInfo00006
             ' The error is shown and logged, then thrown again so the caller also sees it.
             MsgBox(ex.Message)
             L_log.Error(ex.Message)

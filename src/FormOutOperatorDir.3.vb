@@ -61,8 +61,8 @@ Partial Public Class FormOutOperatorDir
 		' This handler is bound only to cmbSakuseiNengo.Enter, which is not in control_Enter's
 		' list; cmbTeishutsuNengo gets no footer message.
 		If ctl.Name.Equals("cmbSakuseiNengo") Then
-			lblMsgCode.Text = message.L_MessageId00104
-			lblMsgName.Text = message.L_MessageInfo00104
+			lblMsgCode.Text = SagMeiboConst.message.L_MessageId00104
+			lblMsgName.Text = SagMeiboConst.message.L_MessageInfo00104
 		End If
 
 	End Sub
@@ -116,15 +116,15 @@ Partial Public Class FormOutOperatorDir
 			'2.コントロールが「備考」の場合
 			'　　項目-00101、"備考を入力して"を出す
 			If ("" & objControl.Tag).Equals("readOnly") Then
-				lblMsgCode.Text = message.L_MessageId00101
-				lblMsgName.Text = message.L_MessageInfo00101
+				lblMsgCode.Text = SagMeiboConst.message.L_MessageId00101
+				lblMsgName.Text = SagMeiboConst.message.L_MessageInfo00101
 			End If
 
 			'(4)作成年月の場合
 			'　　項目-00104、"作成日時期を入力してを出す
 			If ("" & objControl.Name).Equals("cmbSakuseiNengo") OrElse ("" & objControl.Name).Equals("txtSakuseiNen") OrElse ("" & objControl.Name).Equals("txtSakuseiTsuki") OrElse ("" & objControl.Name).Equals("txtSakuseiHi") Then
-				lblMsgCode.Text = message.L_MessageId00104
-				lblMsgName.Text = message.L_MessageInfo00104
+				lblMsgCode.Text = SagMeiboConst.message.L_MessageId00104
+				lblMsgName.Text = SagMeiboConst.message.L_MessageInfo00104
 			End If
 
 		Catch ex As Exception
@@ -325,7 +325,7 @@ Partial Public Class FormOutOperatorDir
 			' The title bar shows the form title, Version and the last write time of this
 			' assembly's file, formatted as yyyy.MM.dd.
 			Dim fileLastUpdate As Date = System.IO.File.GetLastWriteTime(Me.GetType.Assembly.Location)
-			Text = Me.Text + "   " + Version + "  -  " + fileLastUpdate.ToString("yyyy.MM.dd")
+			Text = Me.Text + "   " + SagMeiboConst.Version + "  -  " + fileLastUpdate.ToString("yyyy.MM.dd")
 
 			'ヘッダー部のクリア
 			lblFormName.Text = l_Title_FormName

@@ -1,7 +1,7 @@
 Imports System.IO
 
 Public Class SagMeiboFunc
-    Public Shared P_ShiyouKikan As String 'このシステムの使用期間
+    Public Shared P_ShiyouKikan As String = "" 'このシステムの使用期間
 
     ''' <summary>
     ''' 数値桁数チェック
