@@ -1,0 +1,39 @@
+Public Class MenuTests
+
+    <Fact>
+    Public Sub EmptyDatabaseOffersOnlyCompanyRegistration()
+        NewDatabase()
+        Using menu = Open(New FormMenu())
+            Assert.True(menu.btnCompInfo.Enabled)
+            Assert.False(menu.btnCompMst.Enabled Or menu.btnOperatorMst.Enabled Or menu.btnCarMst.Enabled Or menu.btnOpeOut.Enabled Or menu.btnCarOut.Enabled)
+            Assert.True(menu.lblInfo0.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WarningsListOverdueCheckAndNearInspection_F1Closes()
+        NewDatabase()
+        AddCompany("3")
+        Dim checkedOn = Today.AddMonths(-13)
+        Dim shakenTo = Today.AddMonths(1)
+        AddWorker("000001", "鈴木一郎", checkedOn.ToString("yyyyMMdd"))
+        AddCar("000001", "品川500あ1234", shakenTo.ToString("yyyyMMdd"))
+        Dim menu = Open(New FormMenu())
+        Assert.True(menu.btnCompMst.Enabled And menu.btnOperatorMst.Enabled And menu.btnCarMst.Enabled And menu.btnOpeOut.Enabled And menu.btnCarOut.Enabled)
+        Dim grid = menu.drvInfo
+        Assert.Equal(SagMeiboConst.menuMessage.L_MenuMessageInfo00002, grid.Rows(0).Cells(0).Value)
+        Assert.Equal("鈴木一郎", grid.Rows(0).Cells(1).Value)
+        Assert.Equal(ConvDate(checkedOn.AddMonths(12).ToString("yyyyMMdd"), True), grid.Rows(0).Cells(2).Value)
+        Assert.Equal(SagMeiboConst.menuMessage.L_MenuMessageInfo00011, grid.Rows(1).Cells(0).Value)
+        Assert.Equal("品川500あ1234", grid.Rows(1).Cells(1).Value)
+        Assert.StartsWith("令和", CStr(grid.Rows(1).Cells(2).Value))
+        Assert.Equal("", grid.Rows(2).Cells(5).Value)
+
+        Answer(DialogResult.Yes)
+        Press(menu, Keys.F1)
+        AllAnswered()
+        Assert.Equal("終了します。よろしいですか？", Messages(0))
+        Assert.True(menu.IsDisposed)
+    End Sub
+
+End Class

@@ -1,0 +1,125 @@
+Imports System.IO
+Imports System.Reflection
+Imports Mono.Data.Sqlite
+
+' Drives the screens as a user does: a fresh database, keys, clicks and the answers to message boxes.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Module Screen
+
+    Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly Steps As New Queue(Of Func(Of Form, Boolean))
+    Private WithEvents Ticker As Timer
+
+    ' A new database from src/lanmeria.sql where the program looks for it.
+    Public Sub NewDatabase()
+        Dim file As String = (SagMeiboConst.DbPath & SagMeiboConst.DbName).Replace("\"c, "/"c)
+        If IO.File.Exists(file) Then IO.File.Delete(file)
+        Exec(IO.File.ReadAllText(Path.Combine(Path.GetDirectoryName(GetType(Screen).Assembly.Location), "lanmeria.sql")))
+        Messages.Clear()
+    End Sub
+
+    Public Sub Exec(sql As String, ParamArray values As Object())
+        Using con As New SqliteConnection("Data Source=" & (SagMeiboConst.DbPath & SagMeiboConst.DbName).Replace("\"c, "/"c))
+            con.Open()
+            Using cmd = con.CreateCommand()
+                cmd.CommandText = sql
+                For i = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ' A registered company whose eight notice months are all given.
+    Public Sub AddCompany(months As String)
+        Exec("insert into 会社情報マスタ (会社コード, 会社名, 役員数, 事務員数, 技術員数, 作業員数, 定期健康診断通知, 特殊健康診断通知, 運転免許通知, 健康保険通知, 一人親方労災通知, 車検通知, 自賠責保険通知, 任意保険通知) values ('000000', @p0, '1', '1', '1', '1', @p1, @p1, @p1, @p1, @p1, @p1, @p1, @p1)", "山田建設", months)
+        Exec("insert into 二次会社マスタ (会社コード, 会社名, 会社名カナ) values ('000000', @p0, @p1)", "山田建設", "ヤマダケンセツ")
+    End Sub
+
+    Public Sub AddWorker(code As String, name As String, kenshin As String)
+        Exec("insert into 作業員マスタ (作業員コード, 氏名, 氏名カナ, 所属会社コード, 生年月日, 就労年齢) values (@p0, @p1, @p1, '', '19800101', '0')", code, name)
+        Exec("insert into 作業員詳細テーブル１ (作業員コード, 健康診断日, 特殊健康診断日, 運転免許有効期限, 健康保険有効期限, 一人親方労災保険有効期限, 郵便番号, 連絡先郵便番号, 血圧) values (@p0, @p1, '', '', '', '', '-', '-', '-')", code, kenshin)
+        For Each t In {"２", "３", "４"}
+            Exec("insert into 作業員詳細テーブル" & t & " (作業員コード) values (@p0)", code)
+        Next
+    End Sub
+
+    Public Sub AddCar(code As String, number As String, shakenTo As String)
+        Exec("insert into 車輌マスタ (車輌コード, 車輌番号, 型式, 車検期間　至, 自賠責保険期間　至, 任意保険保険期間　至) values (@p0, @p1, 'ABC-1', @p2, '', '')", code, number, shakenTo)
+    End Sub
+
+    Public Function Rows(sql As String) As DataTable
+        Dim db As New AccessMdb()
+        db.Connect(SagMeiboConst.DbPath & SagMeiboConst.DbName)
+        Try
+            Return db.ExecuteSql(sql)
+        Finally
+            db.Dispose()
+        End Try
+    End Function
+
+    ' Answers the next message boxes in turn: each is answered with the result given, its text kept in Messages.
+    Public Sub Answer(ParamArray results As DialogResult())
+        For Each r In results
+            Dim result = r
+            Steps.Enqueue(Function(f)
+                              If f.GetType().Name <> "MessageBoxForm" Then Return False
+                              Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                              f.DialogResult = result
+                              Return True
+                          End Function)
+        Next
+        StartTicker()
+    End Sub
+
+    ' Works in the next dialog of type T that opens, then closes it.
+    Public Sub InDialog(Of T As Form)(work As Action(Of T))
+        Steps.Enqueue(Function(f)
+                          If Not TypeOf f Is T Then Return False
+                          work(DirectCast(f, T))
+                          If f.Visible Then f.Close()
+                          Return True
+                      End Function)
+        StartTicker()
+    End Sub
+
+    Private Sub StartTicker()
+        If Ticker Is Nothing Then Ticker = New Timer With {.Interval = 100}
+        Ticker.Start()
+    End Sub
+
+    Private Sub Ticker_Tick(sender As Object, e As EventArgs) Handles Ticker.Tick
+        If Steps.Count = 0 Then Ticker.Stop() : Return
+        Dim open = Application.OpenForms.Cast(Of Form)().ToList()
+        If open.Count = 0 Then Return
+        Ticker.Stop()
+        If Steps.Peek()(open(open.Count - 1)) Then Steps.Dequeue()
+        Ticker.Start()
+    End Sub
+
+    ' Every step queued by Answer and InDialog must have run.
+    Public Sub AllAnswered()
+        Dim left = Steps.Count
+        Steps.Clear()
+        Assert.Equal(0, left)
+    End Sub
+
+    Public Function Open(Of T As Form)(form As T) As T
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    ' A function key as the form's KeyDown receives it.
+    Public Sub Press(form As Form, key As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {New KeyEventArgs(key)})
+        Application.DoEvents()
+    End Sub
+
+    Public Function Field(form As Object, name As String) As Object
+        Return form.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
+    End Function
+
+End Module
