@@ -36,4 +36,29 @@ Public Class MenuTests
         Assert.True(menu.IsDisposed)
     End Sub
 
+    <Fact>
+    Public Sub F8WritesTheWarningsToAWorkbookOnTheDesktop()
+        NewDatabase()
+        AddCompany("3")
+        AddWorker("000001", "鈴木一郎", Today.AddMonths(-13).ToString("yyyyMMdd"))
+        AddCar("000002", "品川500あ1234", Today.AddDays(-1).ToString("yyyyMMdd"))
+        Dim desktop = NewDesktop()
+        Using menu = Open(New FormMenu())
+            Press(menu, Keys.F8)
+        End Using
+        Dim file = IO.Directory.GetFiles(desktop).Single()
+        Assert.Matches("警告一覧_\d{14}\.xlsx$", file)
+        Using book As New ClosedXML.Excel.XLWorkbook(file)
+            Dim sheet = book.Worksheet("Sheet1")
+            Assert.Equal("事由", sheet.Cell("A1").GetString())
+            Assert.Equal("区分", sheet.Cell("F1").GetString())
+            Assert.Equal("鈴木一郎", sheet.Cell("B2").GetString())
+            Assert.Equal("000001", sheet.Cell("E2").GetString())
+            Assert.Equal("作業員", sheet.Cell("F2").GetString())
+            Assert.Equal("品川500あ1234", sheet.Cell("B3").GetString())
+            Assert.Equal("車両", sheet.Cell("F3").GetString())
+            Assert.True(sheet.Cell("A4").IsEmpty())
+        End Using
+    End Sub
+
 End Class

@@ -106,6 +106,16 @@ Public Module Screen
         Assert.Equal(0, left)
     End Sub
 
+    ' The Desktop that the outputs go to, emptied; HOME points at a folder of the test's own.
+    Public Function NewDesktop() As String
+        Dim home = IO.Path.Combine(IO.Path.GetTempPath(), "lanmeria-home")
+        Environment.SetEnvironmentVariable("HOME", home)
+        Dim desktop = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
+        If IO.Directory.Exists(desktop) Then IO.Directory.Delete(desktop, True)
+        IO.Directory.CreateDirectory(desktop)
+        Return desktop
+    End Function
+
     Public Function Open(Of T As Form)(form As T) As T
         form.Show()
         Application.DoEvents()
