@@ -8,8 +8,9 @@ Imports Mono.Data.Sqlite
 Public Module Screen
 
     Public ReadOnly Messages As New List(Of String)
-    Private ReadOnly Steps As New Queue(Of Func(Of Form, Boolean))
+    Private ReadOnly Steps As New Queue(Of Tuple(Of Func(Of Form, Boolean), Action(Of Form)))
     Private WithEvents Ticker As Timer
+    Private Failure As Exception
 
     ' A new database from src/lanmeria.sql where the program looks for it.
     Public Sub NewDatabase()
@@ -64,45 +65,59 @@ Public Module Screen
     Public Sub Answer(ParamArray results As DialogResult())
         For Each r In results
             Dim result = r
-            Steps.Enqueue(Function(f)
-                              If f.GetType().Name <> "MessageBoxForm" Then Return False
+            OnForm(Of Form)(Function(f) f.GetType().Name = "MessageBoxForm",
+                          Sub(f)
                               Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
                               f.DialogResult = result
-                              Return True
-                          End Function)
+                          End Sub)
         Next
-        StartTicker()
     End Sub
 
-    ' Works in the next dialog of type T that opens, then closes it.
+    ' Works in the next dialog of type T that opens, then closes it if the work left it open.
+    ' Steps run in the order queued: queue the answers to the message boxes that the work opens after it.
     Public Sub InDialog(Of T As Form)(work As Action(Of T))
-        Steps.Enqueue(Function(f)
-                          If Not TypeOf f Is T Then Return False
-                          work(DirectCast(f, T))
-                          If f.Visible Then f.Close()
-                          Return True
-                      End Function)
-        StartTicker()
+        OnForm(Of T)(Function(f) True, Sub(f)
+                                         work(f)
+                                         If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+                                     End Sub)
     End Sub
 
-    Private Sub StartTicker()
+    Private Sub OnForm(Of T As Form)(fits As Func(Of T, Boolean), work As Action(Of T))
+        Steps.Enqueue(Tuple.Create(Of Func(Of Form, Boolean), Action(Of Form))(
+            Function(f) TypeOf f Is T AndAlso fits(DirectCast(f, T)), Sub(f) work(DirectCast(f, T))))
         If Ticker Is Nothing Then Ticker = New Timer With {.Interval = 100}
         Ticker.Start()
     End Sub
 
+    ' Each tick looks at the newest open form; a step that fits it is taken off the queue and run.
+    ' Message boxes that the step opens are answered by the following ticks.
     Private Sub Ticker_Tick(sender As Object, e As EventArgs) Handles Ticker.Tick
+        Dim open = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).ToList()
+        ' After a failed step every modal window still open is closed, so that the test can end.
+        If Failure IsNot Nothing Then
+            If open.Count > 0 AndAlso open(open.Count - 1).Modal Then open(open.Count - 1).DialogResult = DialogResult.Cancel
+            Return
+        End If
         If Steps.Count = 0 Then Ticker.Stop() : Return
-        Dim open = Application.OpenForms.Cast(Of Form)().ToList()
-        If open.Count = 0 Then Return
-        Ticker.Stop()
-        If Steps.Peek()(open(open.Count - 1)) Then Steps.Dequeue()
-        Ticker.Start()
+        If open.Count = 0 OrElse Not Steps.Peek().Item1(open(open.Count - 1)) Then Return
+        ' Run from the message loop rather than inside Tick, so that this timer keeps ticking meanwhile.
+        Dim top = open(open.Count - 1)
+        Dim work = Steps.Dequeue().Item2
+        top.BeginInvoke(Sub()
+                            Try
+                                work(top)
+                            Catch ex As Exception
+                                Failure = ex
+                            End Try
+                        End Sub)
     End Sub
 
     ' Every step queued by Answer and InDialog must have run.
     Public Sub AllAnswered()
-        Dim left = Steps.Count
+        Dim left = Steps.Count, failed = Failure
         Steps.Clear()
+        Failure = Nothing
+        If failed IsNot Nothing Then Throw New Exception("A step failed", failed)
         Assert.Equal(0, left)
     End Sub
 
