@@ -388,6 +388,8 @@ Partial Public Class FormMstCarInfo
                 l_AccessMdb.RollbackTransaction()
                 l_AccessMdb.Disconnect()
             End If
+            ' A new vehicle that was not saved keeps no code, so the next save is again a new one.
+            If lblMode.Text.Equals("登録モード") Then l_strCarCd = ""
 
             txtCarNo.Focus()
 

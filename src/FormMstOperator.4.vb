@@ -709,6 +709,8 @@ Partial Public Class FormMstOperator
                 Access.Disconnect()          'コネクション閉じる
                 blnTrans = False
             End If
+            ' A new worker that was not saved keeps no code, so the next save is again a new one.
+            If lblMode.Text.Equals("登録モード") Then l_strOpeCd = ""
 
             txtName.Focus()
             lblMsgCode.Text = SagMeiboConst.message.L_MessageId00002

@@ -75,7 +75,7 @@ Partial Public Class FormMstOperator
     ''' overwrite them.
     ''' </summary>
     Protected l_Title_FormID As String                           ' FormがTagにもつフォームIDを保持
-    Protected l_Title_FormName As String                         ' FormがTagにもつフォーム名称を保持
+    Protected l_Title_FormName As String = "作業員マスタ登録"      ' FormがTagにもつフォーム名称を保持
 
     ' 独自
     Private l_BeforeBackColor As Color

@@ -143,6 +143,17 @@ Public Module Screen
         Application.DoEvents()
     End Sub
 
+    ' In the picker (検索子画面), the row that shows the text given is chosen with F12.
+    Public Sub Pick(picker As FormMiniGamen, text As String)
+        Dim row = picker.drvName.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells.Cast(Of DataGridViewCell)().Any(Function(c) text.Equals(c.Value)))
+        picker.drvName.CurrentCell = row.Cells(1)
+        Press(picker, Keys.F12)
+    End Sub
+
+    Public Sub DoubleClick(grid As DataGridView, row As Integer)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
+    End Sub
+
     Public Function Field(form As Object, name As String) As Object
         Return form.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
     End Function
