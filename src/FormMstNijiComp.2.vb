@@ -348,7 +348,12 @@ Partial Public Class FormMstNijiComp
 				End If
 
 				dt = MDB.ExecuteSql(sqlstr4, -1)
-				l_strCompCd = (CInt(dt.Rows(0)("コード")) + 1).ToString("000000")
+				' An empty table has no MAX: the first company gets 000001.
+				If dt.Rows(0)("コード") Is DBNull.Value Then
+					l_strCompCd = "000001"
+				Else
+					l_strCompCd = (CInt(dt.Rows(0)("コード")) + 1).ToString("000000")
+				End If
 
 			Else
 

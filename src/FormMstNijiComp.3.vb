@@ -297,7 +297,7 @@ Partial Public Class FormMstNijiComp
             flg_begin = True
 
             'データを削除する
-            L_strSql = "delete from 二次会社マスタ where 会社コード = '" & Replace(l_strCompCd, "'", "''") & "'"
+            L_strSql = "delete from " & If(l_Kbn.Equals("0"), "二次会社マスタ", "元請会社マスタ") & " where 会社コード = '" & Replace(l_strCompCd, "'", "''") & "'"
 
             ' Replace doubles single quotes, so the code stays inside the SQL string literal.
             ' Begin, execute and commit run in this order, and a failure at any step goes to the
@@ -359,6 +359,7 @@ Partial Public Class FormMstNijiComp
             InitializeComponent()
 
             l_Kbn = kbn
+            l_Title_FormName = If(kbn.Equals("0"), "二次会社マスタ登録", "元請会社マスタ登録")
 
             lblFormName.BorderStyle = BorderStyle.None
             lblDate.BorderStyle = BorderStyle.None
@@ -378,7 +379,7 @@ Partial Public Class FormMstNijiComp
 
     Private Sub iniForm()
         Try
-            L_log.Info("start 二次会社マスタ登録画面")
+            L_log.Info("start " & l_Title_FormName & "画面")
 
             allClear()
             cmbSet()
