@@ -290,8 +290,9 @@ Partial Public Class FormOutOperatorDir
                               OrElse Me.ActiveControl.Name.Equals("txtOperator6") OrElse Me.ActiveControl.Name.Equals("txtOperator7") _
                               OrElse Me.ActiveControl.Name.Equals("txtOperator8") OrElse Me.ActiveControl.Name.Equals("txtOperator9") _
                               OrElse Me.ActiveControl.Name.Equals("txtOperator10") Then
-                                    ' Only the displayed text is cleared here. l_dataTableOpe and
-                                    ' l_isExists are not touched in this handler.
+                                    ' Only the displayed text and the company's code are cleared here.
+                                    ' l_dataTableOpe and l_isExists are not touched in this handler.
+                                    If Me.ActiveControl Is txtNijiCompName Then l_CompCd = ""
                                     Me.ActiveControl.Text = ""
                                 End If
                             End If

@@ -153,6 +153,8 @@ Partial Public Class FormOutOperatorDir
 				' character.
 				If e.KeyChar = Chr(Keys.Back) Then
 					objControl.Text = ""
+					' The company's code goes with its name.
+					If objControl Is txtNijiCompName Then l_CompCd = ""
 				End If
 			End If
 
@@ -496,6 +498,7 @@ Partial Public Class FormOutOperatorDir
 			txtJigyoshoName.Text = ""
 			txtShochoName.Text = ""
 			txtNijiCompName.Text = ""
+			l_CompCd = ""
 			txtSakuseiNen.Text = ""
 			txtSakuseiTsuki.Text = ""
 			txtSakuseiHi.Text = ""
