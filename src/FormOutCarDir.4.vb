@@ -659,9 +659,9 @@ Partial Public Class FormOutCarDir
             Catch ex As Exception
                 'Exceptionは無視する
             Finally
-                ' Excel is quit only when the output did not finish. A successful run leaves it
-                ' running with the book open.
-                If Not ret = True Then
+                ' Excel is quit only when the output did not finish and Excel was started. A
+                ' successful run leaves it running with the book open.
+                If Not ret = True AndAlso objExcel IsNot Nothing Then
                     objExcel.Quit()
                 End If
             End Try
