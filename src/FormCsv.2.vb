@@ -544,7 +544,7 @@ CONT1:
                 SQL = SQL & ", '" & lcsv(0).Replace("'", "''") & "'"                        '氏名
                 SQL = SQL & ", '" & lcsv(1).Replace("'", "''") & "'"                        '氏名カナ
                 SQL = SQL & ", '" & SagMeiboFunc.Check2jiCorp(lcsv(2)).ToString & "'"       '所属会社コード
-                SQL = SQL & ", '" & lcsv(3).Replace("'", "''") & "'"                        '生年月日
+                SQL = SQL & ", '" & SagMeiboFunc.CheckDate8(lcsv(3)) & "'"                        '生年月日
 
                 If lcsv(4).ToString.Equals("") Then
                     SQL = SQL & ", '" & 0 & "'"                                             '就労年齢
@@ -595,7 +595,7 @@ CONT1:
 
                 SQL = SQL & "'" & WK_sakCd & "'"                                            '作業員コード
                 SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("SH", lcsv(5)).ToString & "'"   '職種
-                SQL = SQL & ", '" & lcsv(6).Replace("'", "''") & "'"                        '雇入年月日
+                SQL = SQL & ", '" & SagMeiboFunc.CheckDate8(lcsv(6)) & "'"                        '雇入年月日
 
                 If lcsv(7).Replace("-", "") = "" Then
                     SQL = SQL & ", '" & "-" & "'"                                           '郵便番号
@@ -622,7 +622,7 @@ CONT1:
                 SQL = SQL & ", '" & lcsv(12).Replace("'", "''") & "'"                       '続柄
                 SQL = SQL & ", '" & lcsv(13).Replace("'", "''") & "'"                       '連絡先氏名
                 SQL = SQL & ", '" & lcsv(14).Replace("'", "''") & "'"                       '連絡先電話番号
-                SQL = SQL & ", '" & lcsv(15).Replace("'", "''") & "'"                       '健康診断日
+                SQL = SQL & ", '" & SagMeiboFunc.CheckDate8(lcsv(15)) & "'"                       '健康診断日
 
                 If lcsv(16).Replace("-", "") = "" Then
                     SQL = SQL & ", '" & "-" & "'"                                           '血圧
@@ -643,21 +643,21 @@ CONT1:
                         SQL = SQL & ", '" & "" & "'"                                    '血液型
                 End Select
 
-                SQL = SQL & ", '" & lcsv(18).Replace("'", "''") & "'"                       '特殊診断日
+                SQL = SQL & ", '" & SagMeiboFunc.CheckDate8(lcsv(18)) & "'"                       '特殊診断日
                 SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("TK", lcsv(19)).ToString & "'"  '種類
                 SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("KH", lcsv(20)).ToString & "'"  '健康保険名称
                 SQL = SQL & ", '" & lcsv(21).Replace("'", "''") & "'"                       '健康保険下四桁番号
-                SQL = SQL & ", '" & lcsv(22).Replace("'", "''") & "'"                       '健康保険有効期限
+                SQL = SQL & ", '" & SagMeiboFunc.CheckDate8(lcsv(22)) & "'"                       '健康保険有効期限
                 SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("KO", lcsv(23)).ToString & "'"  '年金保険
                 SQL = SQL & ", '" & lcsv(24).Replace("'", "''") & "'"                       '年金保険番号
                 SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("KY", lcsv(25)).ToString & "'"  '雇用保険名称
                 SQL = SQL & ", '" & lcsv(26).Replace("'", "''") & "'"                       '雇用保険下四桁番号
                 SQL = SQL & ", '" & lcsv(27).Replace("'", "''") & "'"                       '運転免許種類
                 SQL = SQL & ", '" & lcsv(28).Replace("'", "''") & "'"                       '運転免許証番号
-                SQL = SQL & ", '" & lcsv(29).Replace("'", "''") & "'"                       '運転免許有効期限
+                SQL = SQL & ", '" & SagMeiboFunc.CheckDate8(lcsv(29)) & "'"                       '運転免許有効期限
                 SQL = SQL & ", '" & lcsv(30).Replace("'", "''") & "'"                       '一人親方労災保険番号
                 SQL = SQL & ", '" & lcsv(31).Replace("'", "''") & "'"                       '一人親方労災保険整理番号
-                SQL = SQL & ", '" & lcsv(32).Replace("'", "''") & "'"                       '一人親方労災保険有効期限
+                SQL = SQL & ", '" & SagMeiboFunc.CheckDate8(lcsv(32)) & "'"                       '一人親方労災保険有効期限
                 SQL = SQL & ", '" & WK_author2 & "'"                                        '作成者ＩＤ
                 SQL = SQL & ", '" & WK_datetime2 & "'"                                      '作成日時
                 SQL = SQL & ", '" & SagMeiboConst.P_MachineName & "'"                       '更新者ＩＤ

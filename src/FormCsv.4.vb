@@ -654,7 +654,7 @@ Partial Public Class FormCsv
                 SQLstring += ", '" + line(11).Replace("'", "''") + "'"
 
                 ' _"許可年月日１"],
-                SQLstring += ", '" + line(12).Replace("'", "''") + "'"
+                SQLstring += ", '" + CheckDate8(line(12)) + "'"
 
                 ' _"取引業種２"],
                 SQLstring += ", '" + CheckKubun("TR", line(13)).ToString + "'"
@@ -670,7 +670,7 @@ Partial Public Class FormCsv
                 SQLstring += ", '" + line(16).Replace("'", "''") + "'"
 
                 ' _"許可年月日２"],
-                SQLstring += ", '" + line(17).Replace("'", "''") + "'"
+                SQLstring += ", '" + CheckDate8(line(17)) + "'"
 
                 ' _"組織種別"],
                 SQLstring += ", '" + CheckKubun("SO", line(18)).ToString + "'"
@@ -749,10 +749,10 @@ Partial Public Class FormCsv
                 SQLstring += ", '" + CheckKubun("KY", line(30)).ToString + "'"
 
                 ' _"定期健康診断受診"], "',"
-                SQLstring += ", '" + line(31).Replace("'", "''") + "'"
+                SQLstring += ", '" + CheckDate8(line(31)) + "'"
 
                 ' _"特殊健康診断受診"], "',"
-                SQLstring += ", '" + line(32).Replace("'", "''") + "'"
+                SQLstring += ", '" + CheckDate8(line(32)) + "'"
 
                 ' _"役員数"],
                 If line(33).ToString.Equals("") Then
