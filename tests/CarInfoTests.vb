@@ -1,22 +1,12 @@
 Public Class CarInfoTests
 
-    Private Shared Sub FindCar(form As FormMstCarInfo, number As String)
-        form.txtCarNo.Focus()
-        InDialog(Of FormMiniGamen)(Sub(picker) Pick(picker, number))
-        Press(form, Keys.F3)
-        AllAnswered()
-    End Sub
-
     <Fact>
     Public Sub RegisterFindChangeAndDeleteAVehicle()
         NewDatabase()
         AddCompany("3")
         AddWorker("000007", "鈴木一郎", "")
         Using form = Open(New FormMstCarInfo())
-            form.txtUntenKanriName.Focus()
-            InDialog(Of FormMiniGamen)(Sub(picker) Pick(picker, "鈴木一郎"))
-            Press(form, Keys.F3)
-            AllAnswered()
+            PickInto(form, form.txtUntenKanriName, "鈴木一郎")
             Assert.Equal("鈴木一郎", form.txtUntenKanriName.Text)
 
             form.txtCarNo.Text = "品川500あ1234"
@@ -38,7 +28,7 @@ Public Class CarInfoTests
             Assert.Equal("99999999999", car("任意保険対人価格"))
             Assert.Equal("1000", car("任意保険対物価格"))
 
-            FindCar(form, "品川500あ1234")
+            PickInto(form, form.txtCarNo, "品川500あ1234")
             Assert.Equal("修正・削除モード", form.lblMode.Text)
             Assert.True(form.chkTaijin.Checked)
             Assert.False(form.chkTaibutsu.Checked)
@@ -50,7 +40,7 @@ Public Class CarInfoTests
             AllAnswered()
             Assert.Equal("白", Rows("select * from 車輌マスタ where 車輌コード = '000001'").Rows(0)("色"))
 
-            FindCar(form, "品川500あ1234")
+            PickInto(form, form.txtCarNo, "品川500あ1234")
             Answer(DialogResult.Yes)
             Press(form, Keys.F9)
             AllAnswered()

@@ -11,13 +11,6 @@ Public Class NijiCompTests
         AllAnswered()
     End Sub
 
-    Private Shared Sub Find(form As FormMstNijiComp, name As String)
-        form.txtCompName.Focus()
-        InDialog(Of FormMiniGamen)(Sub(picker) Pick(picker, name))
-        Press(form, Keys.F3)
-        AllAnswered()
-    End Sub
-
     <Fact>
     Public Sub SubcontractorIsRegisteredFoundChangedAndDeleted_OwnCompanyIsNot()
         NewDatabase()
@@ -29,7 +22,7 @@ Public Class NijiCompTests
             Assert.Equal("000001", saved("会社コード"))
             Assert.Equal("20210701", saved("許可年月日１"))
 
-            Find(form, "田中工業")
+            PickInto(form, form.txtCompName, "田中工業")
             Assert.Equal("修正・削除モード", form.lblMode.Text)
             Assert.Equal("令和", form.cmbKyokaNengo1.Text)
             form.txtDaihyoName.Text = "田中太郎"
@@ -38,10 +31,10 @@ Public Class NijiCompTests
             AllAnswered()
             Assert.Equal("田中太郎", Rows("select * from 二次会社マスタ where 会社コード = '000001'").Rows(0)("代表者名"))
 
-            Find(form, "田中工業")
+            PickInto(form, form.txtCompName, "田中工業")
             Answer(DialogResult.Yes)
             Press(form, Keys.F9)
-            Find(form, "山田建設")
+            PickInto(form, form.txtCompName, "山田建設")
             Answer(DialogResult.Yes, DialogResult.OK)
             Press(form, Keys.F9)
             AllAnswered()
@@ -58,7 +51,7 @@ Public Class NijiCompTests
             Assert.Equal("元請会社マスタ登録", form.lblFormName.Text)
             Register(form, "大林組合", "オオバヤシ")
             Assert.Equal("000001", Rows("select * from 元請会社マスタ").Rows(0)("会社コード"))
-            Find(form, "大林組合")
+            PickInto(form, form.txtCompName, "大林組合")
             Assert.Equal("大林組合", form.txtCompName.Text)
             Answer(DialogResult.Yes)
             Press(form, Keys.F9)

@@ -4,22 +4,13 @@ Public Class OperatorTests
         Return Rows("select * from " & table & " where 作業員コード = '000001'")
     End Function
 
-    Private Shared Sub FindWorker(form As FormMstOperator, name As String)
-        form.txtName.Focus()
-        InDialog(Of FormMiniGamen)(Sub(picker) Pick(picker, name))
-        Press(form, Keys.F3)
-    End Sub
-
     <Fact>
     Public Sub RegisterFindChangeAndDeleteAWorker()
         NewDatabase()
         AddCompany("3")
         Exec("insert into 二次会社マスタ (会社コード, 会社名, 会社名カナ) values ('000001', @p0, @p1)", "田中工業", "タナカコウギョウ")
         Using form = Open(New FormMstOperator())
-            form.txtSyozokuComp.Focus()
-            InDialog(Of FormMiniGamen)(Sub(picker) Pick(picker, "田中工業"))
-            Press(form, Keys.F3)
-            AllAnswered()
+            PickInto(form, form.txtSyozokuComp, "田中工業")
             Assert.Equal("田中工業", form.txtSyozokuComp.Text)
 
             form.txtName.Text = "鈴木一郎"
@@ -43,7 +34,7 @@ Public Class OperatorTests
                 Assert.Equal(1, Worker(table).Rows.Count)
             Next
 
-            FindWorker(form, "鈴木一郎")
+            PickInto(form, form.txtName, "鈴木一郎")
             Assert.Equal("修正・削除モード", form.lblMode.Text)
             Assert.Equal("田中工業", form.txtSyozokuComp.Text)
             Assert.Equal("55", form.txtSeiNen.Text)
@@ -53,7 +44,7 @@ Public Class OperatorTests
             AllAnswered()
             Assert.Equal("スズキ", Rows("select * from 作業員マスタ").Rows.Cast(Of DataRow)().Single()("氏名カナ"))
 
-            FindWorker(form, "鈴木一郎")
+            PickInto(form, form.txtName, "鈴木一郎")
             Answer(DialogResult.Yes)
             Press(form, Keys.F9)
             AllAnswered()

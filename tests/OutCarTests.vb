@@ -1,12 +1,5 @@
 Public Class OutCarTests
 
-    Private Shared Sub PickInto(form As FormOutCarDir, box As TextBox, text As String)
-        box.Focus()
-        InDialog(Of FormMiniGamen)(Sub(picker) Pick(picker, text))
-        Press(form, Keys.F3)
-        AllAnswered()
-    End Sub
-
     ' The office, chief, vehicle (unlimited 対人) and, when given, the driver of a notice.
     Private Shared Function Prepared(driver As Boolean) As FormOutCarDir
         NewDatabase()

@@ -1,12 +1,5 @@
 Public Class OutOperatorTests
 
-    Private Shared Sub PickInto(form As FormOutOperatorDir, box As TextBox, text As String)
-        box.Focus()
-        InDialog(Of FormMiniGamen)(Sub(picker) Pick(picker, text))
-        Press(form, Keys.F3)
-        AllAnswered()
-    End Sub
-
     Private Shared Sub Prepare()
         NewDatabase()
         AddCompany("3")

@@ -150,6 +150,14 @@ Public Module Screen
         Press(picker, Keys.F12)
     End Sub
 
+    ' F3 from the box given opens the picker, where the row showing the text is chosen.
+    Public Sub PickInto(form As Form, box As Control, text As String)
+        box.Focus()
+        InDialog(Of FormMiniGamen)(Sub(picker) Pick(picker, text))
+        Press(form, Keys.F3)
+        AllAnswered()
+    End Sub
+
     Public Sub DoubleClick(grid As DataGridView, row As Integer)
         GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
     End Sub
