@@ -25,7 +25,7 @@ Partial Public Class FormCsv
         Dim rownum As Integer
         Dim column As Integer
         Dim colnum As Integer
-        Dim LR_parser As Microsoft.VisualBasic.FileIO.TextFieldParser
+        Dim LR_parser As Microsoft.VisualBasic.FileIO.TextFieldParser = Nothing
 
         Dim tmpArr1() As String
         Dim tmpArr2() As String
@@ -503,7 +503,7 @@ CONT1:
                     If dtMax.Rows(0).Item("最大コード") Is DBNull.Value Then
                         WK_sakCd = "000001"
                     Else
-                        If CInt(dtMax.Rows(0).Item("最大コード")) > 999999 Then
+                        If CInt(dtMax.Rows(0).Item("最大コード")) >= 999999 Then
                             lblErrMes.Text = "作業員コード（内部コード）がオーバーしましたので、処理を中断しました。"
                             Exit Sub
                         Else
@@ -604,7 +604,7 @@ CONT1:
                     If tmpArr2.Length < 2 Then
                         tmpArr2 = New String() {lcsv(7).Substring(0, 3), lcsv(7).Substring(3)}
                     End If
-                    SQL = SQL & ", '" & tmpArr2(0) & "-" & tmpArr2(1) & "'"                 '郵便番号
+                    SQL = SQL & ", '" & tmpArr2(0) & "-" & String.Join("", tmpArr2, 1, tmpArr2.Length - 1) & "'"                 '郵便番号
                 End If
                 SQL = SQL & ", '" & lcsv(8).Replace("'", "''") & "'"                        '現住所
                 SQL = SQL & ", '" & lcsv(9).Replace("'", "''") & "'"                        '電話番号
@@ -616,7 +616,7 @@ CONT1:
                     If tmpArr3.Length < 2 Then
                         tmpArr3 = New String() {lcsv(10).Substring(0, 3), lcsv(10).Substring(3)}
                     End If
-                    SQL = SQL & ", '" & tmpArr3(0) & "-" & tmpArr3(1) & "'"                 '連絡先郵便番号
+                    SQL = SQL & ", '" & tmpArr3(0) & "-" & String.Join("", tmpArr3, 1, tmpArr3.Length - 1) & "'"                 '連絡先郵便番号
                 End If
                 SQL = SQL & ", '" & lcsv(11).Replace("'", "''") & "'"                       '連絡先住所
                 SQL = SQL & ", '" & lcsv(12).Replace("'", "''") & "'"                       '続柄
@@ -769,6 +769,9 @@ CONT1:
                 LPA.Disconnect()
             End If
             LPA.Dispose()
+            If LR_parser IsNot Nothing Then
+                LR_parser.Close()
+            End If
         End Try
 
     End Sub
