@@ -32,25 +32,26 @@ Partial Public Class FormCsv
             Dim csvRows As New ArrayList()
             ' Code page 932 is Shift_JIS. The file must use that encoding, or Japanese text will
             ' be misread.
-            Dim tfp As New Microsoft.VisualBasic.FileIO.TextFieldParser( _
-                  l_FilePath, System.Text.Encoding.GetEncoding(932))
-            'フィールドが文字で区切られているとする
-            tfp.TextFieldType = Microsoft.VisualBasic.FileIO.FieldType.Delimited
-            'フィールドを区切る文字を,とする
-            tfp.Delimiters = New String() {","}
-            ' Quoted fields may contain commas without being split.
-            tfp.HasFieldsEnclosedInQuotes = True
-            ' Whitespace is trimmed from each field, so a field of spaces counts as empty in the
-            ' checks below.
-            tfp.TrimWhiteSpace = True
-            'フィールドを読み込み
-            While Not tfp.EndOfData
-                Dim str As String() = tfp.ReadFields()
-                csvRows.Add(str)
-            End While
-            ' The whole file is held in memory so that the insert loop can reuse the records that
-            ' passed validation.
-            tfp.Close()
+            Using tfp As New Microsoft.VisualBasic.FileIO.TextFieldParser( _
+                      l_FilePath, System.Text.Encoding.GetEncoding(932))
+                'フィールドが文字で区切られているとする
+                tfp.TextFieldType = Microsoft.VisualBasic.FileIO.FieldType.Delimited
+                'フィールドを区切る文字を,とする
+                tfp.Delimiters = New String() {","}
+                ' Quoted fields may contain commas without being split.
+                tfp.HasFieldsEnclosedInQuotes = True
+                ' Whitespace is trimmed from each field, so a field of spaces counts as empty in the
+                ' checks below.
+                tfp.TrimWhiteSpace = True
+                'フィールドを読み込み
+                While Not tfp.EndOfData
+                    Dim str As String() = tfp.ReadFields()
+                    csvRows.Add(str)
+                End While
+                ' The whole file is held in memory so that the insert loop can reuse the records that
+                ' passed validation.
+                tfp.Close()
+            End Using
 
 
             Dim i As Integer
@@ -526,7 +527,7 @@ Partial Public Class FormCsv
                     If dtSel.Rows(0)("最大コード") Is DBNull.Value Then
                         si_KaishaCode = "000001"
                     Else
-                        If CInt(dtSel.Rows(0)("最大コード")) > 999999 Then
+                        If CInt(dtSel.Rows(0)("最大コード")) >= 999999 Then
                             lblErrMes.Text = "会社コード（内部コード）がオーバーしましたので、処理を中断しました。"
                             ' This Return skips CommitTransaction. The Finally block still
                             ' disconnects because bTran is true.
@@ -616,13 +617,13 @@ Partial Public Class FormCsv
                     SQLstring += ", '-'"
                 Else
                     ' With no hyphen, the first three characters and the rest form the two parts,
-                    ' so "1234567" is stored as "123-4567". Only the first two parts of a split
-                    ' are used.
+                    ' so "1234567" is stored as "123-4567". The parts after the first are joined,
+                    ' so "123-45-67" is stored as "123-4567".
                     Dim ss_Zip As String() = line(3).Split("-"c)
                     If ss_Zip.Length < 2 Then
                         ss_Zip = New String() {line(3).Substring(0, 3), line(3).Substring(3)}
                     End If
-                    SQLstring += ", '" + ss_Zip(0) + "-" + ss_Zip(1) + "'"
+                    SQLstring += ", '" + ss_Zip(0) + "-" + String.Join("", ss_Zip, 1, ss_Zip.Length - 1) + "'"
                 End If
 
                 ' _"住所"],
