@@ -301,6 +301,8 @@ Partial Public Class FormCsv
         Try
             InitializeComponent()
         Catch ex As Exception
+            L_log.Error(ex.Message)
+            Throw
         End Try
 
     End Sub
@@ -423,7 +425,8 @@ Partial Public Class FormCsv
             ' A bare file name such as the default "作業員データ.csv" has an empty directory part, which
             ' Directory.Exists rejects, so the name is only swapped once the text holds an
             ' existing folder.
-            If System.IO.Directory.Exists(System.IO.Path.GetDirectoryName(Trim(txtFileName.Text))) Then
+            If Trim(txtFileName.Text).IndexOfAny(System.IO.Path.GetInvalidPathChars()) < 0 AndAlso _
+               System.IO.Directory.Exists(System.IO.Path.GetDirectoryName(Trim(txtFileName.Text))) Then
 
                 ' Takes the first checked case. Each group box allows only one checked button, so
                 ' exactly one case matches per group.
