@@ -234,12 +234,12 @@ Public Class FormMenu
                     End If
                     e.Handled = True
                 Case Keys.F4
-                    If tspFunc3.Visible And tspFunc3.Enabled Then
+                    If ToolStripButton1.Visible And ToolStripButton1.Enabled Then
                         ' マウスカーソルを待機中にする
                         Me.Cursor = Cursors.WaitCursor
 
                         Me.toolStrip.Focus()
-                        Me.tspFunc3.Select()
+                        Me.ToolStripButton1.Select()
 
                         Call func4()
                     End If
@@ -398,7 +398,7 @@ Public Class FormMenu
                     ctrl.Focus()
                 End If
 
-            ElseIf sender.Equals(Me.tspFunc3) Then
+            ElseIf sender.Equals(Me.ToolStripButton1) Then
                 Call func4()
 
             ElseIf sender.Equals(Me.tspFunc5) Then
