@@ -711,7 +711,7 @@ Public Class FormMiniGamen
 
             ' Single quotes are doubled because the key is placed inside a quoted literal in a
             ' DataTable.Select filter expression.
-            For Each drowHitKc In dt.Select(keyKotei & " = '" & Replace(keyKc, "'", "''") & "'")
+            For Each drowHitKc In dt.Select("[" & keyKotei & "] = '" & Replace(keyKc, "'", "''") & "'")
                 drowTargetKc = SagMeiboConst.p_DtKogamen.NewRow()
                 For nLoop_int = 0 To drowTargetKc.ItemArray.Length - 1
                     drowTargetKc.Item(nLoop_int) = drowHitKc.Item(nLoop_int)
