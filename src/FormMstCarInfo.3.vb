@@ -353,7 +353,7 @@ Partial Public Class FormMstCarInfo
     ''' </summary>
     Private Sub tspFunc_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _
     tspFunc1.Click, tspFunc2.Click, tspFunc3.Click, tspFunc4.Click, _
-    tspFunc5.Click, tspFunc6.Click, tspFunc7.Click, tspFunc9.Click, _
+    tspFunc5.Click, tspFunc6.Click, tspFunc7.Click, tspFunc8.Click, tspFunc9.Click, _
     tspFunc10.Click, tspFunc11.Click, tspFunc12.Click
 
         Dim p_ctlSelect As Control
