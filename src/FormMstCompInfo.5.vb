@@ -329,6 +329,8 @@ Partial Public Class FormMstCompInfo
             dba.Dispose()
         End Try
 
+        Return True
+
     End Function
 
     ''' <summary>
