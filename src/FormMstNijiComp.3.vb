@@ -60,7 +60,7 @@ Partial Public Class FormMstNijiComp
                 allClear()
                 ' l_strCompCd is what dataDelete uses to choose the record. It is set only here,
                 ' after allClear, and "" & turns a null code into "".
-                l_strCompCd = "" & SagMeiboConst.p_DtKogamen.Rows(0).Item("会社コード")
+                If SagMeiboConst.p_DtKogamen.Rows.Count <> 0 Then l_strCompCd = "" & SagMeiboConst.p_DtKogamen.Rows(0).Item("会社コード") Else l_strCompCd = ""
 
                 'データがあればFromに表示
                 If SagMeiboConst.p_DtKogamen.Rows.Count <> 0 Then
@@ -243,6 +243,7 @@ Partial Public Class FormMstNijiComp
                     txtCompName.Focus()
                     selectText(txtCompName)
 
+                    dataSet = True
                     Exit Function
                 End If
 
@@ -346,6 +347,7 @@ Partial Public Class FormMstNijiComp
         tspFunc8.Enabled = False
         tspFunc9.Enabled = False
 
+        iniFuncSet = True
     End Function
     ''' <summary>
     ''' コンストラクタ：kbn "0" は二次会社マスタ、それ以外は元請会社マスタ
