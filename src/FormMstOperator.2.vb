@@ -59,12 +59,15 @@ Partial Public Class FormMstOperator
             Next i
 
             '郵便番号分割
-            aryTempZip = Split(p_DtKogamen.Rows(0).Item("作業員詳細テーブル１.郵便番号"), "-")
-            ' Both zip values need a hyphen. With none, Split returns one element, so reading
-            ' index 1 further down throws and control goes to the Catch.
-            aryTempChZip = Split(p_DtKogamen.Rows(0).Item("連絡先郵便番号"), "-")
+            aryTempZip = Split("" & p_DtKogamen.Rows(0).Item("作業員詳細テーブル１.郵便番号"), "-")
+            ReDim Preserve aryTempZip(1)
+            ' Both zip values are split at the hyphen. Each array is resized to two elements, so a
+            ' value without a hyphen leaves the second part empty.
+            aryTempChZip = Split("" & p_DtKogamen.Rows(0).Item("連絡先郵便番号"), "-")
+            ReDim Preserve aryTempChZip(1)
             '血圧
-            aryTempKetsuatsu = Split(p_DtKogamen.Rows(0).Item("血圧"), "-")
+            aryTempKetsuatsu = Split("" & p_DtKogamen.Rows(0).Item("血圧"), "-")
+            ReDim Preserve aryTempKetsuatsu(1)
 
             '作業員コード表示
             l_strOpeCd = "" & p_DtKogamen.Rows(0).Item("作業員マスタ.作業員コード")
