@@ -156,9 +156,9 @@ Partial Public Class FormOutCarDir
                     End If
                 Next i
 
-                txtJigyoshoName.Text = dt.Rows(0).Item("事業所の名称")
-                txtShochoName.Text = dt.Rows(0).Item("所長名")
-                txtKojiName.Text = dt.Rows(0).Item("工事名")
+                txtJigyoshoName.Text = "" & dt.Rows(0).Item("事業所の名称")
+                txtShochoName.Text = "" & dt.Rows(0).Item("所長名")
+                txtKojiName.Text = "" & dt.Rows(0).Item("工事名")
 
                 ' A null or empty vehicle code skips the lookup and leaves the vehicle box
                 ' unchanged.
