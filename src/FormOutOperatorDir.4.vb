@@ -632,20 +632,24 @@ Partial Public Class FormOutOperatorDir
             Throw
 
         Finally
+            ' Excel is quit only when the output did not finish. On success it stays open for
+            ' the user with the new workbook.
+            Try
+                If Not ret AndAlso xlApp IsNot Nothing Then
+                    xlApp.Quit()
+                End If
+            Catch ex4 As Exception
+
+            End Try
             ' All releases share one Try. The first failure, for example a Nothing left by the
             ' early exit, skips the rest, and the empty Catch absorbs it.
             Try
                 Marshal.ReleaseComObject(objBooks)
                 Marshal.ReleaseComObject(objSheets)
+                Marshal.ReleaseComObject(objBook)
                 Marshal.ReleaseComObject(xlApp)
             Catch ex3 As Exception
 
-            Finally
-                ' Excel is quit only when the output did not finish. On success it stays open for
-                ' the user with the new workbook.
-                If Not ret AndAlso xlApp IsNot Nothing Then
-                    xlApp.Quit()
-                End If
             End Try
         End Try
 
