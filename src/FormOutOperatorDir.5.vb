@@ -194,10 +194,10 @@ Partial Public Class FormOutOperatorDir
                 Next
 
                 '事業所名
-                txtJigyoshoName.Text = dt.Rows(0).Item("事業所の名称")
+                txtJigyoshoName.Text = "" & dt.Rows(0).Item("事業所の名称")
 
                 '所長名
-                txtShochoName.Text = dt.Rows(0).Item("所長名")
+                txtShochoName.Text = "" & dt.Rows(0).Item("所長名")
 
                 ' This column is matched against 会社コード in 二次会社マスタ, so it holds a company code.
                 ' AndAlso checks DBNull first so Equals is never reached for a null.
