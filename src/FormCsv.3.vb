@@ -21,19 +21,20 @@ Partial Public Class FormCsv
             Dim mylist As New System.Collections.ArrayList()
             ' Code page 932 is Shift-JIS. The whole file is read into memory so the validation
             ' pass and the write pass see the same rows.
-            Dim parser = New Microsoft.VisualBasic.FileIO.TextFieldParser(l_FilePath, System.Text.Encoding.GetEncoding(932))
-            parser.TextFieldType = FileIO.FieldType.Delimited
-            parser.Delimiters = New String() {","}
-            ' Quoted fields may contain commas. Trimming means length limits are measured without
-            ' surrounding spaces.
-            parser.HasFieldsEnclosedInQuotes = True
-            parser.TrimWhiteSpace = True
-            Do While Not parser.EndOfData
-                Dim values As String()
-                values = parser.ReadFields()
-                mylist.Add(values)
-            Loop
-            parser.Close()
+            Using parser As New Microsoft.VisualBasic.FileIO.TextFieldParser(l_FilePath, System.Text.Encoding.GetEncoding(932))
+                parser.TextFieldType = FileIO.FieldType.Delimited
+                parser.Delimiters = New String() {","}
+                ' Quoted fields may contain commas. Trimming means length limits are measured without
+                ' surrounding spaces.
+                parser.HasFieldsEnclosedInQuotes = True
+                parser.TrimWhiteSpace = True
+                Do While Not parser.EndOfData
+                    Dim values As String()
+                    values = parser.ReadFields()
+                    mylist.Add(values)
+                Loop
+                parser.Close()
+            End Using
             Dim errCnt As Integer = 0
             l_CsvErr = ""
             Dim lineCnt As Integer = 0
@@ -260,7 +261,7 @@ Partial Public Class FormCsv
                     If tableMax.Rows(0)("最大コード") Is DBNull.Value Then
                         max = "000001"
                     Else
-                        If CInt(tableMax.Rows(0)("最大コード")) > 999999 Then
+                        If CInt(tableMax.Rows(0)("最大コード")) >= 999999 Then
                             lblErrMes.Text = "車輌コード（内部コード）がオーバーしましたので、処理を中断しました。"
                             Exit Sub
                         End If
