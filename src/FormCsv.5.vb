@@ -15,7 +15,9 @@ Partial Public Class FormCsv
         End If
         Try
             dlg.Filter = "CSVファイル (*.csv)|*.csv"
-            dlg.FileName = System.IO.Path.GetFileName(Trim(txtFileName.Text))
+            If Trim(txtFileName.Text).IndexOfAny(System.IO.Path.GetInvalidPathChars()) < 0 Then
+                dlg.FileName = System.IO.Path.GetFileName(Trim(txtFileName.Text))
+            End If
             If dlg.ShowDialog(Me) = DialogResult.OK Then
                 txtFileName.Text = dlg.FileName
             End If
