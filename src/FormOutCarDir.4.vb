@@ -650,20 +650,24 @@ Partial Public Class FormOutCarDir
             '呼び出し元にExceptionスロー
             Throw
         Finally
+            ' Excel is quit only when the output did not finish and Excel was started. A
+            ' successful run leaves it running with the book open.
+            Try
+                If Not ret = True AndAlso objExcel IsNot Nothing Then
+                    objExcel.Quit()
+                End If
+            Catch ex As Exception
+                'Exceptionは無視する
+            End Try
             Try
                 ' The COM references are released on every exit. Errors while releasing are
                 ' ignored.
                 System.Runtime.InteropServices.Marshal.ReleaseComObject(objBooks)
                 System.Runtime.InteropServices.Marshal.ReleaseComObject(objSheet)
+                System.Runtime.InteropServices.Marshal.ReleaseComObject(objData)
                 System.Runtime.InteropServices.Marshal.ReleaseComObject(objExcel)
             Catch ex As Exception
                 'Exceptionは無視する
-            Finally
-                ' Excel is quit only when the output did not finish and Excel was started. A
-                ' successful run leaves it running with the book open.
-                If Not ret = True AndAlso objExcel IsNot Nothing Then
-                    objExcel.Quit()
-                End If
             End Try
         End Try
 
