@@ -87,6 +87,22 @@ Public Class CsvTests
     End Sub
 
     <Fact>
+    Public Sub ImportKeepsEveryPostalDigitAndStopsAtTheLastCode()
+        Prepare()
+        Dim fields = WorkerLine("高橋三郎", "", "").Split(","c)
+        fields(7) = "123-45-67" : fields(10) = "765-43-21"
+        Run(Function(f) f.rbtOperator, Function(f) f.rbtUpdate, CsvFile("zip.csv", String.Join(",", fields)))
+        Dim added = Rows("select 郵便番号, 連絡先郵便番号 from 作業員詳細テーブル１ where 作業員コード = '000003'").Rows(0)
+        Assert.Equal("123-4567", added("郵便番号"))
+        Assert.Equal("765-4321", added("連絡先郵便番号"))
+
+        AddWorker("999999", "山本五郎", "")
+        Assert.Equal("作業員コード（内部コード）がオーバーしましたので、処理を中断しました。",
+                     Run(Function(f) f.rbtOperator, Function(f) f.rbtUpdate, CsvFile("full.csv", WorkerLine("伊藤四郎", "", ""))))
+        Assert.Equal(4, Rows("select * from 作業員マスタ").Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub ErrorsWriteNothingAndGoToTheErrorFile()
         Prepare()
         Dim file = CsvFile("bad.csv", WorkerLine("高橋三郎", "無い会社", ""), WorkerLine("伊藤四郎", "", "2019/13/45"))
