@@ -1396,7 +1396,6 @@ Public Class FormMenu
         Dim searchTable As DataTable
 
         Dim manday As String = ""
-        Dim arrManday As String() = New String(2) {}
 
         manday = ""
 

@@ -68,7 +68,6 @@ Partial Public Class FormMstCarInfo
         Dim l_accessMdb As AccessMdb = New AccessMdb
         Dim bMDBConnected As Boolean = False
         Dim l_strSQL As String = ""
-        Dim dtTmp As DataTable = New DataTable
         Dim l_strMDBFILE As String
 
         Try

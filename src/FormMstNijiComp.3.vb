@@ -23,7 +23,6 @@ Partial Public Class FormMstNijiComp
         Dim L_day(L_date.Length) As String
         Dim L_nengo(L_date.Length) As String
         Dim L_fuka As String            '付加文字
-        Dim L_sekiStr As String = ""
 
         '■データベース用
         Dim L_Access As AccessMdb = New AccessMdb()
@@ -270,7 +269,6 @@ Partial Public Class FormMstNijiComp
     '引数：無し
     '説明：
     Private Sub dataDelete()
-        Dim L_strError As String = ""           'エラーメッセージ
         Dim L_strSql As String = ""             'SQL(時にWHERE条件）
 
         Dim L_dbPath As String                  'DBまでのパス

@@ -6,9 +6,7 @@ Partial Public Class FormMstOperator
     ''' </summary>
     Private Sub dataSet()
 
-        Dim nLoop As Integer    '表示データセット配列ループ用
         Dim i As Integer        '日付表示用ループ1
-        Dim j As Integer        '日付表示用ループ2
 
         ' Index order is fixed: 0 is the birth date, 1 and 2 are the health checks, 3 is the hire
         ' date, 4 is the licence expiry, 5 is 一人親方 insurance expiry and 6 is health insurance

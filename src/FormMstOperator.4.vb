@@ -14,7 +14,6 @@ Partial Public Class FormMstOperator
         Dim strSQL_INS3 As String = ""
         Dim strSQL_INS4 As String = ""
         Dim strSQL_INS5 As String = ""
-        Dim intRecCnt As Integer
         Dim strYmd As String = ""
         Dim Access As AccessMdb = New AccessMdb
         Dim blnTrans As Boolean = False

@@ -62,7 +62,6 @@ Partial Public Class FormMstOperator
             Dim intAc As Integer = 0
             Dim intAd As Integer = 0
             Dim intAe As Integer = 0
-            Dim intAf As Integer = 0
             Dim intAg As Integer = 0
 
             '生年月日　年号コンボボックス

@@ -16,12 +16,7 @@ Partial Public Class FormOutOperatorDir
     Private Function opeOutput() As Boolean
         Dim sakuseiDate As String = ""
         Dim teishutsuDate As String = ""
-        Dim tmpName As String = ""
         Dim sdt As String = ""
-        Dim tmpName2 As String = ""
-        Dim strUnren As String = ""
-        Dim dirs As Integer = 0
-        Dim intYears As Integer = 0
         Dim ymd As String = ""
         Dim fileName As String = ""
         Dim xlApp As Object = Nothing
