@@ -32,7 +32,7 @@ Partial Class FormMenu
         Me.tspSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.tspFunc3 = New System.Windows.Forms.ToolStripButton()
         Me.tspSeparator3 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
+        Me.tspFunc4 = New System.Windows.Forms.ToolStripButton()
         Me.tspSeparator4 = New System.Windows.Forms.ToolStripSeparator()
         Me.tspFunc5 = New System.Windows.Forms.ToolStripButton()
         Me.tspSeparator5 = New System.Windows.Forms.ToolStripSeparator()
@@ -97,7 +97,7 @@ Partial Class FormMenu
         Me.toolStrip.BackColor = System.Drawing.Color.LightBlue
         Me.toolStrip.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!)
         Me.toolStrip.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.toolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tspFunc1, Me.tspSeparator1, Me.tspFunc2, Me.tspSeparator2, Me.tspFunc3, Me.tspSeparator3, Me.ToolStripButton1, Me.tspSeparator4, Me.tspFunc5, Me.tspSeparator5, Me.tspFunc6, Me.tspSeparator6, Me.tspFunc7, Me.tspSeparator7, Me.tspFunc8, Me.tspSeparator8, Me.tspFunc9, Me.tspSeparator9, Me.tspFunc10, Me.tspSeparator10, Me.tspFunc11, Me.tspSeparator11, Me.tspFunc12})
+        Me.toolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tspFunc1, Me.tspSeparator1, Me.tspFunc2, Me.tspSeparator2, Me.tspFunc3, Me.tspSeparator3, Me.tspFunc4, Me.tspSeparator4, Me.tspFunc5, Me.tspSeparator5, Me.tspFunc6, Me.tspSeparator6, Me.tspFunc7, Me.tspSeparator7, Me.tspFunc8, Me.tspSeparator8, Me.tspFunc9, Me.tspSeparator9, Me.tspFunc10, Me.tspSeparator10, Me.tspFunc11, Me.tspSeparator11, Me.tspFunc12})
         Me.toolStrip.Location = New System.Drawing.Point(0, 0)
         Me.toolStrip.Name = "toolStrip"
         Me.toolStrip.Size = New System.Drawing.Size(1000, 39)
@@ -152,16 +152,16 @@ Partial Class FormMenu
         Me.tspSeparator3.Name = "tspSeparator3"
         Me.tspSeparator3.Size = New System.Drawing.Size(6, 39)
         '
-        'ToolStripButton1
+        'tspFunc4
         '
-        Me.ToolStripButton1.AutoSize = False
-        Me.ToolStripButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.None
-        Me.ToolStripButton1.Enabled = False
-        Me.ToolStripButton1.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!)
-        Me.ToolStripButton1.Image = CType(resources.GetObject("ToolStripButton1.Image"), System.Drawing.Image)
-        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton1.Name = "ToolStripButton1"
-        Me.ToolStripButton1.Size = New System.Drawing.Size(76, 36)
+        Me.tspFunc4.AutoSize = False
+        Me.tspFunc4.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.None
+        Me.tspFunc4.Enabled = False
+        Me.tspFunc4.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!)
+        Me.tspFunc4.Image = CType(resources.GetObject("tspFunc4.Image"), System.Drawing.Image)
+        Me.tspFunc4.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tspFunc4.Name = "tspFunc4"
+        Me.tspFunc4.Size = New System.Drawing.Size(76, 36)
         '
         'tspSeparator4
         '
@@ -739,7 +739,7 @@ Partial Class FormMenu
     Friend WithEvents btnCarMst As System.Windows.Forms.Button
     Friend WithEvents btnCarOut As System.Windows.Forms.Button
     Friend WithEvents btnOpeOut As System.Windows.Forms.Button
-    Protected WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Protected WithEvents tspFunc4 As System.Windows.Forms.ToolStripButton
     Protected WithEvents tspFunc7 As System.Windows.Forms.ToolStripButton
     Protected WithEvents tspFunc8 As System.Windows.Forms.ToolStripButton
     Protected WithEvents tspFunc9 As System.Windows.Forms.ToolStripButton

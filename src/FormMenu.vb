@@ -234,12 +234,12 @@ Public Class FormMenu
                     End If
                     e.Handled = True
                 Case Keys.F4
-                    If ToolStripButton1.Visible And ToolStripButton1.Enabled Then
+                    If tspFunc4.Visible And tspFunc4.Enabled Then
                         ' マウスカーソルを待機中にする
                         Me.Cursor = Cursors.WaitCursor
 
                         Me.toolStrip.Focus()
-                        Me.ToolStripButton1.Select()
+                        Me.tspFunc4.Select()
 
                         Call func4()
                     End If
@@ -398,7 +398,7 @@ Public Class FormMenu
                     ctrl.Focus()
                 End If
 
-            ElseIf sender.Equals(Me.ToolStripButton1) Then
+            ElseIf sender.Equals(Me.tspFunc4) Then
                 Call func4()
 
             ElseIf sender.Equals(Me.tspFunc5) Then
