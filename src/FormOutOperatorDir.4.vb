@@ -22,7 +22,7 @@ Partial Public Class FormOutOperatorDir
         Dim xlApp As Object = Nothing
         Dim objBooks As Object = Nothing
         Dim objBook As Object = Nothing
-        Dim objSheets As Object = Nothing
+        Dim objSheet As Object = Nothing
         Dim cn As New AccessMdb
         Dim isConnected As Boolean = False
         Dim dsOutput As New DataTable
@@ -30,7 +30,7 @@ Partial Public Class FormOutOperatorDir
         Dim sqlString As String = ""
         Dim sqlStringDelete As String = ""
         Dim cmd As String = ""
-        Dim v As String = ""
+        Dim sqlStringInsert As String = ""
         Dim dsDelete As New DataTable
         Dim strZenu As String = ""
         Dim dsOutput2 As New DataTable
@@ -188,51 +188,51 @@ Partial Public Class FormOutOperatorDir
                 cn.ExecuteSql(cmd, -1)
             End If
 
-            v = "insert into 作業員名簿出力テーブル ("
-            v = v & "工事番号"
-            v = v & ", 事業所の名称"
-            v = v & ", 所長名"
-            v = v & ", 二次会社名"
-            v = v & ", 作成日"
-            v = v & ", 提出日"
-            v = v & ", 作業員コード１"
-            v = v & ", 作業員コード２"
-            v = v & ", 作業員コード３"
-            v = v & ", 作業員コード４"
-            v = v & ", 作業員コード５"
-            v = v & ", 作業員コード６"
-            v = v & ", 作業員コード７"
-            v = v & ", 作業員コード８"
-            v = v & ", 作業員コード９"
-            v = v & ", 作業員コード１０"
-            v = v & ", 作成者ID"
-            v = v & ", 作成日時"
-            v = v & ", 更新者ID"
-            v = v & ", 更新日時) values"
+            sqlStringInsert = "insert into 作業員名簿出力テーブル ("
+            sqlStringInsert = sqlStringInsert & "工事番号"
+            sqlStringInsert = sqlStringInsert & ", 事業所の名称"
+            sqlStringInsert = sqlStringInsert & ", 所長名"
+            sqlStringInsert = sqlStringInsert & ", 二次会社名"
+            sqlStringInsert = sqlStringInsert & ", 作成日"
+            sqlStringInsert = sqlStringInsert & ", 提出日"
+            sqlStringInsert = sqlStringInsert & ", 作業員コード１"
+            sqlStringInsert = sqlStringInsert & ", 作業員コード２"
+            sqlStringInsert = sqlStringInsert & ", 作業員コード３"
+            sqlStringInsert = sqlStringInsert & ", 作業員コード４"
+            sqlStringInsert = sqlStringInsert & ", 作業員コード５"
+            sqlStringInsert = sqlStringInsert & ", 作業員コード６"
+            sqlStringInsert = sqlStringInsert & ", 作業員コード７"
+            sqlStringInsert = sqlStringInsert & ", 作業員コード８"
+            sqlStringInsert = sqlStringInsert & ", 作業員コード９"
+            sqlStringInsert = sqlStringInsert & ", 作業員コード１０"
+            sqlStringInsert = sqlStringInsert & ", 作成者ID"
+            sqlStringInsert = sqlStringInsert & ", 作成日時"
+            sqlStringInsert = sqlStringInsert & ", 更新者ID"
+            sqlStringInsert = sqlStringInsert & ", 更新日時) values"
 
             ' The values must follow the column list exactly: 6 header fields, 10 worker codes,
             ' then 4 audit fields, 20 in total.
-            v = v & " ('00000000'"
-            v = v & ", '" & txtJigyoshoName.Text & "'"
-            v = v & ", '" & txtShochoName.Text & "'"
-            v = v & ", '" & l_CompCd & "'"
-            v = v & ", '" & sakuseiDate & "'"
-            v = v & ", '" & teishutsuDate & "'"
+            sqlStringInsert = sqlStringInsert & " ('00000000'"
+            sqlStringInsert = sqlStringInsert & ", '" & txtJigyoshoName.Text & "'"
+            sqlStringInsert = sqlStringInsert & ", '" & txtShochoName.Text & "'"
+            sqlStringInsert = sqlStringInsert & ", '" & l_CompCd & "'"
+            sqlStringInsert = sqlStringInsert & ", '" & sakuseiDate & "'"
+            sqlStringInsert = sqlStringInsert & ", '" & teishutsuDate & "'"
 
             ' An empty slot stores '' so that worker code column i + 1 always matches form slot i.
             For i As Integer = 0 To l_isExists.Length - 1
                 If l_isExists(i) Then
-                    v = v & ", '" & l_dataTableOpe(i).Rows(0).Item("作業員マスタ.作業員コード") & "'"
+                    sqlStringInsert = sqlStringInsert & ", '" & l_dataTableOpe(i).Rows(0).Item("作業員マスタ.作業員コード") & "'"
                 Else
-                    v = v & ", ''"
+                    sqlStringInsert = sqlStringInsert & ", ''"
                 End If
             Next
-            v = v & ", '" & SagMeiboConst.P_MachineName & "'"
+            sqlStringInsert = sqlStringInsert & ", '" & SagMeiboConst.P_MachineName & "'"
             ' Date.Now is turned into text with the current culture's format.
-            v = v & ", '" & Date.Now & "'"
-            v = v & ", '" & SagMeiboConst.P_MachineName & "'"
-            v = v & ", '" & Date.Now & "')"
-            cn.ExecuteSql(v, -1)
+            sqlStringInsert = sqlStringInsert & ", '" & Date.Now & "'"
+            sqlStringInsert = sqlStringInsert & ", '" & SagMeiboConst.P_MachineName & "'"
+            sqlStringInsert = sqlStringInsert & ", '" & Date.Now & "')"
+            cn.ExecuteSql(sqlStringInsert, -1)
             ' The connection is closed before Excel automation starts, so the database is not held
             ' open while Excel works. isConnected is cleared so the Catch block does not close it
             ' a second time.
@@ -278,171 +278,171 @@ Partial Public Class FormOutOperatorDir
             ' B and C. The worker header is on row 8 (6 + 2), its constants are on row 9, and the
             ' ten worker slots fill rows 10 to 19. The template's formulas or macros depend on
             ' these positions, so adding a row here shifts everything below.
-            objSheets = objBook.Worksheets("設定シート")
+            objSheet = objBook.Worksheets("設定シート")
             rowIdx = rowIdx + 1
-            objSheets.Range(wsA & rowIdx).Value = "作成年月日"
+            objSheet.Range(wsA & rowIdx).Value = "作成年月日"
             If Not sakuseiDate.Equals("") Then
                 ' Dates are held as 8-digit yyyymmdd strings. For example, "20230415" formatted
                 ' with "0000\/00\/00" gives "2023/04/15", which CDate turns into a real date for
                 ' the cell.
-                objSheets.Range(wsB & rowIdx).Value = CDate(Format(CDbl(sakuseiDate), "0000\/00\/00"))
+                objSheet.Range(wsB & rowIdx).Value = CDate(Format(CDbl(sakuseiDate), "0000\/00\/00"))
             End If
-            objSheets.Range(wsC & rowIdx).Value = SagMeiboConst.ExcelSheet.L_S00_SAKUSEIYMD
+            objSheet.Range(wsC & rowIdx).Value = SagMeiboConst.ExcelSheet.L_S00_SAKUSEIYMD
             rowIdx = rowIdx + 1
-            objSheets.Range(wsA & rowIdx).Value = "提出年月日"
+            objSheet.Range(wsA & rowIdx).Value = "提出年月日"
             If Not teishutsuDate.Equals("") Then
-                objSheets.Range(wsB & rowIdx).Value = CDate(Format(CDbl(teishutsuDate), "0000\/00\/00"))
+                objSheet.Range(wsB & rowIdx).Value = CDate(Format(CDbl(teishutsuDate), "0000\/00\/00"))
             End If
-            objSheets.Range(wsC & rowIdx).Value = SagMeiboConst.ExcelSheet.L_S00_TEISHUTSUYMD
+            objSheet.Range(wsC & rowIdx).Value = SagMeiboConst.ExcelSheet.L_S00_TEISHUTSUYMD
             rowIdx = rowIdx + 1
-            objSheets.Range(wsA & rowIdx).Value = "事業所の名称"
-            objSheets.Range(wsB & rowIdx).Value = txtJigyoshoName.Text
-            objSheets.Range(wsC & rowIdx).Value = SagMeiboConst.ExcelSheet.L_S00_JIGYOSHO
+            objSheet.Range(wsA & rowIdx).Value = "事業所の名称"
+            objSheet.Range(wsB & rowIdx).Value = txtJigyoshoName.Text
+            objSheet.Range(wsC & rowIdx).Value = SagMeiboConst.ExcelSheet.L_S00_JIGYOSHO
             rowIdx = rowIdx + 1
-            objSheets.Range(wsA & rowIdx).Value = "所長名"
-            objSheets.Range(wsB & rowIdx).Value = txtShochoName.Text
-            objSheets.Range(wsC & rowIdx).Value = SagMeiboConst.ExcelSheet.L_S00_SHOCHOMEI
+            objSheet.Range(wsA & rowIdx).Value = "所長名"
+            objSheet.Range(wsB & rowIdx).Value = txtShochoName.Text
+            objSheet.Range(wsC & rowIdx).Value = SagMeiboConst.ExcelSheet.L_S00_SHOCHOMEI
             rowIdx = rowIdx + 1
-            objSheets.Range(wsA & rowIdx).Value = "一次会社名"
+            objSheet.Range(wsA & rowIdx).Value = "一次会社名"
             ' Convert.ToString turns a DBNull company name into an empty cell instead of raising
             ' an error.
-            objSheets.Range(wsB & rowIdx).Value = Convert.ToString(dsOutput.Rows(0).Item("会社名"))
-            objSheets.Range(wsC & rowIdx).Value = SagMeiboConst.ExcelSheet.L_S00_COMPNAME1
+            objSheet.Range(wsB & rowIdx).Value = Convert.ToString(dsOutput.Rows(0).Item("会社名"))
+            objSheet.Range(wsC & rowIdx).Value = SagMeiboConst.ExcelSheet.L_S00_COMPNAME1
             rowIdx = rowIdx + 1
-            objSheets.Range(wsA & rowIdx).Value = "二次会社名"
-            objSheets.Range(wsB & rowIdx).Value = txtNijiCompName.Text
-            objSheets.Range(wsC & rowIdx).Value = SagMeiboConst.ExcelSheet.L_S00_COMPNAME2
+            objSheet.Range(wsA & rowIdx).Value = "二次会社名"
+            objSheet.Range(wsB & rowIdx).Value = txtNijiCompName.Text
+            objSheet.Range(wsC & rowIdx).Value = SagMeiboConst.ExcelSheet.L_S00_COMPNAME2
 
             ' The header labels and the per-worker values are written in the same column order, 42
             ' columns in all. Adding or removing one means changing both lists together.
             colIdx = 0
             rowIdx = rowIdx + 2
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "氏名(フリガナ)"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_SHIMEI
+            objSheet.Cells(rowIdx, colIdx).Value = "氏名(フリガナ)"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_SHIMEI
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "氏名"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_SHIMEI
+            objSheet.Cells(rowIdx, colIdx).Value = "氏名"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_SHIMEI
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "職種"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_SHOKUSHU
+            objSheet.Cells(rowIdx, colIdx).Value = "職種"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_SHOKUSHU
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "雇入年月日"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_KOYOYMD
+            objSheet.Cells(rowIdx, colIdx).Value = "雇入年月日"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_KOYOYMD
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "生年月日"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_SEINENYMD
+            objSheet.Cells(rowIdx, colIdx).Value = "生年月日"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_SEINENYMD
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "年齢"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_SEINENYMD
+            objSheet.Cells(rowIdx, colIdx).Value = "年齢"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_SEINENYMD
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "経験年数"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_KOYOYMD
+            objSheet.Cells(rowIdx, colIdx).Value = "経験年数"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_KOYOYMD
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "現住所"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_ADDRESS
+            objSheet.Cells(rowIdx, colIdx).Value = "現住所"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_ADDRESS
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "電話番号"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_TELNO
+            objSheet.Cells(rowIdx, colIdx).Value = "電話番号"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_TELNO
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "家族連絡先"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_ADDRESS
+            objSheet.Cells(rowIdx, colIdx).Value = "家族連絡先"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_ADDRESS
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "電話番号(家族側)"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_TELNO
+            objSheet.Cells(rowIdx, colIdx).Value = "電話番号(家族側)"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_TELNO
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "最新の健康診断日"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_KENPOYMD
+            objSheet.Cells(rowIdx, colIdx).Value = "最新の健康診断日"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_KENPOYMD
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "血圧"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_KENPOYMD
+            objSheet.Cells(rowIdx, colIdx).Value = "血圧"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_KENPOYMD
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "血液型"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_BLOODTYPE
+            objSheet.Cells(rowIdx, colIdx).Value = "血液型"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_BLOODTYPE
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "特殊健康診断日"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_TKENPOYMD
+            objSheet.Cells(rowIdx, colIdx).Value = "特殊健康診断日"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_TKENPOYMD
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "種類(特殊健康診断)"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_TKENPOYMD
+            objSheet.Cells(rowIdx, colIdx).Value = "種類(特殊健康診断)"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_TKENPOYMD
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "健康保険"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_T_KENPOINFO
+            objSheet.Cells(rowIdx, colIdx).Value = "健康保険"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_T_KENPOINFO
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "健康保険(下4桁番号)"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_T_KENPONUM
+            objSheet.Cells(rowIdx, colIdx).Value = "健康保険(下4桁番号)"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_T_KENPONUM
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "年金保険番号"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_T_KENPOINFO
+            objSheet.Cells(rowIdx, colIdx).Value = "年金保険番号"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_T_KENPOINFO
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "雇用保険"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_T_KENPOINFO
+            objSheet.Cells(rowIdx, colIdx).Value = "雇用保険"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_T_KENPOINFO
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "雇用保険(下4桁番号)"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_T_KENPONUM
+            objSheet.Cells(rowIdx, colIdx).Value = "雇用保険(下4桁番号)"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_T_KENPONUM
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "雇入･職長･特別教育１"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_YATOI
+            objSheet.Cells(rowIdx, colIdx).Value = "雇入･職長･特別教育１"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_YATOI
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "雇入･職長･特別教育２"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_YATOI
+            objSheet.Cells(rowIdx, colIdx).Value = "雇入･職長･特別教育２"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_YATOI
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "雇入･職長･特別教育３"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_YATOI
+            objSheet.Cells(rowIdx, colIdx).Value = "雇入･職長･特別教育３"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_YATOI
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "雇入･職長･特別教育４"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_YATOI
+            objSheet.Cells(rowIdx, colIdx).Value = "雇入･職長･特別教育４"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_YATOI
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "雇入･職長･特別教育５"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_YATOI
+            objSheet.Cells(rowIdx, colIdx).Value = "雇入･職長･特別教育５"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_YATOI
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "雇入･職長･特別教育６"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_YATOI
+            objSheet.Cells(rowIdx, colIdx).Value = "雇入･職長･特別教育６"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_YATOI
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "技能講習１"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_GINOU
+            objSheet.Cells(rowIdx, colIdx).Value = "技能講習１"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_GINOU
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "技能講習２"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_GINOU
+            objSheet.Cells(rowIdx, colIdx).Value = "技能講習２"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_GINOU
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "技能講習３"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_GINOU
+            objSheet.Cells(rowIdx, colIdx).Value = "技能講習３"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_GINOU
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "技能講習４"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_GINOU
+            objSheet.Cells(rowIdx, colIdx).Value = "技能講習４"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_GINOU
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "技能講習５"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_GINOU
+            objSheet.Cells(rowIdx, colIdx).Value = "技能講習５"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_GINOU
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "技能講習６"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_GINOU
+            objSheet.Cells(rowIdx, colIdx).Value = "技能講習６"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_GINOU
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "免許１"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_MENKYO
+            objSheet.Cells(rowIdx, colIdx).Value = "免許１"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_MENKYO
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "免許２"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_MENKYO
+            objSheet.Cells(rowIdx, colIdx).Value = "免許２"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_MENKYO
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "免許３"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_MENKYO
+            objSheet.Cells(rowIdx, colIdx).Value = "免許３"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_MENKYO
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "免許４"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_MENKYO
+            objSheet.Cells(rowIdx, colIdx).Value = "免許４"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_MENKYO
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "免許５"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_MENKYO
+            objSheet.Cells(rowIdx, colIdx).Value = "免許５"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_MENKYO
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "免許６"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_MENKYO
+            objSheet.Cells(rowIdx, colIdx).Value = "免許６"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_MENKYO
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "一人親方労災保険(上段)"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_HITORIOYAKATANUM
+            objSheet.Cells(rowIdx, colIdx).Value = "一人親方労災保険(上段)"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_HITORIOYAKATANUM
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "一人親方労災保険(下段)"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_HITORIOYAKATANUM
+            objSheet.Cells(rowIdx, colIdx).Value = "一人親方労災保険(下段)"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_HITORIOYAKATANUM
             colIdx = colIdx + 1
-            objSheets.Cells(rowIdx, colIdx).Value = "年金保険"
-            objSheets.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_T_KENPOINFO
+            objSheet.Cells(rowIdx, colIdx).Value = "年金保険"
+            objSheet.Cells(rowIdx + 1, colIdx).Value = SagMeiboConst.ExcelSheet.L_S00_T_KENPOINFO
             rowIdx = rowIdx + 1
 
             ''ws作業員名簿の値設定
@@ -453,22 +453,22 @@ Partial Public Class FormOutOperatorDir
                 rowIdx = rowIdx + 1
                 If l_isExists(i) Then
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("氏名カナ").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("氏名カナ").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("氏名").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("氏名").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("職種").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("職種").ToString
                     colIdx = colIdx + 1
                     ' Concatenating with "" turns DBNull into "", so a null date and a blank date
                     ' are both skipped, and CDbl never sees an empty string.
                     If Not ("" & l_dataTableOpe(i).Rows(0).Item("雇入年月日")).Equals("") Then
-                        objSheets.Cells(rowIdx, colIdx).Value = CDate(Format(CDbl(l_dataTableOpe(i).Rows(0).Item("雇入年月日").ToString), "0000\/00\/00"))
+                        objSheet.Cells(rowIdx, colIdx).Value = CDate(Format(CDbl(l_dataTableOpe(i).Rows(0).Item("雇入年月日").ToString), "0000\/00\/00"))
                     End If
                     colIdx = colIdx + 1
                     sdt = ""
                     If Not ("" & l_dataTableOpe(i).Rows(0).Item("生年月日")).Equals("") Then
                         sdt = l_dataTableOpe(i).Rows(0).Item("生年月日").ToString
-                        objSheets.Cells(rowIdx, colIdx).Value = _
+                        objSheet.Cells(rowIdx, colIdx).Value = _
                             CDate(Format(CDbl(l_dataTableOpe(i).Rows(0).Item("生年月日").ToString), "0000\/00\/00"))
                     End If
                     colIdx = colIdx + 1
@@ -483,13 +483,13 @@ Partial Public Class FormOutOperatorDir
                             Date.Parse(strZenu.Substring(0, 4) & "/" & strZenu.Substring(4, 2) & "/" & strZenu.Substring(6, 2))
                         ' The reference date is the day after the creation date, not the current
                         ' date, so the age depends only on what was entered.
-                        objSheets.Cells(rowIdx, colIdx).Value = SagMeiboFunc.GetAge(dtNew, dtOld.AddDays(1))
+                        objSheet.Cells(rowIdx, colIdx).Value = SagMeiboFunc.GetAge(dtNew, dtOld.AddDays(1))
                         colIdx = colIdx + 1
                         ' Experience is the age minus 就労年齢, for example 45 - 20 gives "25". A
                         ' blank or "0" leaves the cell empty.
                         If Not ("" & l_dataTableOpe(i).Rows(0).Item("就労年齢").ToString).Equals("") _
                         AndAlso Not ("" & l_dataTableOpe(i).Rows(0).Item("就労年齢").ToString).Equals("0") Then
-                            objSheets.Cells(rowIdx, colIdx).Value = _
+                            objSheet.Cells(rowIdx, colIdx).Value = _
                                 (SagMeiboFunc.GetAge(dtNew, dtOld.AddDays(1)) - l_dataTableOpe(i).Rows(0).Item("就労年齢")).ToString
                         End If
                     Else
@@ -499,94 +499,94 @@ Partial Public Class FormOutOperatorDir
                     ' A postal code of "-" means none. The address still goes on the second line
                     ' after a leading line break, so every cell keeps a two-line layout.
                     If ("" & l_dataTableOpe(i).Rows(0).Item("作業員詳細テーブル１.郵便番号").ToString) = "-" Then
-                        objSheets.Cells(rowIdx, colIdx).Value = vbCrLf & l_dataTableOpe(i).Rows(0).Item("現住所").ToString
+                        objSheet.Cells(rowIdx, colIdx).Value = vbCrLf & l_dataTableOpe(i).Rows(0).Item("現住所").ToString
                     Else
-                        objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("作業員詳細テーブル１.郵便番号").ToString &
+                        objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("作業員詳細テーブル１.郵便番号").ToString &
                             vbCrLf & l_dataTableOpe(i).Rows(0).Item("現住所").ToString
                     End If
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("作業員詳細テーブル１.電話番号").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("作業員詳細テーブル１.電話番号").ToString
                     colIdx = colIdx + 1
                     If ("" & l_dataTableOpe(i).Rows(0).Item("連絡先郵便番号").ToString) = "-" Then
-                        objSheets.Cells(rowIdx, colIdx).Value = vbCrLf & l_dataTableOpe(i).Rows(0).Item("連絡先住所").ToString
+                        objSheet.Cells(rowIdx, colIdx).Value = vbCrLf & l_dataTableOpe(i).Rows(0).Item("連絡先住所").ToString
                     Else
-                        objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("連絡先郵便番号").ToString &
+                        objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("連絡先郵便番号").ToString &
                             vbCrLf & l_dataTableOpe(i).Rows(0).Item("連絡先住所").ToString
                     End If
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("連絡先電話番号").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("連絡先電話番号").ToString
                     colIdx = colIdx + 1
                     If Not ("" & l_dataTableOpe(i).Rows(0).Item("健康診断日")).Equals("") Then
-                        objSheets.Cells(rowIdx, colIdx).Value = _
+                        objSheet.Cells(rowIdx, colIdx).Value = _
                             CDate(Format(CDbl(l_dataTableOpe(i).Rows(0).Item("健康診断日").ToString), "0000\/00\/00"))
                     End If
                     colIdx = colIdx + 1
                     ' A blood pressure of "-" leaves the cell empty, while a blank value is
                     ' written as "".
                     If Not ("" & l_dataTableOpe(i).Rows(0).Item("血圧")).Equals("-") Then
-                        objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("血圧").ToString
+                        objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("血圧").ToString
                     End If
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("血液型").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("血液型").ToString
                     colIdx = colIdx + 1
                     If Not ("" & l_dataTableOpe(i).Rows(0).Item("特殊健康診断日")).Equals("") Then
-                        objSheets.Cells(rowIdx, colIdx).Value = _
+                        objSheet.Cells(rowIdx, colIdx).Value = _
                             CDate(Format(CDbl(l_dataTableOpe(i).Rows(0).Item("特殊健康診断日").ToString), "0000\/00\/00"))
                     End If
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("種類").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("種類").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("健康保険名称").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("健康保険名称").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("健康保険下四桁番号").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("健康保険下四桁番号").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("年金保険番号").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("年金保険番号").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("雇用保険名称").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("雇用保険名称").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("雇用保険下四桁番号").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("雇用保険下四桁番号").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("特別教育１").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("特別教育１").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("特別教育２").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("特別教育２").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("特別教育３").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("特別教育３").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("特別教育４").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("特別教育４").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("特別教育５").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("特別教育５").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("特別教育６").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("特別教育６").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("技能講習１").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("技能講習１").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("技能講習２").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("技能講習２").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("技能講習３").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("技能講習３").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("技能講習４").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("技能講習４").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("技能講習５").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("技能講習５").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("技能講習６").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("技能講習６").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("免許１").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("免許１").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("免許２").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("免許２").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("免許３").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("免許３").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("免許４").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("免許４").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("免許５").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("免許５").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("免許６").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("免許６").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("一人親方労災保険番号").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("一人親方労災保険番号").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("一人親方労災保険整理番号").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("一人親方労災保険整理番号").ToString
                     colIdx = colIdx + 1
-                    objSheets.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("年金保険").ToString
+                    objSheet.Cells(rowIdx, colIdx).Value = "" & l_dataTableOpe(i).Rows(0).Item("年金保険").ToString
                 End If
             Next
 
@@ -640,7 +640,7 @@ Partial Public Class FormOutOperatorDir
             ' early exit, skips the rest, and the empty Catch absorbs it.
             Try
                 Marshal.ReleaseComObject(objBooks)
-                Marshal.ReleaseComObject(objSheets)
+                Marshal.ReleaseComObject(objSheet)
                 Marshal.ReleaseComObject(objBook)
                 Marshal.ReleaseComObject(xlApp)
             Catch ex3 As Exception
