@@ -1,4 +1,4 @@
-Partial Class FormMstCompInfo
+Partial Class FormMstNijiComp
     Inherits System.Windows.Forms.Form
 
     Protected WithEvents toolStrip As System.Windows.Forms.ToolStrip
@@ -25,7 +25,6 @@ Partial Class FormMstCompInfo
     Friend WithEvents txtCompName As System.Windows.Forms.TextBox
     Friend WithEvents lblCompName As System.Windows.Forms.Label
     Friend WithEvents lblCompNameKana As System.Windows.Forms.Label
-    Friend WithEvents btnDummy As System.Windows.Forms.Button
     Friend WithEvents lblTokRousaiUmu As System.Windows.Forms.Label
     Friend WithEvents cmbKyokaKbn1 As System.Windows.Forms.ComboBox
     Friend WithEvents cmbKyokaKbn2 As System.Windows.Forms.ComboBox
@@ -58,4 +57,62 @@ Partial Class FormMstCompInfo
     Friend WithEvents lblTKenHi As System.Windows.Forms.Label
     Friend WithEvents txtTokushuHi As System.Windows.Forms.TextBox
     Friend WithEvents lblTKenTsuki As System.Windows.Forms.Label
+    Friend WithEvents txtTokushuTsuki As System.Windows.Forms.TextBox
+    Friend WithEvents lblTKenNen As System.Windows.Forms.Label
+    Friend WithEvents cmbTokushuNengo As System.Windows.Forms.ComboBox
+    Friend WithEvents txtTokushuNen As System.Windows.Forms.TextBox
+    Friend WithEvents lblSagSu As System.Windows.Forms.Label
+    Friend WithEvents lblGijSu As System.Windows.Forms.Label
+    Friend WithEvents lblJimSu As System.Windows.Forms.Label
+    Friend WithEvents lblYakSu As System.Windows.Forms.Label
+    Friend WithEvents lblKenHi As System.Windows.Forms.Label
+    Friend WithEvents txtKenkoHi As System.Windows.Forms.TextBox
+    Friend WithEvents lblKenTsuki As System.Windows.Forms.Label
+    Friend WithEvents txtKenkoTsuki As System.Windows.Forms.TextBox
+    Friend WithEvents lblKenNen As System.Windows.Forms.Label
+    Friend WithEvents cmbKenkoNengo As System.Windows.Forms.ComboBox
+    Friend WithEvents txtKenkoNen As System.Windows.Forms.TextBox
+    Friend WithEvents lblTokushuKenkoShindanYmd As System.Windows.Forms.Label
+    Friend WithEvents lblKenkoShindanYmd As System.Windows.Forms.Label
+    Friend WithEvents txtKoyoKigou As System.Windows.Forms.TextBox
+    Friend WithEvents lblKoyoKigou As System.Windows.Forms.Label
+    Friend WithEvents pnlKoyouHoken As System.Windows.Forms.Panel
+    Friend WithEvents rdoKoyoNo As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoKoyoYes As System.Windows.Forms.RadioButton
+    Friend WithEvents lblKoyoUmu As System.Windows.Forms.Label
+    Friend WithEvents lblKouseiKumiName As System.Windows.Forms.Label
+    Friend WithEvents txtKouseiKigou As System.Windows.Forms.TextBox
+    Friend WithEvents lblKouseiKigou As System.Windows.Forms.Label
+    Friend WithEvents pnlNenkin As System.Windows.Forms.Panel
+    Friend WithEvents rdoKouseiNo As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoKouseiYes As System.Windows.Forms.RadioButton
+    Friend WithEvents lblKouseiUmu As System.Windows.Forms.Label
+    Friend WithEvents lblKenpoKumiName As System.Windows.Forms.Label
+    Friend WithEvents txtKenpoKigou As System.Windows.Forms.TextBox
+    Friend WithEvents lblKenpoKigou As System.Windows.Forms.Label
+    Friend WithEvents pnlKenkou As System.Windows.Forms.Panel
+    Friend WithEvents rdoKenpoNo As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoKenpoYes As System.Windows.Forms.RadioButton
+    Friend WithEvents lblKenpoUmu As System.Windows.Forms.Label
+    Friend WithEvents pnlRousai As System.Windows.Forms.Panel
+    Friend WithEvents rdoRousaiNo As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoRousaiYes As System.Windows.Forms.RadioButton
+    Friend WithEvents lblRouUmu As System.Windows.Forms.Label
+    Friend WithEvents txtSagyoinSu As System.Windows.Forms.TextBox
+    Friend WithEvents lblSagyoinSu As System.Windows.Forms.Label
+    Friend WithEvents txtGijutsuinSu As System.Windows.Forms.TextBox
+    Friend WithEvents lblGijutsuinSu As System.Windows.Forms.Label
+    Friend WithEvents txtJimuinSu As System.Windows.Forms.TextBox
+    Friend WithEvents lblJimuinSu As System.Windows.Forms.Label
+    Friend WithEvents txtYakuinSu As System.Windows.Forms.TextBox
+    Friend WithEvents lblYakuinSu As System.Windows.Forms.Label
+    Friend WithEvents lblKaiSbt As System.Windows.Forms.Label
+    Friend WithEvents lblSoskiSbt As System.Windows.Forms.Label
+    Friend WithEvents lblKyokaYmd1 As System.Windows.Forms.Label
+    Friend WithEvents txtKyokaNo1 As System.Windows.Forms.TextBox
+    Friend WithEvents lblKyokaNo1 As System.Windows.Forms.Label
+    Friend WithEvents lblKyokaKbn1 As System.Windows.Forms.Label
+    Friend WithEvents lblKensetsuKyoka1 As System.Windows.Forms.Label
+    Friend WithEvents lblTorihikiGyoushu1 As System.Windows.Forms.Label
+
 End Class
