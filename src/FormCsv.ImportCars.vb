@@ -59,148 +59,148 @@ Partial Public Class FormCsv
                             Case 1
                                 ' 所有者氏名
                                 If value(itemCnt).Length > 30 Then
-                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "所有者氏名が文字数オーバー（３０文字）" & vbCrLf
+                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "所有者氏名が文字数オーバー（３０文字）" & vbCrLf
                                     errCnt = errCnt + 1
                                 End If
                             Case 2
                                 ' 安全運転管理者コード
                                 If value(itemCnt).Length > 30 Then
-                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "安全運転管理者が文字数オーバー（３０文字）" & vbCrLf
+                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "安全運転管理者が文字数オーバー（３０文字）" & vbCrLf
                                     errCnt = errCnt + 1
                                 End If
                                 ' CheckOper returns "#nothing" for an unknown manager. The same
                                 ' call supplies the stored value at the insert.
-                                If SagMeiboFunc.CheckOper(value(itemCnt)).ToString.Equals("#nothing") Then
-                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "安全運転管理者が登録されていません" & vbCrLf
+                                If SagMeiboFunc.CheckOper(value(itemCnt)).Equals("#nothing") Then
+                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "安全運転管理者が登録されていません" & vbCrLf
                                     errCnt = errCnt + 1
                                 End If
                             Case 3
                                 ' 型式
                                 If value(itemCnt).Length > 20 Then
-                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "型式が文字数オーバー（２０文字）" & vbCrLf
+                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "型式が文字数オーバー（２０文字）" & vbCrLf
                                     errCnt = errCnt + 1
                                 End If
                             Case 4
                                 ' 車両番号
-                                If value(itemCnt).ToString.Equals("") Then
-                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "車両番号が入力されていません" & vbCrLf
+                                If value(itemCnt).Equals("") Then
+                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "車両番号が入力されていません" & vbCrLf
                                     errCnt = errCnt + 1
                                 End If
                                 If value(itemCnt).Length > 20 Then
-                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "車両番号が文字数オーバー（２０文字）" & vbCrLf
+                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "車両番号が文字数オーバー（２０文字）" & vbCrLf
                                     errCnt = errCnt + 1
                                 End If
                             Case 5
                                 ' 車種
                                 If value(itemCnt).Length > 30 Then
-                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "車種文字数オーバー（３０文字）" & vbCrLf
+                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "車種文字数オーバー（３０文字）" & vbCrLf
                                     errCnt = errCnt + 1
                                 End If
                             Case 6
                                 ' 色
                                 If value(itemCnt).Length > 10 Then
-                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "色が文字数オーバー（１０文字）" & vbCrLf
+                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "色が文字数オーバー（１０文字）" & vbCrLf
                                     errCnt = errCnt + 1
                                 End If
                             Case 7
                                 ' 車検期間　自
                                 If SagMeiboFunc.CheckDate8(value(itemCnt)).Equals("Error") Then
-                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "検期間（自）に誤りがあります" & vbCrLf
+                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "検期間（自）に誤りがあります" & vbCrLf
                                     errCnt = errCnt + 1
                                 End If
                             Case 8
                                 ' 車検期間　至
                                 If SagMeiboFunc.CheckDate8(value(itemCnt)).Equals("Error") Then
-                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "車検期間（至）に誤りがあります" & vbCrLf
+                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "車検期間（至）に誤りがあります" & vbCrLf
                                     errCnt = errCnt + 1
                                 End If
                             Case 9
                                 ' 自賠責保険会社名
                                 If value(itemCnt).Length > 30 Then
-                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "自賠責保険会社名が文字数オーバー（３０文字）" & vbCrLf
+                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "自賠責保険会社名が文字数オーバー（３０文字）" & vbCrLf
                                     errCnt = errCnt + 1
                                 End If
                             Case 10
                                 ' 自賠責証券番号
                                 If value(itemCnt).Length > 20 Then
-                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "自賠責証券番号が文字数オーバー（２０文字）" & vbCrLf
+                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "自賠責証券番号が文字数オーバー（２０文字）" & vbCrLf
                                     errCnt = errCnt + 1
                                 End If
                             Case 11
                                 ' 自賠責保険期間　自
                                 If SagMeiboFunc.CheckDate8(value(itemCnt)).Equals("Error") Then
-                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "自賠責保険期間（自）に誤りがあります" & vbCrLf
+                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "自賠責保険期間（自）に誤りがあります" & vbCrLf
                                     errCnt = errCnt + 1
                                 End If
                             Case 12
                                 ' 自賠責保険期間　至
                                 If SagMeiboFunc.CheckDate8(value(itemCnt)).Equals("Error") Then
-                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "自賠責保険期間（至）に誤りがあります" & vbCrLf
+                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "自賠責保険期間（至）に誤りがあります" & vbCrLf
                                     errCnt = errCnt + 1
                                 End If
                             Case 13
                                 ' 任意保険会社名
                                 If value(itemCnt).Length > 30 Then
-                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "任意保険会社名が文字数オーバー（３０文字）" & vbCrLf
+                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "任意保険会社名が文字数オーバー（３０文字）" & vbCrLf
                                     errCnt = errCnt + 1
                                 End If
                             Case 14
                                 ' 任意保険証券番号
                                 If value(itemCnt).Length > 20 Then
-                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "任意保険証券番号が文字数オーバー（２０文字）" & vbCrLf
+                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "任意保険証券番号が文字数オーバー（２０文字）" & vbCrLf
                                     errCnt = errCnt + 1
                                 End If
                             Case 15
                                 ' 任意保険対人価格
-                                If Not value(itemCnt).ToString.Equals("") Then
-                                    If IsNumeric(value(itemCnt).ToString) Then
+                                If Not value(itemCnt).Equals("") Then
+                                    If IsNumeric(value(itemCnt)) Then
                                         ' The limit is eleven nines, so 99999999999 passes and
                                         ' 100000000000 is rejected.
-                                        If CDec(value(itemCnt).ToString) > 99999999999 Then
-                                            l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "任意保険対人価格が桁数オーバー" & vbCrLf
+                                        If CDec(value(itemCnt)) > 99999999999 Then
+                                            l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "任意保険対人価格が桁数オーバー" & vbCrLf
                                             errCnt = errCnt + 1
                                         End If
                                     Else
-                                        l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "任意保険対人価格に誤りがあります" & vbCrLf
+                                        l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "任意保険対人価格に誤りがあります" & vbCrLf
                                         errCnt = errCnt + 1
                                     End If
                                 End If
                             Case 16
                                 ' 任意保険対物価格
-                                If Not value(itemCnt).ToString.Equals("") Then
-                                    If IsNumeric(value(itemCnt).ToString) Then
-                                        If CDec(value(itemCnt).ToString) > 99999999999 Then
-                                            l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "任意保険対物価格が桁数オーバー" & vbCrLf
+                                If Not value(itemCnt).Equals("") Then
+                                    If IsNumeric(value(itemCnt)) Then
+                                        If CDec(value(itemCnt)) > 99999999999 Then
+                                            l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "任意保険対物価格が桁数オーバー" & vbCrLf
                                             errCnt = errCnt + 1
                                         End If
                                     Else
-                                        l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "任意保険対物価格に誤りがあります" & vbCrLf
+                                        l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "任意保険対物価格に誤りがあります" & vbCrLf
                                         errCnt = errCnt + 1
                                     End If
                                 End If
                             Case 17
                                 ' 任意保険搭乗者価格
-                                If Not value(itemCnt).ToString.Equals("") Then
-                                    If IsNumeric(value(itemCnt).ToString) Then
-                                        If CDec(value(itemCnt).ToString) > 99999999999 Then
-                                            l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "任意保険搭乗者価格が桁数オーバー" & vbCrLf
+                                If Not value(itemCnt).Equals("") Then
+                                    If IsNumeric(value(itemCnt)) Then
+                                        If CDec(value(itemCnt)) > 99999999999 Then
+                                            l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "任意保険搭乗者価格が桁数オーバー" & vbCrLf
                                             errCnt = errCnt + 1
                                         End If
                                     Else
-                                        l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "任意保険搭乗者価格に誤りがあります" & vbCrLf
+                                        l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "任意保険搭乗者価格に誤りがあります" & vbCrLf
                                         errCnt = errCnt + 1
                                     End If
                                 End If
                             Case 18
                                 ' 任意保険期間　自
                                 If SagMeiboFunc.CheckDate8(value(itemCnt)).Equals("Error") Then
-                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "任意保険期間（自）に誤りがあります" & vbCrLf
+                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "任意保険期間（自）に誤りがあります" & vbCrLf
                                     errCnt = errCnt + 1
                                 End If
                             Case 19
                                 ' 任意保険期間　至
                                 If SagMeiboFunc.CheckDate8(value(itemCnt)).Equals("Error") Then
-                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt).ToString & "," & "任意保険期間（至）に誤りがあります" & vbCrLf
+                                    l_CsvErr = l_CsvErr & lineCnt & "," & value(itemCnt) & "," & "任意保険期間（至）に誤りがあります" & vbCrLf
                                     errCnt = errCnt + 1
                                 End If
                         End Select
@@ -251,7 +251,7 @@ Partial Public Class FormCsv
                 sqlstmt = "select * from 車輌マスタ"
                 ' Quotes are doubled to fit inside the SQL literal. Ordering by 車輌コード makes row 0
                 ' the lowest code if a vehicle number occurs more than once.
-                sqlstmt = sqlstmt + " where 車輌番号 = '" & value(3).ToString.Replace("'", "''") & "' order by 車輌コード"
+                sqlstmt = sqlstmt + " where 車輌番号 = '" & value(3).Replace("'", "''") & "' order by 車輌コード"
                 table = accessDb.ExecuteSql(sqlstmt, -1)
 
                 If table.Rows.Count = 0 Then
@@ -310,7 +310,7 @@ Partial Public Class FormCsv
                 sqlstmt += "更新日時) values ("
                 sqlstmt += "'" & max & "'"
                 sqlstmt += ", '" & value(0).Replace("'", "''") & "'"
-                sqlstmt += ", '" & SagMeiboFunc.CheckOper(value(1)).ToString & "'"
+                sqlstmt += ", '" & SagMeiboFunc.CheckOper(value(1)) & "'"
                 sqlstmt += ", '" & value(2).Replace("'", "''") & "'"
                 sqlstmt += ", '" & value(3).Replace("'", "''") & "'"
                 sqlstmt += ", '" & value(4).Replace("'", "''") & "'"

@@ -95,37 +95,37 @@ Partial Public Class FormCsv
                     Select Case k
                         Case 1
                             ' 　会社
-                            If line(j).ToString.Equals("") Then
-                                l_CsvErr += i & "," & line(j).ToString & ",会社名が入力されていません" & vbCrLf
+                            If line(j).Equals("") Then
+                                l_CsvErr += i & "," & line(j) & ",会社名が入力されていません" & vbCrLf
                                 iDataCnt += 1
                             End If
                             ' This limit counts characters, not bytes. The phone, FAX, mail and
                             ' permit-number checks count bytes.
                             If line(j).Length > 30 Then
-                                l_CsvErr += i & "," & line(j).ToString & ",会社名が文字数オーバー（３０文字）" & vbCrLf
+                                l_CsvErr += i & "," & line(j) & ",会社名が文字数オーバー（３０文字）" & vbCrLf
                                 iDataCnt += 1
                             End If
 
                         Case 2
                             '会社カナ
-                            If line(j).ToString.Equals("") Then
-                                l_CsvErr += i & "," & line(j).ToString & ",会社名カナが入力されていません" & vbCrLf
+                            If line(j).Equals("") Then
+                                l_CsvErr += i & "," & line(j) & ",会社名カナが入力されていません" & vbCrLf
                                 iDataCnt += 1
                             End If
                             If line(j).Length > 60 Then
-                                l_CsvErr += i & "," & line(j).ToString & ",会社名カナが文字数オーバー（６０文字）" & vbCrLf
+                                l_CsvErr += i & "," & line(j) & ",会社名カナが文字数オーバー（６０文字）" & vbCrLf
                                 iDataCnt += 1
                             End If
 
                         Case 3
                             '_"代表者名"],
                             If line(j).Length > 30 Then
-                                l_CsvErr += i & "," & line(j).ToString & ",代表者名が文字数オーバー（３０文字）" & vbCrLf
+                                l_CsvErr += i & "," & line(j) & ",代表者名が文字数オーバー（３０文字）" & vbCrLf
                                 iDataCnt += 1
                             End If
                         Case 4
                             ' _"郵便番号"],
-                            If Not line(j).ToString.Equals("") Then
+                            If Not line(j).Equals("") Then
 
                                 ' Hyphens are removed, and what remains must be exactly 7
                                 ' Shift_JIS bytes and numeric. For example, "123-4567" becomes
@@ -134,15 +134,15 @@ Partial Public Class FormCsv
                                 If System.[Text].Encoding.GetEncoding("shift-jis").GetByteCount(line(j).Replace("-", "")) = 7 Then
                                     ' 桁数OK
 
-                                    If Not IsNumeric(line(j).Replace("-", "").ToString) Then
-                                        l_CsvErr += i & "," & line(j).ToString & ",郵便番号に誤りがあります" & vbCrLf
+                                    If Not IsNumeric(line(j).Replace("-", "")) Then
+                                        l_CsvErr += i & "," & line(j) & ",郵便番号に誤りがあります" & vbCrLf
                                         iDataCnt += 1
                                     End If
                                 Else
                                     ' 桁数NG
 
-                                    If Not line(j).Replace("-", "").ToString.Equals("") Then
-                                        l_CsvErr += i & "," & line(j).ToString & ",郵便番号に誤りがあります" & vbCrLf
+                                    If Not line(j).Replace("-", "").Equals("") Then
+                                        l_CsvErr += i & "," & line(j) & ",郵便番号に誤りがあります" & vbCrLf
                                         iDataCnt += 1
                                     End If
                                 End If
@@ -152,27 +152,27 @@ Partial Public Class FormCsv
                         Case 5
                             ' _"住所"],
                             If line(j).Length > 50 Then
-                                l_CsvErr += i & "," & line(j).ToString & ",住所が文字数オーバー（５０文字）" & vbCrLf
+                                l_CsvErr += i & "," & line(j) & ",住所が文字数オーバー（５０文字）" & vbCrLf
                                 iDataCnt += 1
                             End If
 
                         Case 6
                             '  _"電話番号"],
                             If System.[Text].Encoding.GetEncoding("shift-jis").GetByteCount(line(j)) > 15 Then
-                                l_CsvErr += i & "," & line(j).ToString & ",電話番号に誤りがあります" & vbCrLf
+                                l_CsvErr += i & "," & line(j) & ",電話番号に誤りがあります" & vbCrLf
                                 iDataCnt += 1
                             End If
                         Case 7
                             ' _"ＦＡＸ"],
                             If System.[Text].Encoding.GetEncoding("shift-jis").GetByteCount(line(j)) > 15 Then
-                                l_CsvErr += i & "," & line(j).ToString & ",ＦＡＸに誤りがあります" & vbCrLf
+                                l_CsvErr += i & "," & line(j) & ",ＦＡＸに誤りがあります" & vbCrLf
                                 iDataCnt += 1
                             End If
 
                         Case 8
                             ' _"メールアドレス"],
                             If System.[Text].Encoding.GetEncoding("shift-jis").GetByteCount(line(j)) > 50 Then
-                                l_CsvErr += i & "," & line(j).ToString & ",メールアドレスが桁数オーバー（５０桁）" & vbCrLf
+                                l_CsvErr += i & "," & line(j) & ",メールアドレスが桁数オーバー（５０桁）" & vbCrLf
                                 iDataCnt += 1
                             End If
 
@@ -180,74 +180,74 @@ Partial Public Class FormCsv
                             ' A CheckKubun result of "#nothing" marks the code as invalid. The
                             ' insert calls CheckKubun again and stores its result, so the value
                             ' written depends on the same call that validated it.
-                            If CheckKubun("TR", line(j)).ToString.Equals("#nothing") Then
-                                l_CsvErr += i & "," & line(j).ToString & ",取引業種１（コード）に誤りがあります" & vbCrLf
+                            If CheckKubun("TR", line(j)).Equals("#nothing") Then
+                                l_CsvErr += i & "," & line(j) & ",取引業種１（コード）に誤りがあります" & vbCrLf
                                 iDataCnt += 1
                             End If
 
                         Case 10
-                            If CheckKubun("KN", line(j)).ToString.Equals("#nothing") Then
-                                l_CsvErr += i & "," & line(j).ToString & ",建設業許可１（コード）に誤りがあります" & vbCrLf
+                            If CheckKubun("KN", line(j)).Equals("#nothing") Then
+                                l_CsvErr += i & "," & line(j) & ",建設業許可１（コード）に誤りがあります" & vbCrLf
                                 iDataCnt += 1
                             End If
                         Case 11
-                            If CheckKubun("KK", line(j)).ToString.Equals("#nothing") Then
-                                l_CsvErr += i & "," & line(j).ToString & ",許可区分１（コード）に誤りがあります" & vbCrLf
+                            If CheckKubun("KK", line(j)).Equals("#nothing") Then
+                                l_CsvErr += i & "," & line(j) & ",許可区分１（コード）に誤りがあります" & vbCrLf
                                 iDataCnt += 1
                             End If
 
                         Case 12
                             '  _"許可番号１"],  
                             If System.[Text].Encoding.GetEncoding("shift-jis").GetByteCount(line(j)) > 7 Then
-                                l_CsvErr += i & "," & line(j).ToString & ",許可番号１が桁数オーバー（７桁）" & vbCrLf
+                                l_CsvErr += i & "," & line(j) & ",許可番号１が桁数オーバー（７桁）" & vbCrLf
                                 iDataCnt += 1
                             End If
                         Case 13
                             ' _"許可年月日１"],
                             If CheckDate8(line(j)).Equals("Error") Then
-                                l_CsvErr += i & "," & line(j).ToString & ",許可年月日１に誤りがあります" & vbCrLf
+                                l_CsvErr += i & "," & line(j) & ",許可年月日１に誤りがあります" & vbCrLf
                                 iDataCnt += 1
                             End If
 
                         Case 14
-                            If CheckKubun("TR", line(j)).ToString.Equals("#nothing") Then
-                                l_CsvErr += i & "," & line(j).ToString & ",取引業種２（コード）に誤りがあります" & vbCrLf
+                            If CheckKubun("TR", line(j)).Equals("#nothing") Then
+                                l_CsvErr += i & "," & line(j) & ",取引業種２（コード）に誤りがあります" & vbCrLf
                                 iDataCnt += 1
                             End If
 
                         Case 15
-                            If CheckKubun("KN", line(j)).ToString.Equals("#nothing") Then
-                                l_CsvErr += i & "," & line(j).ToString & ",建設業許可２（コード）に誤りがあります" & vbCrLf
+                            If CheckKubun("KN", line(j)).Equals("#nothing") Then
+                                l_CsvErr += i & "," & line(j) & ",建設業許可２（コード）に誤りがあります" & vbCrLf
                                 iDataCnt += 1
                             End If
 
                         Case 16
-                            If CheckKubun("KK", line(j)).ToString.Equals("#nothing") Then
-                                l_CsvErr += i & "," & line(j).ToString & ",許可区分２（コード）に誤りがあります" & vbCrLf
+                            If CheckKubun("KK", line(j)).Equals("#nothing") Then
+                                l_CsvErr += i & "," & line(j) & ",許可区分２（コード）に誤りがあります" & vbCrLf
                                 iDataCnt += 1
                             End If
 
                         Case 17
                             '  _"許可番号２"],  
                             If System.[Text].Encoding.GetEncoding("shift-jis").GetByteCount(line(j)) > 7 Then
-                                l_CsvErr += i & "," & line(j).ToString & ",許可番号２が桁数オーバー（７桁）" & vbCrLf
+                                l_CsvErr += i & "," & line(j) & ",許可番号２が桁数オーバー（７桁）" & vbCrLf
                                 iDataCnt += 1
                             End If
 
                         Case 18
                             ' _"許可年月日２"],
                             If CheckDate8(line(j)).Equals("Error") Then
-                                l_CsvErr += i & "," & line(j).ToString & ",許可年月日２に誤りがあります" & vbCrLf
+                                l_CsvErr += i & "," & line(j) & ",許可年月日２に誤りがあります" & vbCrLf
                                 iDataCnt += 1
                             End If
                         Case 19
-                            If CheckKubun("SO", line(j)).ToString.Equals("#nothing") Then
-                                l_CsvErr += i & "," & line(j).ToString & ",組織種別（コード）に誤りがあります" & vbCrLf
+                            If CheckKubun("SO", line(j)).Equals("#nothing") Then
+                                l_CsvErr += i & "," & line(j) & ",組織種別（コード）に誤りがあります" & vbCrLf
                                 iDataCnt += 1
                             End If
                         Case 20
-                            If CheckKubun("KA", line(j)).ToString.Equals("#nothing") Then
-                                l_CsvErr += i & "," & line(j).ToString & ",会員種別（コード）に誤りがあります" & vbCrLf
+                            If CheckKubun("KA", line(j)).Equals("#nothing") Then
+                                l_CsvErr += i & "," & line(j) & ",会員種別（コード）に誤りがあります" & vbCrLf
                                 iDataCnt += 1
                             End If
                         Case 21
@@ -259,7 +259,7 @@ Partial Public Class FormCsv
                                 Case "0", "1", "有", "無" '0 OR 1 OR 有 OR 無
                                     Exit Select
                                 Case Else
-                                    l_CsvErr += i & "," & line(j).ToString & ",労災加入有無に誤りがあります" & vbCrLf
+                                    l_CsvErr += i & "," & line(j) & ",労災加入有無に誤りがあります" & vbCrLf
                                     iDataCnt += 1
                                     Exit Select
                             End Select
@@ -270,7 +270,7 @@ Partial Public Class FormCsv
                                 Case "0", "1", "有", "無" '0 OR 1 OR 有 OR 無
                                     Exit Select
                                 Case Else
-                                    l_CsvErr += i & "," & line(j).ToString & ",特別労災加入有無に誤りがあります" & vbCrLf
+                                    l_CsvErr += i & "," & line(j) & ",特別労災加入有無に誤りがあります" & vbCrLf
                                     iDataCnt += 1
                                     Exit Select
                             End Select
@@ -280,7 +280,7 @@ Partial Public Class FormCsv
                                 Case "0", "1", "有", "無" '0 OR 1 OR 有 OR 無
                                     Exit Select
                                 Case Else
-                                    l_CsvErr += i & "," & line(j).ToString & ",健康保険加入有無に誤りがあります" & vbCrLf
+                                    l_CsvErr += i & "," & line(j) & ",健康保険加入有無に誤りがあります" & vbCrLf
                                     iDataCnt += 1
                                     Exit Select
                             End Select
@@ -288,13 +288,13 @@ Partial Public Class FormCsv
                         Case 24
                             ' _"健康保険事業所整理記号等"],
                             If line(j).Length > 20 Then
-                                l_CsvErr += i & "," & line(j).ToString & ",健康保険事業所整理記号が文字数オーバー（２０文字）" & vbCrLf
+                                l_CsvErr += i & "," & line(j) & ",健康保険事業所整理記号が文字数オーバー（２０文字）" & vbCrLf
                                 iDataCnt += 1
                             End If
                         Case 25
                             ' _"健康保険種別"],
-                            If CheckKubun("KH", line(j)).ToString.Equals("#nothing") Then
-                                l_CsvErr += i & "," & line(j).ToString & ",健康保険種別（コード）に誤りがあります" & vbCrLf
+                            If CheckKubun("KH", line(j)).Equals("#nothing") Then
+                                l_CsvErr += i & "," & line(j) & ",健康保険種別（コード）に誤りがあります" & vbCrLf
                                 iDataCnt += 1
                             End If
 
@@ -304,7 +304,7 @@ Partial Public Class FormCsv
                                 Case "0", "1", "有", "無" '0 OR 1 OR 有 OR 無
                                     Exit Select
                                 Case Else
-                                    l_CsvErr += i & "," & line(j).ToString & ",厚生年金保険加入有無に誤りがあります" & vbCrLf
+                                    l_CsvErr += i & "," & line(j) & ",厚生年金保険加入有無に誤りがあります" & vbCrLf
                                     iDataCnt += 1
                                     Exit Select
                             End Select
@@ -312,13 +312,13 @@ Partial Public Class FormCsv
                         Case 27
                             ' _"厚生年金事業所整理記号等"],
                             If line(j).Length > 20 Then
-                                l_CsvErr += i & "," & line(j).ToString & ",厚生年金事業所整理記号が文字数オーバー（２０文字）" & vbCrLf
+                                l_CsvErr += i & "," & line(j) & ",厚生年金事業所整理記号が文字数オーバー（２０文字）" & vbCrLf
                                 iDataCnt += 1
                             End If
                         Case 28
                             ' _"年金種別"],
-                            If CheckKubun("KO", line(j)).ToString.Equals("#nothing") Then
-                                l_CsvErr += i & "," & line(j).ToString & ",年金種別（コード）に誤りがあります" & vbCrLf
+                            If CheckKubun("KO", line(j)).Equals("#nothing") Then
+                                l_CsvErr += i & "," & line(j) & ",年金種別（コード）に誤りがあります" & vbCrLf
                                 iDataCnt += 1
                             End If
 
@@ -328,7 +328,7 @@ Partial Public Class FormCsv
                                 Case "0", "1", "有", "無" '0 OR 1 OR 有 OR 無
                                     Exit Select
                                 Case Else
-                                    l_CsvErr += i & "," & line(j).ToString & ",雇用保険加入有無に誤りがあります" & vbCrLf
+                                    l_CsvErr += i & "," & line(j) & ",雇用保険加入有無に誤りがあります" & vbCrLf
                                     iDataCnt += 1
                                     Exit Select
                             End Select
@@ -336,47 +336,47 @@ Partial Public Class FormCsv
                         Case 30
                             ' _"雇用保険事業所整理記号等"],
                             If line(j).Length > 20 Then
-                                l_CsvErr += i & "," & line(j).ToString & ",雇用保険事業所整理記号が文字数オーバー（２０文字）" & vbCrLf
+                                l_CsvErr += i & "," & line(j) & ",雇用保険事業所整理記号が文字数オーバー（２０文字）" & vbCrLf
                                 iDataCnt += 1
                             End If
                         Case 31
                             ' _"雇用保険種別"],
-                            If CheckKubun("KY", line(j)).ToString.Equals("#nothing") Then
-                                l_CsvErr += i & "," & line(j).ToString & ",雇用保険種別（コード）に誤りがあります" & vbCrLf
+                            If CheckKubun("KY", line(j)).Equals("#nothing") Then
+                                l_CsvErr += i & "," & line(j) & ",雇用保険種別（コード）に誤りがあります" & vbCrLf
                                 iDataCnt += 1
                             End If
 
                         Case 32
                             ' _"定期健康診断受診"],
                             If CheckDate8(line(j)).Equals("Error") Then
-                                l_CsvErr += i & "," & line(j).ToString & ",定期健康診断受信日に誤りがあります" & vbCrLf
+                                l_CsvErr += i & "," & line(j) & ",定期健康診断受信日に誤りがあります" & vbCrLf
                                 iDataCnt += 1
                             End If
 
                         Case 33
                             ' _"特殊健康診断受診"],
                             If CheckDate8(line(j)).Equals("Error") Then
-                                l_CsvErr += i & "," & line(j).ToString & ",特殊健康診断受信日に誤りがあります" & vbCrLf
+                                l_CsvErr += i & "," & line(j) & ",特殊健康診断受信日に誤りがあります" & vbCrLf
                                 iDataCnt += 1
                             End If
 
                         Case 34
                             ' _"役員数"],
 
-                            If Not line(j).ToString.Equals("") Then
+                            If Not line(j).Equals("") Then
 
                                 ' 数値チェック
-                                If IsNumeric(line(j).ToString) Then
+                                If IsNumeric(line(j)) Then
                                     ' Values above 9999 are rejected. "9999" passes and "10000"
                                     ' does not. An empty field is allowed and stored as 0.
-                                    If Decimal.Compare(line(j).ToString, 9999) > 0 Then
+                                    If Decimal.Compare(line(j), 9999) > 0 Then
                                         '  エラー
-                                        l_CsvErr += i & "," & line(j).ToString & ",役員数が桁数オーバー" & vbCrLf
+                                        l_CsvErr += i & "," & line(j) & ",役員数が桁数オーバー" & vbCrLf
                                         iDataCnt += 1
                                     End If
                                 Else
                                     ' エラー
-                                    l_CsvErr += i & "," & line(j).ToString & ",役員数に誤りがあります" & vbCrLf
+                                    l_CsvErr += i & "," & line(j) & ",役員数に誤りがあります" & vbCrLf
                                     iDataCnt += 1
                                 End If
 
@@ -385,18 +385,18 @@ Partial Public Class FormCsv
                         Case 35
                             ' _"事務員数"],
 
-                            If Not line(j).ToString.Equals("") Then
+                            If Not line(j).Equals("") Then
 
                                 ' 数値チェック
-                                If IsNumeric(line(j).ToString) Then
-                                    If Decimal.Compare(line(j).ToString, 9999) > 0 Then
+                                If IsNumeric(line(j)) Then
+                                    If Decimal.Compare(line(j), 9999) > 0 Then
                                         '  エラー
-                                        l_CsvErr += i & "," & line(j).ToString & ",事務員数が桁数オーバー" & vbCrLf
+                                        l_CsvErr += i & "," & line(j) & ",事務員数が桁数オーバー" & vbCrLf
                                         iDataCnt += 1
                                     End If
                                 Else
                                     ' エラー
-                                    l_CsvErr += i & "," & line(j).ToString & ",事務員数に誤りがあります" & vbCrLf
+                                    l_CsvErr += i & "," & line(j) & ",事務員数に誤りがあります" & vbCrLf
                                     iDataCnt += 1
                                 End If
 
@@ -405,18 +405,18 @@ Partial Public Class FormCsv
                         Case 36
                             ' _"技術員数"],
 
-                            If Not line(j).ToString.Equals("") Then
+                            If Not line(j).Equals("") Then
 
                                 ' 数値チェック
-                                If IsNumeric(line(j).ToString) Then
-                                    If Decimal.Compare(line(j).ToString, 9999) > 0 Then
+                                If IsNumeric(line(j)) Then
+                                    If Decimal.Compare(line(j), 9999) > 0 Then
                                         '  エラー
-                                        l_CsvErr += i & "," & line(j).ToString & ",技術員数が桁数オーバー" & vbCrLf
+                                        l_CsvErr += i & "," & line(j) & ",技術員数が桁数オーバー" & vbCrLf
                                         iDataCnt += 1
                                     End If
                                 Else
                                     ' エラー
-                                    l_CsvErr += i & "," & line(j).ToString & ",技術員数に誤りがあります" & vbCrLf
+                                    l_CsvErr += i & "," & line(j) & ",技術員数に誤りがあります" & vbCrLf
                                     iDataCnt += 1
                                 End If
 
@@ -425,18 +425,18 @@ Partial Public Class FormCsv
                         Case 37
                             ' _"作業員数"
 
-                            If Not line(j).ToString.Equals("") Then
+                            If Not line(j).Equals("") Then
 
                                 ' 数値チェック
-                                If IsNumeric(line(j).ToString) Then
-                                    If Decimal.Compare(line(j).ToString, 9999) > 0 Then
+                                If IsNumeric(line(j)) Then
+                                    If Decimal.Compare(line(j), 9999) > 0 Then
                                         '  エラー
-                                        l_CsvErr += i & "," & line(j).ToString & ",作業員数が桁数オーバー" & vbCrLf
+                                        l_CsvErr += i & "," & line(j) & ",作業員数が桁数オーバー" & vbCrLf
                                         iDataCnt += 1
                                     End If
                                 Else
                                     ' エラー
-                                    l_CsvErr += i & "," & line(j).ToString & ",作業員数に誤りがあります" & vbCrLf
+                                    l_CsvErr += i & "," & line(j) & ",作業員数に誤りがあります" & vbCrLf
                                     iDataCnt += 1
                                 End If
 
@@ -512,7 +512,7 @@ Partial Public Class FormCsv
                 ' share the name, the lowest code is reused and only that row is replaced. A name
                 ' that appears twice in the CSV finds the row inserted earlier in this
                 ' transaction, so the later record wins and keeps the same code.
-                SQLstring += " where 会社コード <> '000000' and 会社名 = '" + line(0).ToString.Replace("'", "''") + "' order by 会社コード"
+                SQLstring += " where 会社コード <> '000000' and 会社名 = '" + line(0).Replace("'", "''") + "' order by 会社コード"
                 dtKaisha = sagDb.ExecuteSql(SQLstring)
 
                 ' 前処理
@@ -643,13 +643,13 @@ Partial Public Class FormCsv
                 ' ******************************************************************
 
                 ' _"取引業種１"],
-                SQLstring += ", '" + CheckKubun("TR", line(8)).ToString + "'"
+                SQLstring += ", '" + CheckKubun("TR", line(8)) + "'"
 
                 ' _"建設業許可１"],
-                SQLstring += ", '" + CheckKubun("KN", line(9)).ToString + "'"
+                SQLstring += ", '" + CheckKubun("KN", line(9)) + "'"
 
                 ' _"許可区分１"],
-                SQLstring += ", '" + CheckKubun("KK", line(10)).ToString + "'"
+                SQLstring += ", '" + CheckKubun("KK", line(10)) + "'"
 
                 ' _"許可番号１"],
                 SQLstring += ", '" + line(11).Replace("'", "''") + "'"
@@ -658,14 +658,14 @@ Partial Public Class FormCsv
                 SQLstring += ", '" + CheckDate8(line(12)) + "'"
 
                 ' _"取引業種２"],
-                SQLstring += ", '" + CheckKubun("TR", line(13)).ToString + "'"
+                SQLstring += ", '" + CheckKubun("TR", line(13)) + "'"
 
 
                 ' _"建設業許可２"],
-                SQLstring += ", '" + CheckKubun("KN", line(14)).ToString + "'"
+                SQLstring += ", '" + CheckKubun("KN", line(14)) + "'"
 
                 ' _"許可区分２"],
-                SQLstring += ", '" + CheckKubun("KK", line(15)).ToString + "'"
+                SQLstring += ", '" + CheckKubun("KK", line(15)) + "'"
 
                 ' _"許可番号２"],
                 SQLstring += ", '" + line(16).Replace("'", "''") + "'"
@@ -674,10 +674,10 @@ Partial Public Class FormCsv
                 SQLstring += ", '" + CheckDate8(line(17)) + "'"
 
                 ' _"組織種別"],
-                SQLstring += ", '" + CheckKubun("SO", line(18)).ToString + "'"
+                SQLstring += ", '" + CheckKubun("SO", line(18)) + "'"
 
                 ' _"会員種別"],
-                SQLstring += ", '" + CheckKubun("KA", line(19)).ToString + "'"
+                SQLstring += ", '" + CheckKubun("KA", line(19)) + "'"
 
                 ' _"労災加入有無"],
                 Select Case line(20)
@@ -715,7 +715,7 @@ Partial Public Class FormCsv
                 SQLstring += ", '" + line(23).Replace("'", "''") + "'"
 
                 ' _"健康保険種別"],
-                SQLstring += ", '" + CheckKubun("KH", line(24)).ToString + "'"
+                SQLstring += ", '" + CheckKubun("KH", line(24)) + "'"
 
                 ' _"厚生年金保険加入有無"],
                 Select Case line(25)
@@ -731,7 +731,7 @@ Partial Public Class FormCsv
                 SQLstring += ", '" + line(26).Replace("'", "''") + "'"
 
                 ' _"年金種別"],
-                SQLstring += ", '" + CheckKubun("KO", line(27)).ToString + "'"
+                SQLstring += ", '" + CheckKubun("KO", line(27)) + "'"
 
                 ' _"雇用保険加入有無"],
                 Select Case line(28)
@@ -747,7 +747,7 @@ Partial Public Class FormCsv
                 SQLstring += ", '" + line(29).Replace("'", "''") + "'"
 
                 ' _"雇用保険種別"],
-                SQLstring += ", '" + CheckKubun("KY", line(30)).ToString + "'"
+                SQLstring += ", '" + CheckKubun("KY", line(30)) + "'"
 
                 ' _"定期健康診断受診"], "',"
                 SQLstring += ", '" + CheckDate8(line(31)) + "'"
@@ -756,33 +756,33 @@ Partial Public Class FormCsv
                 SQLstring += ", '" + CheckDate8(line(32)) + "'"
 
                 ' _"役員数"],
-                If line(33).ToString.Equals("") Then
+                If line(33).Equals("") Then
                     ' An empty count is stored as 0 rather than left null.
                     SQLstring += ", '0'"
                 Else
                     ' CDec normalises the text, so "007" is stored as 7.
-                    SQLstring += ", '" & CDec(line(33).ToString) & "'"
+                    SQLstring += ", '" & CDec(line(33)) & "'"
                 End If
 
                 ' _"事務員数"],
-                If line(34).ToString.Equals("") Then
+                If line(34).Equals("") Then
                     SQLstring += ", '0'"
                 Else
-                    SQLstring += ", '" & CDec(line(34).ToString) & "'"
+                    SQLstring += ", '" & CDec(line(34)) & "'"
                 End If
 
                 ' _"技術員数"],
-                If line(35).ToString.Equals("") Then
+                If line(35).Equals("") Then
                     SQLstring += ", '0'"
                 Else
-                    SQLstring += ", '" & CDec(line(35).ToString) & "'"
+                    SQLstring += ", '" & CDec(line(35)) & "'"
                 End If
 
                 ' _"作業員数"]
-                If line(36).ToString.Equals("") Then
+                If line(36).Equals("") Then
                     SQLstring += ", '0'"
                 Else
-                    SQLstring += ", '" & CDec(line(36).ToString) & "'"
+                    SQLstring += ", '" & CDec(line(36)) & "'"
                 End If
 
 

@@ -77,76 +77,76 @@ Partial Public Class FormCsv
                     Select Case colnum
 
                         Case 1  '氏名
-                            If Okey(column).ToString().Equals("") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",氏名が入力されていません" & vbCrLf
+                            If Okey(column).Equals("") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",氏名が入力されていません" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
                             If Okey(column).Length > 30 Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",氏名が文字数オーバー（３０文字）" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",氏名が文字数オーバー（３０文字）" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 2  'ふりがな
-                            If Okey(column).ToString().Equals("") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",ふりがなが入力されていません" & vbCrLf
+                            If Okey(column).Equals("") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",ふりがなが入力されていません" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
                             If Okey(column).Length > 30 Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",ふりがなが文字数オーバー（３０文字）" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",ふりがなが文字数オーバー（３０文字）" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 3  '所属会社
                             If Okey(column).Length > 30 Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",所属会社名が文字数オーバー（３０文字）" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",所属会社名が文字数オーバー（３０文字）" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
-                            If SagMeiboFunc.Check2jiCorp(Okey(column)).ToString.Equals("#nothing") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",所属会社が登録されていません" & vbCrLf
+                            If SagMeiboFunc.Check2jiCorp(Okey(column)).Equals("#nothing") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",所属会社が登録されていません" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 4  '生年月日
                             If SagMeiboFunc.CheckDate8(Okey(column)).Equals("Error") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",生年月日に誤りがあります" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",生年月日に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 5  '就労年齢
-                            If Not Okey(column).ToString.Equals("") Then
-                                If IsNumeric(Okey(column).ToString()) Then
-                                    If CDec(Okey(column).ToString) > 99 Then
-                                        l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",就労年齢が桁数オーバー" & vbCrLf
+                            If Not Okey(column).Equals("") Then
+                                If IsNumeric(Okey(column)) Then
+                                    If CDec(Okey(column)) > 99 Then
+                                        l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",就労年齢が桁数オーバー" & vbCrLf
                                         row += 1                              'エラー件数カウント
                                     End If
                                 Else
-                                    l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",就労年齢に誤りがあります" & vbCrLf
+                                    l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",就労年齢に誤りがあります" & vbCrLf
                                     row += 1                              'エラー件数カウント
                                 End If
                             End If
 
                         Case 6  '職種
-                            If SagMeiboFunc.CheckKubun("SH", Okey(column)).ToString.Equals("#nothing") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",職種（コード）に誤りがあります" & vbCrLf
+                            If SagMeiboFunc.CheckKubun("SH", Okey(column)).Equals("#nothing") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",職種（コード）に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 7  '雇用年月日
                             If SagMeiboFunc.CheckDate8(Okey(column)).Equals("Error") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",雇用年月日に誤りがあります" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",雇用年月日に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 8  '郵便番号
-                            If Not Okey(column).ToString.Equals("") Then
+                            If Not Okey(column).Equals("") Then
                                 If System.Text.Encoding.GetEncoding("shift-jis").GetByteCount(Okey(column).Replace("-", "")) = 7 Then
-                                    If Not IsNumeric(Okey(column).Replace("-", "").ToString) Then
-                                        l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",郵便番号に誤りがあります" & vbCrLf
+                                    If Not IsNumeric(Okey(column).Replace("-", "")) Then
+                                        l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",郵便番号に誤りがあります" & vbCrLf
                                         row += 1                              'エラー件数カウント
                                     End If
                                 Else
-                                    If Not Okey(column).Replace("-", "").ToString.Equals("") Then
-                                        l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",郵便番号に誤りがあります" & vbCrLf
+                                    If Not Okey(column).Replace("-", "").Equals("") Then
+                                        l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",郵便番号に誤りがあります" & vbCrLf
                                         row += 1                              'エラー件数カウント
                                     End If
                                 End If
@@ -154,26 +154,26 @@ Partial Public Class FormCsv
 
                         Case 9  '現住所
                             If Okey(column).Length > 50 Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",住所が文字数オーバー（５０文字）" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",住所が文字数オーバー（５０文字）" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 10  '電話番号
                             If System.Text.Encoding.GetEncoding("shift-jis").GetByteCount(Okey(column)) > 15 Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",電話番号に誤りがあります" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",電話番号に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 11  '連絡先郵便番号
-                            If Not Okey(column).ToString.Equals("") Then
+                            If Not Okey(column).Equals("") Then
                                 If System.Text.Encoding.GetEncoding("shift-jis").GetByteCount(Okey(column).Replace("-", "")) = 7 Then
-                                    If Not IsNumeric(Okey(column).Replace("-", "").ToString) Then
-                                        l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",連絡先郵便番号に誤りがあります" & vbCrLf
+                                    If Not IsNumeric(Okey(column).Replace("-", "")) Then
+                                        l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",連絡先郵便番号に誤りがあります" & vbCrLf
                                         row += 1                              'エラー件数カウント
                                     End If
                                 Else
-                                    If Not Okey(column).Replace("-", "").ToString.Equals("") Then
-                                        l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",連絡先郵便番号に誤りがあります" & vbCrLf
+                                    If Not Okey(column).Replace("-", "").Equals("") Then
+                                        l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",連絡先郵便番号に誤りがあります" & vbCrLf
                                         row += 1                              'エラー件数カウント
                                     End If
                                 End If
@@ -181,269 +181,269 @@ Partial Public Class FormCsv
 
                         Case 12  '連絡先住所
                             If Okey(column).Length > 50 Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",連絡先住所が文字数オーバー（５０文字）" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",連絡先住所が文字数オーバー（５０文字）" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 13  '続柄
                             If Okey(column).Length > 10 Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",続柄が文字数オーバー（１０文字）" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",続柄が文字数オーバー（１０文字）" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 14  '連絡先氏名
                             If Okey(column).Length > 30 Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",連絡先氏名が文字数オーバー（３０文字）" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",連絡先氏名が文字数オーバー（３０文字）" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 15  '連絡先電話番号
                             If System.Text.Encoding.GetEncoding("shift-jis").GetByteCount(Okey(column)) > 15 Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",連絡先電話番号に誤りがあります" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",連絡先電話番号に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 16  '健康診断日
                             If SagMeiboFunc.CheckDate8(Okey(column)).Equals("Error") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",健康診断日に誤りがあります" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",健康診断日に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 17  '血圧
-                            If Not Okey(column).ToString.Equals("") Then
+                            If Not Okey(column).Equals("") Then
                                 tmpArr1 = Okey(column).Split("-")
                                 If tmpArr1.Length = 2 Then
-                                    If Not tmpArr1(0).ToString.Equals("") Then
-                                        If IsNumeric(tmpArr1(0).ToString) Then
-                                            If CDec(tmpArr1(0).ToString) > 999 Then
-                                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",血圧の入力方法に誤りがあります" & vbCrLf
+                                    If Not tmpArr1(0).Equals("") Then
+                                        If IsNumeric(tmpArr1(0)) Then
+                                            If CDec(tmpArr1(0)) > 999 Then
+                                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",血圧の入力方法に誤りがあります" & vbCrLf
                                                 row += 1                              'エラー件数カウント
                                             End If
                                         Else
-                                            l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",血圧の入力方法に誤りがあります" & vbCrLf
+                                            l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",血圧の入力方法に誤りがあります" & vbCrLf
                                             row += 1                              'エラー件数カウント
                                         End If
                                     End If
-                                    If Not tmpArr1(1).ToString.Equals("") Then
-                                        If IsNumeric(tmpArr1(1).ToString) Then
-                                            If CDec(tmpArr1(1).ToString) > 999 Then
-                                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",血圧の入力方法に誤りがあります" & vbCrLf
+                                    If Not tmpArr1(1).Equals("") Then
+                                        If IsNumeric(tmpArr1(1)) Then
+                                            If CDec(tmpArr1(1)) > 999 Then
+                                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",血圧の入力方法に誤りがあります" & vbCrLf
                                                 row += 1                              'エラー件数カウント
                                             End If
                                         Else
-                                            l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",血圧の入力方法に誤りがあります" & vbCrLf
+                                            l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",血圧の入力方法に誤りがあります" & vbCrLf
                                             row += 1                              'エラー件数カウント
                                         End If
                                     End If
                                 Else
-                                    l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",血圧の入力方法に誤りがあります" & vbCrLf
+                                    l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",血圧の入力方法に誤りがあります" & vbCrLf
                                     row += 1                              'エラー件数カウント
                                 End If
                             End If
 
                         Case 18  '血液型
-                            Select Case Okey(column).ToString()
+                            Select Case Okey(column)
                                 Case "", "A", "B", "O", "AB", "Ａ", "Ｂ", "Ｏ", "ＡＢ"
                                 Case Else
-                                    l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",血液型に誤りがあります" & vbCrLf
+                                    l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",血液型に誤りがあります" & vbCrLf
                                     row += 1                              'エラー件数カウント
                             End Select
 
                         Case 19  '特殊診断日
                             If SagMeiboFunc.CheckDate8(Okey(column)).Equals("Error") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",特殊診断日に誤りがあります" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",特殊診断日に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 20  '種類
-                            If SagMeiboFunc.CheckKubun("TK", Okey(column)).ToString.Equals("#nothing") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",特殊健康診断種類（コード）に誤りがあります" & vbCrLf
+                            If SagMeiboFunc.CheckKubun("TK", Okey(column)).Equals("#nothing") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",特殊健康診断種類（コード）に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 21  '健康保険名称（コード）
-                            If SagMeiboFunc.CheckKubun("KH", Okey(column)).ToString.Equals("#nothing") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",健康保険名称（コード）に誤りがあります" & vbCrLf
+                            If SagMeiboFunc.CheckKubun("KH", Okey(column)).Equals("#nothing") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",健康保険名称（コード）に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 22  '健康保険番号
                             If System.Text.Encoding.GetEncoding("shift-jis").GetByteCount(Okey(column)) > 4 Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",健康保険番号が桁数オーバー（数字４桁）" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",健康保険番号が桁数オーバー（数字４桁）" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 23  '健康保険有効期限
                             If SagMeiboFunc.CheckDate8(Okey(column)).Equals("Error") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",健康保険有効期限に誤りがあります" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",健康保険有効期限に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 24  '年金保険
-                            If SagMeiboFunc.CheckKubun("KO", Okey(column)).ToString.Equals("#nothing") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",年金保険名称（コード）に誤りがあります" & vbCrLf
+                            If SagMeiboFunc.CheckKubun("KO", Okey(column)).Equals("#nothing") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",年金保険名称（コード）に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 25  '年金保険番号
                             If System.Text.Encoding.GetEncoding("shift-jis").GetByteCount(Okey(column)) > 13 Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",年金保険番号が桁数オーバー（数字１３桁）" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",年金保険番号が桁数オーバー（数字１３桁）" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 26  '雇用保険
-                            If SagMeiboFunc.CheckKubun("KY", Okey(column)).ToString.Equals("#nothing") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",雇用保険名称（コード）に誤りがあります" & vbCrLf
+                            If SagMeiboFunc.CheckKubun("KY", Okey(column)).Equals("#nothing") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",雇用保険名称（コード）に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 27  '雇用保険番号
                             If System.Text.Encoding.GetEncoding("shift-jis").GetByteCount(Okey(column)) > 4 Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",雇用保険番号が桁数オーバー（数字４桁）" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",雇用保険番号が桁数オーバー（数字４桁）" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 28  '運転免許種類
                             If Okey(column).Length > 20 Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",運転免許種類が文字数オーバー（２０文字）" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",運転免許種類が文字数オーバー（２０文字）" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 29  '運転免許番号
                             If System.Text.Encoding.GetEncoding("shift-jis").GetByteCount(Okey(column)) > 12 Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",運転免許証番号が桁数オーバー（１２桁）" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",運転免許証番号が桁数オーバー（１２桁）" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 30  '運転免許有効期限
                             If SagMeiboFunc.CheckDate8(Okey(column)).Equals("Error") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",運転免許有効期限に誤りがあります" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",運転免許有効期限に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 31  '一人親方労災保険番号
                             If System.Text.Encoding.GetEncoding("shift-jis").GetByteCount(Okey(column)) > 16 Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",一人親方労災保険番号が桁数オーバー（１６桁）" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",一人親方労災保険番号が桁数オーバー（１６桁）" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 32  '一人親方労災保険整理番号
                             If System.Text.Encoding.GetEncoding("shift-jis").GetByteCount(Okey(column)) > 4 Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",一人親方労災保険整理番号が桁数オーバー（４桁）" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",一人親方労災保険整理番号が桁数オーバー（４桁）" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 33  '一人親方労災保険有効期限
                             If SagMeiboFunc.CheckDate8(Okey(column)).Equals("Error") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",人親方労災保険有効期限に誤りがあります" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",人親方労災保険有効期限に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 34  '雇入・職長・特別教育１
-                            If SagMeiboFunc.CheckKubun("KI", Okey(column)).ToString.Equals("#nothing") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",雇入・職長・特別教育（コード）１に誤りがあります" & vbCrLf
+                            If SagMeiboFunc.CheckKubun("KI", Okey(column)).Equals("#nothing") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",雇入・職長・特別教育（コード）１に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 35  '雇入・職長・特別教育２
-                            If SagMeiboFunc.CheckKubun("KI", Okey(column)).ToString.Equals("#nothing") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",雇入・職長・特別教育（コード）２に誤りがあります" & vbCrLf
+                            If SagMeiboFunc.CheckKubun("KI", Okey(column)).Equals("#nothing") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",雇入・職長・特別教育（コード）２に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 36  '雇入・職長・特別教育３
-                            If SagMeiboFunc.CheckKubun("KI", Okey(column)).ToString.Equals("#nothing") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",雇入・職長・特別教育（コード）３に誤りがあります" & vbCrLf
+                            If SagMeiboFunc.CheckKubun("KI", Okey(column)).Equals("#nothing") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",雇入・職長・特別教育（コード）３に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 37  '雇入・職長・特別教育４
-                            If SagMeiboFunc.CheckKubun("KI", Okey(column)).ToString.Equals("#nothing") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",雇入・職長・特別教育（コード）４に誤りがあります" & vbCrLf
+                            If SagMeiboFunc.CheckKubun("KI", Okey(column)).Equals("#nothing") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",雇入・職長・特別教育（コード）４に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 38  '雇入・職長・特別教育５
-                            If SagMeiboFunc.CheckKubun("KI", Okey(column)).ToString.Equals("#nothing") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",雇入・職長・特別教育（コード）５に誤りがあります" & vbCrLf
+                            If SagMeiboFunc.CheckKubun("KI", Okey(column)).Equals("#nothing") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",雇入・職長・特別教育（コード）５に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 39  '雇入・職長・特別教育６
                             If Okey(column).Length > 60 Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",雇入・職長・特別教育６が文字数オーバー（６０文字）" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",雇入・職長・特別教育６が文字数オーバー（６０文字）" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 40  '技能講習１
-                            If SagMeiboFunc.CheckKubun("GI", Okey(column)).ToString.Equals("#nothing") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",技能講習（コード）１に誤りがあります" & vbCrLf
+                            If SagMeiboFunc.CheckKubun("GI", Okey(column)).Equals("#nothing") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",技能講習（コード）１に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 41  '技能講習２
-                            If SagMeiboFunc.CheckKubun("GI", Okey(column)).ToString.Equals("#nothing") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",技能講習（コード）２に誤りがあります" & vbCrLf
+                            If SagMeiboFunc.CheckKubun("GI", Okey(column)).Equals("#nothing") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",技能講習（コード）２に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 42  '技能講習３
-                            If SagMeiboFunc.CheckKubun("GI", Okey(column)).ToString.Equals("#nothing") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",技能講習（コード）３に誤りがあります" & vbCrLf
+                            If SagMeiboFunc.CheckKubun("GI", Okey(column)).Equals("#nothing") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",技能講習（コード）３に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 43  '技能講習４
-                            If SagMeiboFunc.CheckKubun("GI", Okey(column)).ToString.Equals("#nothing") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",技能講習（コード）４に誤りがあります" & vbCrLf
+                            If SagMeiboFunc.CheckKubun("GI", Okey(column)).Equals("#nothing") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",技能講習（コード）４に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 44  '技能講習５
-                            If SagMeiboFunc.CheckKubun("GI", Okey(column)).ToString.Equals("#nothing") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",技能講習（コード）５に誤りがあります" & vbCrLf
+                            If SagMeiboFunc.CheckKubun("GI", Okey(column)).Equals("#nothing") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",技能講習（コード）５に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 45  '技能講習６
                             If Okey(column).Length > 60 Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",技能講習６が文字数オーバー（６０文字）" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",技能講習６が文字数オーバー（６０文字）" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 46  '免許１
-                            If SagMeiboFunc.CheckKubun("MN", Okey(column)).ToString.Equals("#nothing") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",免許（コード）１に誤りがあります" & vbCrLf
+                            If SagMeiboFunc.CheckKubun("MN", Okey(column)).Equals("#nothing") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",免許（コード）１に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 47  '免許２
-                            If SagMeiboFunc.CheckKubun("MN", Okey(column)).ToString.Equals("#nothing") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",免許（コード）２に誤りがあります" & vbCrLf
+                            If SagMeiboFunc.CheckKubun("MN", Okey(column)).Equals("#nothing") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",免許（コード）２に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 48  '免許３
-                            If SagMeiboFunc.CheckKubun("MN", Okey(column)).ToString.Equals("#nothing") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",免許（コード）３に誤りがあります" & vbCrLf
+                            If SagMeiboFunc.CheckKubun("MN", Okey(column)).Equals("#nothing") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",免許（コード）３に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 49  '免許４
-                            If SagMeiboFunc.CheckKubun("MN", Okey(column)).ToString.Equals("#nothing") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",免許（コード）４に誤りがあります" & vbCrLf
+                            If SagMeiboFunc.CheckKubun("MN", Okey(column)).Equals("#nothing") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",免許（コード）４に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 50  '免許５
-                            If SagMeiboFunc.CheckKubun("MN", Okey(column)).ToString.Equals("#nothing") Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",免許（コード）５に誤りがあります" & vbCrLf
+                            If SagMeiboFunc.CheckKubun("MN", Okey(column)).Equals("#nothing") Then
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",免許（コード）５に誤りがあります" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
                         Case 51  '免許６
                             If Okey(column).Length > 60 Then
-                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column).ToString() & ",免許６が文字数オーバー（６０文字）" & vbCrLf
+                                l_CsvErr = l_CsvErr & "" & int_record & "," & Okey(column) & ",免許６が文字数オーバー（６０文字）" & vbCrLf
                                 row += 1                              'エラー件数カウント
                             End If
 
@@ -492,8 +492,8 @@ CONT1:
                 WK_datetime2 = Date.Now
 
                 SQL = "select * from 作業員マスタ"
-                SQL = SQL & " where 氏名 = '" & lcsv(0).ToString.Replace("'", "''") & "'"
-                SQL = SQL & " and 氏名カナ = '" & lcsv(1).ToString.Replace("'", "''") & "'"
+                SQL = SQL & " where 氏名 = '" & lcsv(0).Replace("'", "''") & "'"
+                SQL = SQL & " and 氏名カナ = '" & lcsv(1).Replace("'", "''") & "'"
                 SQL = SQL & " order by 作業員コード"
                 dtMei = LPA.ExecuteSql(SQL, -1)
 
@@ -543,13 +543,13 @@ CONT1:
                 SQL = SQL & "'" & WK_sakCd & "'"                                            '作業員コード
                 SQL = SQL & ", '" & lcsv(0).Replace("'", "''") & "'"                        '氏名
                 SQL = SQL & ", '" & lcsv(1).Replace("'", "''") & "'"                        '氏名カナ
-                SQL = SQL & ", '" & SagMeiboFunc.Check2jiCorp(lcsv(2)).ToString & "'"       '所属会社コード
+                SQL = SQL & ", '" & SagMeiboFunc.Check2jiCorp(lcsv(2)) & "'"       '所属会社コード
                 SQL = SQL & ", '" & SagMeiboFunc.CheckDate8(lcsv(3)) & "'"                        '生年月日
 
-                If lcsv(4).ToString.Equals("") Then
+                If lcsv(4).Equals("") Then
                     SQL = SQL & ", '" & 0 & "'"                                             '就労年齢
                 Else
-                    SQL = SQL & ", '" & CDec(lcsv(4).ToString) & "'"                        '就労年齢
+                    SQL = SQL & ", '" & CDec(lcsv(4)) & "'"                        '就労年齢
                 End If
 
                 SQL = SQL & ", '" & WK_author2 & "'"                                        '作成者ＩＤ
@@ -594,7 +594,7 @@ CONT1:
                 SQL = SQL & "更新日時) values ("
 
                 SQL = SQL & "'" & WK_sakCd & "'"                                            '作業員コード
-                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("SH", lcsv(5)).ToString & "'"   '職種
+                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("SH", lcsv(5)) & "'"   '職種
                 SQL = SQL & ", '" & SagMeiboFunc.CheckDate8(lcsv(6)) & "'"                        '雇入年月日
 
                 If lcsv(7).Replace("-", "") = "" Then
@@ -644,13 +644,13 @@ CONT1:
                 End Select
 
                 SQL = SQL & ", '" & SagMeiboFunc.CheckDate8(lcsv(18)) & "'"                       '特殊診断日
-                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("TK", lcsv(19)).ToString & "'"  '種類
-                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("KH", lcsv(20)).ToString & "'"  '健康保険名称
+                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("TK", lcsv(19)) & "'"  '種類
+                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("KH", lcsv(20)) & "'"  '健康保険名称
                 SQL = SQL & ", '" & lcsv(21).Replace("'", "''") & "'"                       '健康保険下四桁番号
                 SQL = SQL & ", '" & SagMeiboFunc.CheckDate8(lcsv(22)) & "'"                       '健康保険有効期限
-                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("KO", lcsv(23)).ToString & "'"  '年金保険
+                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("KO", lcsv(23)) & "'"  '年金保険
                 SQL = SQL & ", '" & lcsv(24).Replace("'", "''") & "'"                       '年金保険番号
-                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("KY", lcsv(25)).ToString & "'"  '雇用保険名称
+                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("KY", lcsv(25)) & "'"  '雇用保険名称
                 SQL = SQL & ", '" & lcsv(26).Replace("'", "''") & "'"                       '雇用保険下四桁番号
                 SQL = SQL & ", '" & lcsv(27).Replace("'", "''") & "'"                       '運転免許種類
                 SQL = SQL & ", '" & lcsv(28).Replace("'", "''") & "'"                       '運転免許証番号
@@ -678,11 +678,11 @@ CONT1:
                 SQL = SQL & "更新日時) values ("
 
                 SQL = SQL & "'" & WK_sakCd & "'"                                            '作業員コード
-                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("KI", lcsv(33)).ToString & "'"  '特別教育１
-                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("KI", lcsv(34)).ToString & "'"  '特別教育２
-                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("KI", lcsv(35)).ToString & "'"  '特別教育３
-                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("KI", lcsv(36)).ToString & "'"  '特別教育４
-                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("KI", lcsv(37)).ToString & "'"  '特別教育５
+                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("KI", lcsv(33)) & "'"  '特別教育１
+                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("KI", lcsv(34)) & "'"  '特別教育２
+                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("KI", lcsv(35)) & "'"  '特別教育３
+                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("KI", lcsv(36)) & "'"  '特別教育４
+                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("KI", lcsv(37)) & "'"  '特別教育５
                 SQL = SQL & ", '" & lcsv(38).Replace("'", "''") & "'"                       '特別教育６
 
                 SQL = SQL & ", '" & WK_author2 & "'"                                        '作成者ＩＤ
@@ -705,11 +705,11 @@ CONT1:
                 SQL = SQL & "更新日時) values ("
 
                 SQL = SQL & "'" & WK_sakCd & "'"                                            '作業員コード
-                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("GI", lcsv(39)).ToString & "'"  '技能講習１
-                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("GI", lcsv(40)).ToString & "'"  '技能講習２
-                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("GI", lcsv(41)).ToString & "'"  '技能講習３
-                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("GI", lcsv(42)).ToString & "'"  '技能講習４
-                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("GI", lcsv(43)).ToString & "'"  '技能講習５
+                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("GI", lcsv(39)) & "'"  '技能講習１
+                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("GI", lcsv(40)) & "'"  '技能講習２
+                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("GI", lcsv(41)) & "'"  '技能講習３
+                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("GI", lcsv(42)) & "'"  '技能講習４
+                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("GI", lcsv(43)) & "'"  '技能講習５
                 SQL = SQL & ", '" & lcsv(44).Replace("'", "''") & "'"                       '技能講習６
 
                 SQL = SQL & ", '" & WK_author2 & "'"                                        '作成者ＩＤ
@@ -732,11 +732,11 @@ CONT1:
                 SQL = SQL & "更新日時) values ("
 
                 SQL = SQL & "'" & WK_sakCd & "'"                                            '作業員コード
-                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("MN", lcsv(45)).ToString & "'"  '免許１
-                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("MN", lcsv(46)).ToString & "'"  '免許２
-                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("MN", lcsv(47)).ToString & "'"  '免許３
-                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("MN", lcsv(48)).ToString & "'"  '免許４
-                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("MN", lcsv(49)).ToString & "'"  '免許５
+                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("MN", lcsv(45)) & "'"  '免許１
+                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("MN", lcsv(46)) & "'"  '免許２
+                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("MN", lcsv(47)) & "'"  '免許３
+                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("MN", lcsv(48)) & "'"  '免許４
+                SQL = SQL & ", '" & SagMeiboFunc.CheckKubun("MN", lcsv(49)) & "'"  '免許５
                 SQL = SQL & ", '" & lcsv(50).Replace("'", "''") & "'"                       '免許６
 
                 SQL = SQL & ", '" & WK_author2 & "'"                                        '作成者ＩＤ
