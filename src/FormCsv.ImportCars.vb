@@ -33,7 +33,6 @@ Partial Public Class FormCsv
                     values = parser.ReadFields()
                     mylist.Add(values)
                 Loop
-                parser.Close()
             End Using
             Dim errCnt As Integer = 0
             l_CsvErr = ""

@@ -50,7 +50,6 @@ Partial Public Class FormCsv
                 End While
                 ' The whole file is held in memory so that the insert loop can reuse the records that
                 ' passed validation.
-                tfp.Close()
             End Using
 
 
