@@ -9,6 +9,7 @@ Public Module Screen
 
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly Steps As New Queue(Of Tuple(Of Func(Of Form, Boolean), Action(Of Form)))
+    Private ReadOnly Handled As New HashSet(Of Form)
     Private WithEvents Ticker As Timer
     Private Failure As Exception
 
@@ -90,7 +91,8 @@ Public Module Screen
     End Sub
 
     ' Each tick looks at the newest open form; a step that fits it is taken off the queue and run.
-    ' Message boxes that the step opens are answered by the following ticks.
+    ' Message boxes that the step opens are answered by the following ticks. A form stays open
+    ' for a while after its step has closed it, so no second step is run on the same form.
     Private Sub Ticker_Tick(sender As Object, e As EventArgs) Handles Ticker.Tick
         Dim open = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible).ToList()
         ' After a failed step every modal window still open is closed, so that the test can end.
@@ -99,10 +101,11 @@ Public Module Screen
             Return
         End If
         If Steps.Count = 0 Then Ticker.Stop() : Return
-        If open.Count = 0 OrElse Not Steps.Peek().Item1(open(open.Count - 1)) Then Return
+        If open.Count = 0 OrElse Handled.Contains(open(open.Count - 1)) OrElse Not Steps.Peek().Item1(open(open.Count - 1)) Then Return
         ' Run from the message loop rather than inside Tick, so that this timer keeps ticking meanwhile.
         Dim top = open(open.Count - 1)
         Dim work = Steps.Dequeue().Item2
+        Handled.Add(top)
         top.BeginInvoke(Sub()
                             Try
                                 work(top)
@@ -116,6 +119,7 @@ Public Module Screen
     Public Sub AllAnswered()
         Dim left = Steps.Count, failed = Failure
         Steps.Clear()
+        Handled.Clear()
         Failure = Nothing
         If failed IsNot Nothing Then Throw New Exception("A step failed", failed)
         Assert.Equal(0, left)
