@@ -1567,7 +1567,7 @@ Public Class FormMenu
 
             ' A non-zero result from OpenCheck stops the export with an error message. Errors in
             ' this check or in the delete are ignored and the export continues.
-            If SagMeiboFunc.OpenCheck(SagMeiboConst.Lv_OutputTemplate, (SagMeiboConst.Lv_KeikokuTemplate & "_" & DateTime.Now.ToString("yyyyMMddHHmmss") & ".xlsx"), "警告一覧") <> 0 Then
+            If SagMeiboFunc.OpenCheck(SagMeiboConst.Lv_OutputTemplate, (SagMeiboConst.Lv_KeikokuOutput & "_" & DateTime.Now.ToString("yyyyMMddHHmmss") & ".xlsx"), "警告一覧") <> 0 Then
                 MessageBox.Show("「警告一覧」のブックは使用中のため、処理を中断しました。", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             End If

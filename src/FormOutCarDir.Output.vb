@@ -307,7 +307,7 @@ Partial Public Class FormOutCarDir
             path = Lv_OutputTemplate & Lv_SharyouOutput & "_" & Date.Now.ToString("yyyyMMddHHmmss") & ".xlsx"
             Try
                 '既にファイルが存在している場合は、一度その作成予定のファイルを削除し更新する
-                If OpenCheck(Lv_OutputTemplate, Lv_SharyouTemplate & "_" & Date.Now.ToString("yyyyMMddHHmmss") & ".xlsx", "工事用車輌届") <> 0 Then
+                If OpenCheck(Lv_OutputTemplate, Lv_SharyouOutput & "_" & Date.Now.ToString("yyyyMMddHHmmss") & ".xlsx", "工事用車輌届") <> 0 Then
                     MessageBox.Show("「工事用車両届」のブックは使用中のため、処理を中断しました。", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Function
                 End If

@@ -246,7 +246,7 @@ Partial Public Class FormOutOperatorDir
             Try
                 ' A nonzero result stops the output. Exit Function still passes through Finally,
                 ' with Excel never started and ret still False.
-                If Not SagMeiboFunc.OpenCheck(SagMeiboConst.Lv_OutputTemplate, SagMeiboConst.Lv_MeiboTemplate & "_" & Date.Now.ToString("yyyyMMddHHmmss") & ".xlsx", "全建統一様式第５号") = 0 Then
+                If Not SagMeiboFunc.OpenCheck(SagMeiboConst.Lv_OutputTemplate, SagMeiboConst.Lv_MeiboOutput & "_" & Date.Now.ToString("yyyyMMddHHmmss") & ".xlsx", "全建統一様式第５号") = 0 Then
                     MessageBox.Show("「全建統一様式第５号」のブックは使用中のため、処理を中断しました。", "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Exit Function
                 End If

@@ -459,7 +459,7 @@ Public Class SagMeiboConst
         End Property
         Public Shared ReadOnly Property L_S03_KOJINAME() As String   '工事名
             Get
-                Return "E8"
+                Return "V8"
             End Get
         End Property
 

@@ -325,12 +325,12 @@ Public Class SagMeiboFunc
     ''' <remarks></remarks>
     Public Shared Function OpenCheck(filepass As String, filename As String, listname As String) As Integer
 
-        Dim strFile As String = String.Empty
+        Dim strFile As String = Dir(filepass & filename)
         OpenCheck = 1
 
         Try
             If Not strFile = String.Empty Then
-                For Each targetFile As String In Directory.GetFiles(filepass, filename)
+                For Each targetFile As String In Directory.GetFiles(filepass, strFile)
 
                     If File.Exists(targetFile) Then
                         File.Move(targetFile, targetFile & ".bak")

@@ -37,6 +37,9 @@ Public Class OutCarTests
             Assert.Equal("無制限", ValueOf(sheet, "任意保険：対人価格"))
             Assert.Equal("鈴木一郎", ValueOf(sheet, "運転手：氏名"))
             Assert.Equal("123456789012", ValueOf(sheet, "運転手：免許の免許番号"))
+            ' Each value has a cell of its own on the notice.
+            Dim cells = sheet.Column(3).CellsUsed().Select(Function(c) c.GetString()).ToList()
+            Assert.Equal(cells.Count, cells.Distinct().Count())
         End Using
         Dim request = Rows("select * from 車輌届出力テーブル where 工事番号 = '00000000'").Rows(0)
         Assert.Equal("000004", request("使用車輌番号"))
